@@ -1,0 +1,4 @@
+Partial Class info
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class obridex
+    Inherits System.Windows.Forms.Form
+
+End Class
