@@ -79,8 +79,8 @@ Partial Public Class EDIT_CREATE_LAVORATORE
             If Not rendi_data_vuota(licenziatoil.Text) = 1 Then
                 ' DateSerial rebuilds both dates from year, month and day only, so any time part
                 ' does not affect the comparison.
-                If DateSerial(Year(CDate(licenziatoil.Text)), Month(CDate(licenziatoil.Text)), Day(CDate(licenziatoil.Text))) < _
-                    DateSerial(Year(CDate(assuntoil.Text)), Month(CDate(assuntoil.Text)), Day(CDate(assuntoil.Text))) Then
+                If DateSerial(Year(CDate(licenziatoil.Text)), Month(CDate(licenziatoil.Text)), DateAndTime.Day(CDate(licenziatoil.Text))) < _
+                    DateSerial(Year(CDate(assuntoil.Text)), Month(CDate(assuntoil.Text)), DateAndTime.Day(CDate(assuntoil.Text))) Then
                     ' Only a warning is shown. The field keeps its value and the checks go on.
                     MsgBox("Errore : la data specificata non è valida : deve essere successiva alla data di assunzione")
                 End If

@@ -90,7 +90,7 @@ Module KEYMANAGER
                 '*******
                 anno = Year(data)
                 mese = Month(data)
-                giorno = Day(data)
+                giorno = DateAndTime.Day(data)
                 data = giorno & "/" & mese & "/" & anno
             End If
             If Replace(PhAddress, "-", "") = PhAddress_Key Then
@@ -142,7 +142,7 @@ Module KEYMANAGER
             If FormatoData <> "dd/mm/YYYY" Then
                 anno = Year(data)
                 mese = Month(data)
-                giorno = Day(data)
+                giorno = DateAndTime.Day(data)
                 data = giorno & "/" & mese & "/" & anno
             End If
 

@@ -89,3 +89,13 @@ Friend Class ListViewComparer
     End Function
 
 End Class
+
+''' <summary>
+''' The column sorter the lists start with: column 0, ascending.
+''' </summary>
+Friend Class ListViewColumnSorter
+    Inherits ListViewComparer
+    Public Sub New()
+        MyBase.New(0, SortOrder.Ascending)
+    End Sub
+End Class

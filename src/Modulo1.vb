@@ -350,7 +350,7 @@ Partial Module MODULO1
         fs = CreateObject("Scripting.FileSystemObject")
         sFile = fs.GetFile(DataBase_in_Uso)
         ' Month and day are not zero-padded, so 7 March 2023 gives "<database>_202337.BAK".
-        DestFolder = DataBase_in_Uso & "_" & Year(Now()) & Month(Now()) & Format(Day(Now()), "") & ".BAK"
+        DestFolder = DataBase_in_Uso & "_" & Year(Now()) & Month(Now()) & Format(DateAndTime.Day(Now()), "") & ".BAK"
         ' A backup of the same name is removed first, because Copy with overwrite False raises if
         ' the target exists.
         If fs.FileExists(DestFolder) <> 0 Then

@@ -164,23 +164,5 @@ Partial Public Class obridex
     ''' </summary>
     Private Const Max As Integer = 31
 
-    Public CA_ON() As Label
-    Public CA_CM() As Label
-    Public CA_F() As Label
-    Public CA_G() As Label
-    Public CA_I() As Label
-    Public CA_IR() As Label
-    Public CA_M() As Label
-    Public CA_MR() As Label
-    Public CA_SM() As Label
-    Public CA_P() As Label
-    Public CA_PR() As Label
-    Public CA_S() As Label
-    Public CA_SN() As Label
-    Public CA_SF() As Label
-    Public CA_IN() As Label
-    Public CA_LS() As Label
-    Public CA_SR() As Label
-    Public CA_CV() As Label
 
 End Class
