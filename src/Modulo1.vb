@@ -322,6 +322,66 @@ Partial Module MODULO1
         End If
     End Function
 
+    ''' <summary>
+    ''' Opens the database at percorso and binds the shared recordsets to the new connection, so
+    ''' that each works with .Open(sql) alone. compattaDB calls it again after swapping the file.
+    ''' </summary>
+    Function connetti(ByVal percorso As String) As Integer
+        conn_ = New ADODB.Connection
+        conn_.Open("Provider=Microsoft.Jet.OLEDB.4.0;Jet OLEDB:Database Password='" & DatabasePassword & "'; Data Source=" & percorso)
+        tab_contratto = nuovo_recordset()
+        TAB_DATORE = nuovo_recordset()
+        TAB_lavoratore = nuovo_recordset()
+        tabset = nuovo_recordset()
+        TABSET_edit = nuovo_recordset()
+        rsEsegui = nuovo_recordset()
+        dd = nuovo_recordset()
+        connetti = 0
+    End Function
+
+    ''' <summary>
+    ''' A static, updatable recordset on conn_: RecordCount is real and AddNew/Update work.
+    ''' </summary>
+    Private Function nuovo_recordset() As ADODB.Recordset
+        nuovo_recordset = New ADODB.Recordset
+        nuovo_recordset.ActiveConnection = conn_
+        nuovo_recordset.CursorType = ADODB.CursorTypeEnum.adOpenStatic
+        nuovo_recordset.LockType = ADODB.LockTypeEnum.adLockOptimistic
+    End Function
+
+    ''' <summary>
+    ''' Opens the chosen database once before work starts and closes it again; connetti then opens
+    ''' it for the session.
+    ''' </summary>
+    Sub apridb(ByVal percorso As String)
+        connetti(percorso)
+        disconnetti()
+    End Sub
+
+    ''' <summary>
+    ''' Copies the database in use beside itself as "<database>_<yyyy><m><d>.BAK", the naming of
+    ''' compattaDB, replacing the copy of the same day. Without a database there is nothing to copy.
+    ''' </summary>
+    Sub fai_backup_db()
+        If DATABASE_NAME = "" Then Exit Sub
+        FileCopy(DATABASE_NAME, DATABASE_NAME & "_" & Year(Now()) & Month(Now()) & Format(DateAndTime.Day(Now()), "") & ".BAK")
+    End Sub
+
+    ''' <summary>
+    ''' Any value to a Double: text as the program writes numbers (thousands separator
+    ''' simbolo_migliaia, decimal separator simbolo_virgola), numbers as they are; 0 for Nothing,
+    ''' DBNull, empty or non-numeric text.
+    ''' </summary>
+    Public Function rendinumero(ByVal valore As Object) As Double
+        rendinumero = 0
+        If valore Is Nothing OrElse IsDBNull(valore) Then Exit Function
+        If TypeOf valore Is String Then
+            valore = Trim(valore)
+            If simbolo_migliaia <> "" Then valore = Replace(valore, simbolo_migliaia, "")
+        End If
+        If IsNumeric(valore) Then rendinumero = CDbl(valore)
+    End Function
+
     Function disconnetti() As Integer
         conn_.Close()
         disconnetti = 0

@@ -147,10 +147,11 @@ Namespace ADODB
             If CursorType <> CursorTypeEnum.adOpenUnspecified Then Me.CursorType = CursorType
             If LockType <> LockTypeEnum.adLockUnspecified Then Me.LockType = LockType
             Dim sql As String, params As New List(Of Object)
-            If TypeOf Source Is Command Then
-                sql = Source.CommandText
-                If Me.ActiveConnection Is Nothing Then Me.ActiveConnection = Source.ActiveConnection
-                For Each p As Parameter In Source.Parameters.Items
+            Dim cmd As Command = TryCast(Source, Command)
+            If cmd IsNot Nothing Then
+                sql = cmd.CommandText
+                If Me.ActiveConnection Is Nothing Then Me.ActiveConnection = cmd.ActiveConnection
+                For Each p As Parameter In cmd.Parameters.Items
                     params.Add(p.Value)
                 Next
             Else
