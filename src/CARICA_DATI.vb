@@ -84,6 +84,254 @@ Module CARICA_DATI
         End Select
 
     End Function
+    ''' <summary>
+    ''' Loads what the main window starts from: the archive folder kept in CONFIG_INI and the tree
+    ''' of employers and workers.
+    ''' </summary>
+    Public Sub caricatabella2()
+        TABSET_edit.Open("SELECT * FROM CONFIG_INI")
+        If Not TABSET_edit.EOF Then
+            If Not IsDBNull(TABSET_edit.Fields("archive_dir").Value) Then archivio_dir = TABSET_edit.Fields("archive_dir").Value
+        End If
+        TABSET_edit.Close()
+        carica_albero_obridex()
+    End Sub
+
+    ''' <summary>
+    ''' Fills the causale list (code, description, pay multiplier) in the display order of
+    ''' CAUSALI_ORARIE, causaleoraria with one row per causale (its nine columns in table order) and
+    ''' moltiplicatori_causali_orarie with code, description and multiplier: row 0 holds the
+    ''' ordinary hours, paid at 1, and the causali follow from row 1.
+    ''' </summary>
+    Public Sub CARICA_CAUSALI_ORARIE()
+        Dim riga As Integer = 0
+        Dim colonna As Integer
+        Dim colonne() As String = {"cod_causale", "descrizione", "DISPLAY", "calcoloagiorno", "calcoloaore", "moltiplicatore", "indennita", "primi3gg", "giornioltre3"}
+        obridex.causale.View = View.Details
+        obridex.causale.Items.Clear()
+        moltiplicatori_causali_orarie(0, 0) = "O"
+        moltiplicatori_causali_orarie(0, 1) = "ore ordinarie"
+        moltiplicatori_causali_orarie(0, 2) = 1
+        tab_contratto.Open("SELECT * FROM CAUSALI_ORARIE ORDER BY DISPLAY")
+        Do While Not tab_contratto.EOF
+            For colonna = 0 To colonne.Length - 1
+                causaleoraria(riga, colonna) = tab_contratto.Fields(colonne(colonna)).Value
+            Next colonna
+            moltiplicatori_causali_orarie(riga + 1, 0) = causaleoraria(riga, 0)
+            moltiplicatori_causali_orarie(riga + 1, 1) = causaleoraria(riga, 1)
+            moltiplicatori_causali_orarie(riga + 1, 2) = rendinumero(causaleoraria(riga, 5))
+            obridex.causale.Items.Add(New ListViewItem(New String() {causaleoraria(riga, 0), causaleoraria(riga, 1), Format(rendinumero(causaleoraria(riga, 5)), "0.00")}))
+            riga += 1
+            tab_contratto.MoveNext()
+        Loop
+        tab_contratto.Close()
+    End Sub
+
+    ''' <summary>
+    ''' First day of the month to calculate for the worker on the pages: the month after
+    ''' ultimo_mese_calcolato ("mm/yyyy"), or the hire month when none was calculated yet.
+    ''' </summary>
+    Public Function mese_da_calcolare() As Date
+        If rendi_data_vuota(obridex.ultimo_mese_calcolato.Text) = 1 Then
+            Return DateSerial(Year(CDate(obridex.assuntoil.Text)), Month(CDate(obridex.assuntoil.Text)), 1)
+        End If
+        Return DateSerial(CInt(Right(obridex.ultimo_mese_calcolato.Text, 4)), CInt(Left(obridex.ultimo_mese_calcolato.Text, 2)) + 1, 1)
+    End Function
+
+    ''' <summary>
+    ''' First and last day of the month to calculate that fall in the employment: the hire day in
+    ''' the hire month, the dismissal day in the dismissal month, else the month's bounds.
+    ''' </summary>
+    Public Sub Calcola_giorni_per_cedolino(ByRef primo_giorno, ByRef ultimo_giorno)
+        Dim inizio As Date = mese_da_calcolare()
+        Dim fine As Date = DateAdd(DateInterval.Day, -1, DateAdd(DateInterval.Month, 1, inizio))
+        primo_giorno = 1
+        ultimo_giorno = fine.Day
+        If CDate(obridex.assuntoil.Text) > inizio Then primo_giorno = CDate(obridex.assuntoil.Text).Day
+        If rendi_data_vuota(obridex.licenziatoil.Text) = 0 Then
+            If CDate(obridex.licenziatoil.Text) < fine Then ultimo_giorno = CDate(obridex.licenziatoil.Text).Day
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Days of the month on which unpaid absences (assenza, permesso non retribuito, servizio
+    ''' militare, congedo per violenza) take all the hours planned for the day.
+    ''' </summary>
+    Public Function calcola_assenze_nel_mese() As Integer
+        Dim giorno As Integer
+        calcola_assenze_nel_mese = 0
+        For giorno = 1 To 31
+            If ore_A(giorno) + ore_p(giorno) + ore_SM(giorno) + ore_CV(giorno) > 0 And ore_o(giorno) = 0 Then
+                calcola_assenze_nel_mese += 1
+            End If
+        Next giorno
+    End Function
+
+    ''' <summary>
+    ''' Loads the month to calculate into the CEDOLINO grid: day numbers and weekday codes (LU MA
+    ''' ME GI VE SA DO), holidays (the national ones, Easter and Easter Monday, the patron day of
+    ''' patrono_LAVORATORE) except days whose togli_festivita is 1, the hours planned by
+    ''' giorno_settimana_1..7 (Monday to Sunday) on the days of the employment into ORE_LAVORATE
+    ''' and ore_o, the title "periodo di calcolo: MMM yyyy" and the cassa colf rates.
+    ''' </summary>
+    Public Sub caricatabella()
+        Dim sigle() As String = {"DO", "LU", "MA", "ME", "GI", "VE", "SA"}
+        Dim mesi() As String = {"GEN", "FEB", "MAR", "APR", "MAG", "GIU", "LUG", "AGO", "SET", "OTT", "NOV", "DIC"}
+        Dim orario() As ComboBox = {obridex.giorno_settimana_7, obridex.giorno_settimana_1, obridex.giorno_settimana_2, obridex.giorno_settimana_3, obridex.giorno_settimana_4, obridex.giorno_settimana_5, obridex.giorno_settimana_6}
+        Dim inizio As Date = mese_da_calcolare()
+        Dim giorni As Integer = Date.DaysInMonth(inizio.Year, inizio.Month)
+        Dim primo_giorno, ultimo_giorno As Integer
+        Dim giorno As Integer
+        Dim data As Date
+        Calcola_giorni_per_cedolino(primo_giorno, ultimo_giorno)
+
+        ' Easter by the Gregorian computus; the holidays of the year as "dd/mm".
+        ANNO_PASQUA = inizio.Year
+        Dim a As Integer = ANNO_PASQUA Mod 19, b As Integer = ANNO_PASQUA \ 100, c As Integer = ANNO_PASQUA Mod 100
+        Dim h As Integer = (19 * a + b - b \ 4 - (b - (b + 8) \ 25 + 1) \ 3 + 15) Mod 30
+        Dim l As Integer = (32 + 2 * (b Mod 4) + 2 * (c \ 4) - h - c Mod 4) Mod 7
+        Dim m As Integer = (a + 11 * h + 22 * l) \ 451
+        MESE_PASQUA = (h + l - 7 * m + 114) \ 31
+        GIORNO_PASQUA = (h + l - 7 * m + 114) Mod 31 + 1
+        Dim pasqua As Date = DateSerial(ANNO_PASQUA, MESE_PASQUA, GIORNO_PASQUA)
+        festivita = {"01/01", "06/01", Format(pasqua, "dd/MM"), Format(pasqua.AddDays(1), "dd/MM"), "25/04", "01/05", "02/06", "15/08", "01/11", "08/12", "25/12", "26/12"}
+        numero_festivita = festivita.Length
+        data_patrono = obridex.patrono_LAVORATORE.Text
+        If IsDate(data_patrono & "/" & ANNO_PASQUA) And attiva_patrono <> -1 Then
+            If Month(CDate(data_patrono & "/" & ANNO_PASQUA)) = inizio.Month Then attiva_patrono = DateAndTime.Day(CDate(data_patrono & "/" & ANNO_PASQUA))
+        End If
+
+        obridex.TITOLO.Text = "periodo di calcolo: " & mesi(inizio.Month - 1) & " " & inizio.Year
+        For giorno = 1 To 31
+            ore_o(giorno) = 0
+            obridex.FESTIVO(giorno).Visible = False
+            obridex.ORE_LAVORATE(giorno).Text = ""
+            obridex.ORE_FESTIVITA(giorno).Text = ""
+            obridex.PROGR(giorno).Visible = giorno <= giorni
+            obridex.GIORNO(giorno).Visible = giorno <= giorni
+            obridex.ORE_LAVORATE(giorno).Visible = giorno <= giorni
+            If giorno > giorni Then Continue For
+            data = DateSerial(inizio.Year, inizio.Month, giorno)
+            obridex.GIORNO(giorno).Text = sigle(data.DayOfWeek)
+            If togli_festivita(giorno) = 0 And (Array.IndexOf(festivita, Format(data, "dd/MM")) >= 0 Or Format(data, "dd/MM") = data_patrono) Then
+                obridex.FESTIVO(giorno).Visible = True
+                obridex.ORE_FESTIVITA(giorno).Text = Format(rendinumero(obridex.tot_ore.Text) / 6, "0.##")
+            End If
+            If giorno >= primo_giorno And giorno <= ultimo_giorno And Not obridex.FESTIVO(giorno).Visible Then
+                ore_o(giorno) = rendinumero(orario(data.DayOfWeek).Text)
+                If ore_o(giorno) > 0 Then obridex.ORE_LAVORATE(giorno).Text = Format(ore_o(giorno), "0.##")
+            End If
+        Next giorno
+        imposta_valori_cassa()
+    End Sub
+
+    ''' <summary>
+    ''' The level minimum of the worker's contract valid in the month to calculate, shown as "MIN:
+    ''' amount" in Label_RETR_ORARIA (hourly levels) or LABEL_RETR_MESE (monthly levels) as the
+    ''' worker dialog shows it, with a warning when the base pay is below it.
+    ''' </summary>
+    Public Sub controlla_minimi_retributivi_dopo_caricamento_lavoratore_obridex()
+        Dim minimo_orario As Double = 0, minimo_mensile As Double = 0
+        Dim paga As Double = rendinumero(obridex.paga_base.Text)
+        Dim ore_mese As Double = rendinumero(obridex.tot_ore.Text) * rivalutazione_4_trentatre
+        Dim comando As New ADODB.Command
+        comando.ActiveConnection = tab_contratto.ActiveConnection
+        comando.CommandText = "SELECT cod_livelli.* FROM cod_livelli INNER JOIN cod_contratti ON cod_livelli.cod_contratto = cod_contratti.cod_contratto WHERE cod_contratti.contratto = ? AND cod_livelli.livello = ? AND START_DATE<=? AND END_DATE>=?"
+        comando.Parameters.Append(comando.CreateParameter("contratto", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 100, obridex.contratto.Text))
+        comando.Parameters.Append(comando.CreateParameter("livello", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 50, obridex.livello.Text))
+        comando.Parameters.Append(comando.CreateParameter("start_date", ADODB.DataTypeEnum.adDate, ADODB.ParameterDirectionEnum.adParamInput, , mese_da_calcolare()))
+        comando.Parameters.Append(comando.CreateParameter("end_date", ADODB.DataTypeEnum.adDate, ADODB.ParameterDirectionEnum.adParamInput, , mese_da_calcolare()))
+        tab_contratto.Open(comando)
+        If Not tab_contratto.EOF Then
+            minimo_mensile = rendinumero(tab_contratto.Fields("retribuzione_mensile").Value)
+            minimo_orario = rendinumero(tab_contratto.Fields("retribuzione_oraria").Value)
+        End If
+        tab_contratto.Close()
+        If minimo_orario > 0 Then
+            obridex.Label_RETR_ORARIA.Text = "MIN: " & Format(Math.Round(minimo_orario, 2), "")
+            obridex.LABEL_RETR_MESE.Text = "         "
+            ' A monthly pay is compared by the hour: weekly hours × 4.333 hours a month.
+            If Not obridex.CALC_RETR_ORA.Checked And ore_mese > 0 Then paga = paga / ore_mese
+            If paga >= minimo_orario Then Exit Sub
+        ElseIf minimo_mensile > 0 Then
+            obridex.Label_RETR_ORARIA.Text = "         "
+            obridex.LABEL_RETR_MESE.Text = "MIN: " & Format(Math.Round(minimo_mensile, 2), "")
+            If obridex.CALC_RETR_ORA.Checked Then paga = paga * ore_mese
+            If paga >= minimo_mensile Then Exit Sub
+        Else
+            Exit Sub
+        End If
+        If Non_fare_domande = 0 Then MsgBox("Attenzione : retribuzione inferiore ai valori minimi contrattuali!" & vbNewLine & vbNewLine & "minimo a PAGA BASE CCNL: " & Format(Math.Round(minimo_orario + minimo_mensile, 2), "") & vbNewLine & "PAGA BASE in anagrafica : " & obridex.paga_base.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Clears the absence rows of the grid and the per-day hours of every causale.
+    ''' </summary>
+    Public Sub azzera_giorni_assenza()
+        Dim giorno As Integer
+        For Each riga As Label() In righe_causali()
+            For giorno = 1 To 31
+                riga(giorno).Text = ""
+            Next giorno
+        Next
+        For giorno = 0 To 31
+            ore_A(giorno) = 0 : ore_cm(giorno) = 0 : ore_f(giorno) = 0 : ore_g(giorno) = 0 : ORE_I(giorno) = 0
+            ore_iR(giorno) = 0 : ore_m(giorno) = 0 : ore_mr(giorno) = 0 : ore_SM(giorno) = 0 : ore_p(giorno) = 0
+            ore_pr(giorno) = 0 : ore_s(giorno) = 0 : ore_Sn(giorno) = 0 : ore_sf(giorno) = 0 : ore_IN(giorno) = 0
+            ore_ls(giorno) = 0 : ore_Sr(giorno) = 0 : ore_CV(giorno) = 0 : ore_on(giorno) = 0
+            numero_giorni_assenza_a(giorno) = 0 : numero_giorni_assenza_g(giorno) = 0 : numero_giorni_assenza_p(giorno) = 0
+            numero_giorni_assenza_SM(giorno) = 0 : numero_giorni_assenza_cv(giorno) = 0
+        Next giorno
+    End Sub
+
+    ''' <summary>
+    ''' The absence and extra-hours rows of the grid, in the order of their causale codes
+    ''' A CM F G I IR M MR SM P PR S SN SF IN LS SR CV ON.
+    ''' </summary>
+    Public Function righe_causali() As Label()()
+        Return {obridex.CA_A, obridex.CA_CM, obridex.CA_F, obridex.CA_G, obridex.CA_I, obridex.CA_IR, obridex.CA_M, obridex.CA_MR, obridex.CA_SM, obridex.CA_P, obridex.CA_PR, obridex.CA_S, obridex.CA_SN, obridex.CA_SF, obridex.CA_IN, obridex.CA_LS, obridex.CA_SR, obridex.CA_CV, obridex.CA_ON}
+    End Function
+
+    ''' <summary>
+    ''' Lays the grid out for the month. Days outside the month are hidden. In the rows a day of
+    ''' the employment is white, a day before the hire has the colour &amp;HCEBDAD, a day after the
+    ''' dismissal is light green and a day with an entry yellow. Only the rows with entries are
+    ''' shown, stacked under the hours rows, then the TOTALE ORE row and the entry controls.
+    ''' </summary>
+    Public Sub formatta_tabella()
+        Dim primo_giorno, ultimo_giorno As Integer
+        Dim giorno As Integer
+        Dim giorni As Integer = Date.DaysInMonth(mese_da_calcolare().Year, mese_da_calcolare().Month)
+        Dim alto As Integer = obridex.Label1_34.Top + obridex.Label1_34.Height + 2
+        Calcola_giorni_per_cedolino(primo_giorno, ultimo_giorno)
+        For Each riga As Label() In righe_causali().Concat({obridex.TOT_CAUSALI})
+            Dim usata As Boolean = riga Is obridex.TOT_CAUSALI
+            For giorno = 1 To 31
+                If riga(giorno).Text <> "" Then usata = True
+            Next giorno
+            For giorno = 0 To 31
+                riga(giorno).Visible = usata And giorno <= giorni
+                riga(giorno).Top = alto
+                If giorno = 0 Then Continue For
+                If riga(giorno).Text <> "" And riga IsNot obridex.TOT_CAUSALI Then
+                    riga(giorno).BackColor = Color.Yellow
+                ElseIf giorno < primo_giorno Then
+                    riga(giorno).BackColor = ColorTranslator.FromOle(&HCEBDAD)
+                ElseIf giorno > ultimo_giorno Then
+                    riga(giorno).BackColor = Color.LightGreen
+                Else
+                    riga(giorno).BackColor = Color.White
+                End If
+            Next giorno
+            If usata Then alto += riga(0).Height
+        Next
+        obridex.LabelOREDALAL.Top = alto + 8
+        obridex.causale.Top = obridex.LabelOREDALAL.Top + 19
+        obridex.causale_ore.Top = obridex.causale.Top
+        obridex.causale_dal.Top = obridex.causale.Top
+        obridex.causale_al.Top = obridex.causale.Top
+        obridex.command3.Top = obridex.causale.Top
+    End Sub
     Public Function carica_albero_obridex() As Integer
         Dim N_LAVORATORI_EFFETTIVI As Integer = 0
         Dim numero_datori As Integer

@@ -352,6 +352,25 @@ Module KEYMANAGER
 
     End Function
     '*******************************************************************************
+    ' KeyBuilder ritorna la chiave di registrazione: la scadenza in giorni dal 01/01/2000 (JulianDate),
+    ' poi le somme dei codici dei dati della licenza cifrati con PASS_1 e di nuovo con PASS_2.
+    ' Il MAC vale con o senza trattini.
+    Function KeyBuilder(ByVal customer, ByVal pcname, ByVal macaddress, ByVal prodotto, ByVal scadenza) As String
+        Dim giorni As String = JulianDate(scadenza, 1)
+        Dim cifrato As String = EnDeCrypt(customer & "|" & pcname & "|" & Replace(macaddress, "-", "") & "|" & prodotto & "|" & giorni, PASS_1)
+        Return giorni & "-" & CharSum(cifrato) & CharSum(EnDeCrypt(cifrato, PASS_2))
+    End Function
+    '*******************************************************************************
+    ' check_macaddress ritorna il MAC della prima scheda Ethernet attiva, "" se non ce ne sono
+    Function check_macaddress() As String
+        For Each scheda As System.Net.NetworkInformation.NetworkInterface In System.Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces()
+            If scheda.NetworkInterfaceType = System.Net.NetworkInformation.NetworkInterfaceType.Ethernet And scheda.OperationalStatus = System.Net.NetworkInformation.OperationalStatus.Up Then
+                Return scheda.GetPhysicalAddress().ToString()
+            End If
+        Next
+        Return ""
+    End Function
+    '*******************************************************************************
     Public Function EnDeCrypt(ByVal plaintxt, ByVal psw)
         Dim i, j, k
         Dim a, temp, Cipher
@@ -394,7 +413,7 @@ Module KEYMANAGER
         Dim win_dir
         Dim randomvalue = 0
         win_dir = Application.StartupPath
-        System.Diagnostics.Process.Start("http://www.vendor.example/clienti/site/log_key_registerd.asp?a=" & RegValue(-2147483646, ProductToBeRegistered, "RegistrationKey", 0) & "&b=" & macaddress & "&c=" & "VENDORSOFT" & "&d=" & win_dir & "&e=" & "22.2.23.0" & "-key registrata - scad:" & scadenza & "")
+        ExecuteFile("http://www.vendor.example/clienti/site/log_key_registerd.asp?a=" & RegValue(-2147483646, ProductToBeRegistered, "RegistrationKey", 0) & "&b=" & macaddress & "&c=" & "VENDORSOFT" & "&d=" & win_dir & "&e=" & "22.2.23.0" & "-key registrata - scad:" & scadenza & "")
         Return 0
     End Function
 End Module

@@ -287,7 +287,13 @@ Partial Module MODULO1
         GetLocaleSettings = ""
         ' The API writes into this buffer, and cchData tells it the capacity.
         sData = Space(255)
-        nLen = GetLocaleInfo(0, Setting, sData, Len(sData))
+        Try
+            nLen = GetLocaleInfo(0, Setting, sData, Len(sData))
+        Catch ex As DllNotFoundException
+            ' Off Windows there is no kernel32: the current culture holds the same separators.
+            If Setting = LocaleSettingsEnum.LOCALE_SDECIMAL Then Return Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
+            Return Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator
+        End Try
         ' nLen counts the terminating null, so a "," separator comes back with nLen 2 and the null
         ' at position 2, leaving ",".
         If nLen Then
@@ -382,6 +388,13 @@ Partial Module MODULO1
         If IsNumeric(valore) Then rendinumero = CDbl(valore)
     End Function
 
+    ''' <summary>
+    ''' Week of the year of a date given as text (day first), weeks starting on Sunday and the
+    ''' first week holding 1 January, so numbering runs on to the end of December.
+    ''' </summary>
+    Public Function weeknumber(ByVal data As String) As Integer
+        Return DatePart(DateInterval.WeekOfYear, CDate(data), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
+    End Function
     Function disconnetti() As Integer
         conn_.Close()
         disconnetti = 0
@@ -587,6 +600,12 @@ Errore:
         ExecuteFile = True
         objShell.StartInfo.FileName = FileName
         objShell.StartInfo.UseShellExecute = True
+        ' Mono's shell execute does not reach the desktop's opener off Windows: xdg-open opens the
+        ' file or address there.
+        If IO.Path.DirectorySeparatorChar = "/"c Then
+            objShell.StartInfo.FileName = "xdg-open"
+            objShell.StartInfo.Arguments = """" & Replace(FileName, "\", "/") & """"
+        End If
 
         objShell.StartInfo.RedirectStandardOutput = False
 

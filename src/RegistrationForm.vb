@@ -35,6 +35,35 @@ Partial Public Class RegistrationForm
         End If
     End Sub
 
+    ''' <summary>
+    ''' Asks for the activation code received from the web page. A code that KeyBuilder gives for
+    ''' this PC, MAC and product with the expiry it carries is recorded as the product's licence,
+    ''' and the program goes on as "Prova il software" does; any other code is refused. sender may be
+    ''' the text "Registra" (from GotFocus).
+    ''' </summary>
+    Private Sub registerbutton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles registerbutton.Click
+        CHIAVERISCHIESTA = 0
+        Dim chiave As String = Trim(InputBox(askfor.Text, registerbutton.Text))
+        Dim scadenza As Date
+        If chiave Like "#*-#*" And Val(chiave) < 100000 Then scadenza = DateAdd(DateInterval.Day, Val(chiave), New Date(2000, 1, 1))
+        If scadenza = Nothing OrElse KeyBuilder("", txpcname.Text, txMACAddress.Text, txProduct.Text, Format(scadenza, "d/M/yyyy")) <> chiave Then
+            MsgBox(returnstring_registrazione(1))
+            Exit Sub
+        End If
+        If scadenza < Today Then
+            MsgBox(returnstring_registrazione(4))
+            Exit Sub
+        End If
+        Dim kmrk As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\" & txProduct.Text)
+        kmrk.SetValue("License expiration", Format(scadenza, "d/M/yyyy"))
+        kmrk.SetValue("PCName", txpcname.Text)
+        kmrk.SetValue("PhAddress", txMACAddress.Text)
+        kmrk.SetValue("Product", txProduct.Text)
+        kmrk.SetValue("RegistrationKey", chiave)
+        MsgBox(returnstring_registrazione(2))
+        trybutton_Click(sender, e)
+    End Sub
+
     Private Sub RegistrationForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         CHIAVERISCHIESTA = 0

@@ -16,6 +16,15 @@ Partial Public Class obridex
         Dim inizioY As Single = 18 + 7
         Dim leftI As Integer = 10
 
+        ' The licence gate: the registration dialog decides whether the program goes on, before
+        ' any database is opened.
+        imposta_formato_data()
+        ProductToBeRegistered = "SOFTWARE\" & RegistrationForm.txProduct.Text
+        ReturnStringRegistrazione("ITA")
+        MessageToDisplay = returnstring_registrazione(8)
+        RegistrationForm.ShowDialog()
+        If CancelAndCLose = 1 Then End
+
         ' Reset on every load of the form.
         disattiva_calcola_tredicesima = 0
 
@@ -409,6 +418,23 @@ Partial Public Class obridex
     ''' togli_festivita flag of every day from 1 to Max is rebuilt from label visibility, and the
     ''' month is recalculated.
     ''' </summary>
+    ''' <summary>
+    ''' Creates one row of the day grid on tab page number pagina: the header cell at index 0, at
+    ''' sinistra and seven columns wide, then one cell of width larghezza for each index up to
+    ''' ultimo. The cells show a border until the caller removes it.
+    ''' </summary>
+    Private Sub AGGIUNGI_TEXTBOX_TABPAGE(ByVal pagina As Integer, ByVal sinistra As Integer, ByVal alto As Integer, ByVal altezza As Integer, ByVal larghezza As Integer, ByVal etichette() As Label, ByVal ultimo As Integer)
+        Dim indice As Integer
+        For indice = 0 To ultimo
+            etichette(indice) = New Label
+            etichette(indice).BorderStyle = BorderStyle.FixedSingle
+            etichette(indice).TextAlign = If(indice = 0, ContentAlignment.MiddleLeft, ContentAlignment.MiddleCenter)
+            etichette(indice).SetBounds(If(indice = 0, sinistra, sinistra + (6 + indice) * larghezza), alto, If(indice = 0, 7 * larghezza, larghezza), altezza)
+            tabella.TabPages(pagina - 1).Controls.Add(etichette(indice))
+            etichette(indice).BringToFront()
+        Next indice
+    End Sub
+
     Private Sub clickSUfestivita_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim index As Integer
         Dim obj As Label

@@ -1,5 +1,6 @@
 ' Stand-in for the Scripting.FileSystemObject COM class of the Windows Script Runtime, created by
-' CreateObject("Scripting.FileSystemObject"). Only the members the program calls, over System.IO.
+' CreateObject("Scripting.FileSystemObject"). Only the members the program calls, over System.IO;
+' Windows paths ("c:\dir\file") name the same files with "/" off Windows.
 Imports System.IO
 Imports System.Runtime.InteropServices
 
@@ -8,27 +9,31 @@ Namespace Scripting
     <ProgId("Scripting.FileSystemObject")>
     Public Class FileSystemObject
         Public Function FileExists(ByVal FileSpec As String) As Boolean
-            Return IO.File.Exists(FileSpec)
+            Return IO.File.Exists(Percorso(FileSpec))
         End Function
 
         Public Function FolderExists(ByVal FolderSpec As String) As Boolean
-            Return Directory.Exists(FolderSpec)
+            Return Directory.Exists(Percorso(FolderSpec))
         End Function
 
         Public Function GetFile(ByVal FilePath As String) As File
-            If Not IO.File.Exists(FilePath) Then Throw New FileNotFoundException("File not found", FilePath)
-            Return New File(FilePath)
+            If Not IO.File.Exists(Percorso(FilePath)) Then Throw New FileNotFoundException("File not found", FilePath)
+            Return New File(Percorso(FilePath))
+        End Function
+
+        Friend Shared Function Percorso(ByVal path As String) As String
+            Return If(IO.Path.DirectorySeparatorChar = "/"c, path.Replace("\", "/"), path)
         End Function
     End Class
 
     Public Class File
         Private path As String
         Friend Sub New(ByVal path As String)
-            Me.path = If(IO.Path.DirectorySeparatorChar = "/"c, path.Replace("\", "/"), path)
+            Me.path = path
         End Sub
 
         Public Sub Copy(ByVal Destination As String, Optional ByVal OverWriteFiles As Boolean = True)
-            IO.File.Copy(path, Destination, OverWriteFiles)
+            IO.File.Copy(path, FileSystemObject.Percorso(Destination), OverWriteFiles)
         End Sub
 
         Public Sub Delete(Optional ByVal Force As Boolean = False)
@@ -41,7 +46,7 @@ Namespace Scripting
                 Return IO.Path.GetFileName(path)
             End Get
             Set(ByVal value As String)
-                Dim target As String = IO.Path.Combine(IO.Path.GetDirectoryName(IO.Path.GetFullPath(path)), value)
+                Dim target As String = IO.Path.Combine(IO.Path.GetDirectoryName(IO.Path.GetFullPath(path)), FileSystemObject.Percorso(value))
                 IO.File.Move(path, target)
                 path = target
             End Set

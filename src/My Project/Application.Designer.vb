@@ -1,0 +1,22 @@
+Namespace My
+
+    ''' <summary>
+    ''' The application framework: the main window is the default instance of obridex, the one
+    ''' every module reaches as obridex.X.
+    ''' </summary>
+    Partial Friend Class MyApplication
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.IsSingleInstance = False
+            Me.EnableVisualStyles = True
+            Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.obridex.obridex
+        End Sub
+    End Class
+
+End Namespace

@@ -1,0 +1,51 @@
+''' <summary>
+''' Answers the modal dialogs the program opens during a test, in order: a queued text that is a
+''' button's caption clicks that button, an input box gets the next queued text, a message box
+''' the next queued "SI"/"NO" (else No, or OK when it has no No).
+''' The texts the dialogs showed are kept in Messaggi.
+''' </summary>
+Module Dialoghi
+    Public Messaggi As New List(Of String)
+    Private ReadOnly risposte As New Queue(Of String)
+    Private WithEvents orologio As New Timer With {.Interval = 100}
+
+    Sub Rispondi(ParamArray testi() As String)
+        Messaggi.Clear()
+        risposte.Clear()
+        For Each testo In testi
+            risposte.Enqueue(testo)
+        Next
+        orologio.Start()
+    End Sub
+
+    Private Sub orologio_Tick(sender As Object, e As EventArgs) Handles orologio.Tick
+        For Each finestra As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not finestra.Modal Or finestra.DialogResult <> DialogResult.None Then Continue For
+            Dim casella = Controlli(finestra).OfType(Of TextBox)().FirstOrDefault()
+            Dim bottone = Controlli(finestra).OfType(Of Button)().FirstOrDefault(Function(b) risposte.Count > 0 AndAlso b.Text = risposte.Peek())
+            If bottone IsNot Nothing Then
+                risposte.Dequeue()
+                bottone.PerformClick()
+                Continue For
+            End If
+            Dim testo = finestra.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If testo IsNot Nothing Then
+                Messaggi.Add(testo.GetValue(finestra))
+                Dim no As Boolean = Controlli(finestra).Any(Function(c) c.Text = "No")
+                If risposte.Count > 0 AndAlso (risposte.Peek() = "SI" Or risposte.Peek() = "NO") Then
+                    finestra.DialogResult = If(risposte.Dequeue() = "SI", DialogResult.Yes, DialogResult.No)
+                Else
+                    finestra.DialogResult = If(no, DialogResult.No, DialogResult.OK)
+                End If
+            ElseIf casella IsNot Nothing Then
+                Messaggi.Add(String.Join(" ", Controlli(finestra).Select(Function(c) c.Text)))
+                If risposte.Count > 0 Then casella.Text = risposte.Dequeue()
+                finestra.DialogResult = DialogResult.OK
+            End If
+        Next
+    End Sub
+
+    Private Function Controlli(ByVal padre As Control) As IEnumerable(Of Control)
+        Return padre.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Controlli(c)))
+    End Function
+End Module
