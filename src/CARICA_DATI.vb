@@ -234,14 +234,7 @@ Module CARICA_DATI
         Dim minimo_orario As Double = 0, minimo_mensile As Double = 0
         Dim paga As Double = rendinumero(obridex.paga_base.Text)
         Dim ore_mese As Double = rendinumero(obridex.tot_ore.Text) * rivalutazione_4_trentatre
-        Dim comando As New ADODB.Command
-        comando.ActiveConnection = tab_contratto.ActiveConnection
-        comando.CommandText = "SELECT cod_livelli.* FROM cod_livelli INNER JOIN cod_contratti ON cod_livelli.cod_contratto = cod_contratti.cod_contratto WHERE cod_contratti.contratto = ? AND cod_livelli.livello = ? AND START_DATE<=? AND END_DATE>=?"
-        comando.Parameters.Append(comando.CreateParameter("contratto", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 100, obridex.contratto.Text))
-        comando.Parameters.Append(comando.CreateParameter("livello", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 50, obridex.livello.Text))
-        comando.Parameters.Append(comando.CreateParameter("start_date", ADODB.DataTypeEnum.adDate, ADODB.ParameterDirectionEnum.adParamInput, , mese_da_calcolare()))
-        comando.Parameters.Append(comando.CreateParameter("end_date", ADODB.DataTypeEnum.adDate, ADODB.ParameterDirectionEnum.adParamInput, , mese_da_calcolare()))
-        tab_contratto.Open(comando)
+        apri_con_parametri(tab_contratto, "SELECT cod_livelli.* FROM cod_livelli INNER JOIN cod_contratti ON cod_livelli.cod_contratto = cod_contratti.cod_contratto WHERE cod_contratti.contratto = ? AND cod_livelli.livello = ? AND START_DATE<=? AND END_DATE>=?", obridex.contratto.Text, obridex.livello.Text, mese_da_calcolare(), mese_da_calcolare())
         If Not tab_contratto.EOF Then
             minimo_mensile = rendinumero(tab_contratto.Fields("retribuzione_mensile").Value)
             minimo_orario = rendinumero(tab_contratto.Fields("retribuzione_oraria").Value)
@@ -332,6 +325,122 @@ Module CARICA_DATI
         obridex.causale_al.Top = obridex.causale.Top
         obridex.command3.Top = obridex.causale.Top
     End Sub
+    ''' <summary>
+    ''' Columns of Datoredilavoro and the controls of the DATORE page that show them, as pairs;
+    ''' the employer dialog has controls of the same names.
+    ''' </summary>
+    Public ReadOnly campi_datore() As String = {"COGNOME", "cognome_datore", "NOME", "nome_datore", "indirizzo", "indirizzo_datore", "città", "citta_datore",
+        "provincia", "provincia_datore", "cap", "cap_datore", "stato", "stato_datore", "tel_casa", "tel_casa_datore", "tel_uff", "tel_uff_datore",
+        "tel_cell", "tel_cell_datore", "email", "email_datore", "fax", "fax_datore", "natoil", "natoil_datore", "natoa", "natoa_datore",
+        "nato_provincia", "nato_provincia_datore", "nato_stato", "nato_stato_datore", "codfisc", "codfisc_datore", "PATRONO", "datore_patrono",
+        "SESSO", "sesso_datore", "COGNOME_nubile", "cognome_nubile_datore", "professione", "professione_datore", "denominazione", "denominazione_datore",
+        "tipo_documento", "tipo_documento_datore", "rilasciato_documento", "rilasciato_documento_datore", "numero_documento", "numero_documento_datore",
+        "scadenza_documento", "scadenza_documento_datore", "indirizzo_bollettini", "indirizzo_datore2", "c_o", "c_o_datore", "città_bollettini", "citta_datore2",
+        "provincia_bollettini", "provincia_datore2", "cap_bollettini", "cap_datore2", "tel_casa_bollettini", "TEL_CASA_DATORE2",
+        "tel_cell_bollettini", "TEL_CELL_DATORE2", "fax_bollettini", "FAX_DATORE2", "persona_fisica", "persona_fisica", "num_civico", "NUM_CIV_datore",
+        "num_civico_lettera", "NUM_CIV_lettera_datore"}
+
+    ''' <summary>
+    ''' Columns of lavoratore and the controls of the LAVORATORE and CONTRATTO pages that show
+    ''' them, as pairs; the worker dialog has controls of the same names. A name starting with "!"
+    ''' is the other button of a yes/no pair and shows the opposite.
+    ''' </summary>
+    Public ReadOnly campi_lavoratore() As String = {"COGNOME", "cognome_lavoratore", "NOME", "nome_lavoratore", "indirizzo", "indirizzo_lavoratore",
+        "città", "citta_lavoratore", "provincia", "provincia_lavoratore", "cap", "cap_lavoratore", "stato", "stato_lavoratore", "tel_casa", "tel_casa_lavoratore",
+        "tel_uff", "tel_uff_lavoratore", "tel_cell", "tel_cell_lavoratore", "email", "email_lavoratore", "FAX", "fax_lavoratore", "natoil", "natoil_lavoratore",
+        "natoa", "natoa_lavoratore", "nato_provincia", "nato_provincia_lavoratore", "nato_stato", "nato_stato_lavoratore", "codfisc", "codfisc_lavoratore",
+        "PATRONO", "patrono_LAVORATORE", "SESSO", "sesso_lavoratore", "COGNOME_nubile", "cognome_nubile_LAVORATORE", "professione", "professione_lavoratore",
+        "tipo_documento", "tipo_documento_lavoratore", "rilasciato_documento", "rilasciato_documento_lavoratore", "numero_documento", "numero_documento_lavoratore",
+        "scadenza_documento", "scadenza_documento_lavoratore", "rilasciato_PERMESSO", "rilasciato_permesso", "numero_PERMESSO", "numero_permesso",
+        "scadenza_PERMESSO", "scadenza_permesso", "indirizzo_lavoro", "indirizzo_LAVORATORE2", "città_lavoro", "citta_LAVORATORE2", "provincia_lavoro", "provincia_LAVORATORE2",
+        "cap_lavoro", "cap_LAVORATORE2", "tel_casa_lavoro", "TEL_CASA_LAVORATORE2", "tel_cell_lavoro", "TEL_CELL_LAVORATORE2", "fax_lavoro", "FAX_LAVORATORE2",
+        "ASSICURATO_INPS", "assicurato_inps", "EMERSIONE", "emersione", "PENSIONE", "pensione", "codice_inps", "codice_INPS", "num_civico", "NUM_CIV_LAVORATORE",
+        "num_civico_lettera", "NUM_CIV_lettera_LAVORATORE", "tfr_totale_conferito_a_fondo", "tfr_conferito_a_fondo", "indirizzo_DOMICILIO", "indirizzo_lavoratore_DOMICILIO",
+        "città_DOMICILIO", "citta_lavoratore_DOMICILIO", "provincia_DOMICILIO", "provincia_lavoratore_DOMICILIO", "CAP_DOMICILIO", "cap_lavoratore_DOMICILIO",
+        "num_civico_DOMICILIO", "NUM_CIV_LAVORATORE_DOMICILIO", "num_civico_lettera_DOMICILIO", "NUM_CIV_lettera_LAVORATORE_DOMICILIO", "qualifica", "qualifica",
+        "COLF_", "colf_", "COLF_", "!badante", "CALC_RETR_ORA", "CALC_RETR_ORA", "CALC_RETR_ORA", "!CALC_RETR_MESE", "CALC_FERIE_ORA", "CALC_FERIE_ORA", "CALC_FERIE_ORA", "!CALC_FERIE_MESE",
+        "assunto_il", "assuntoil", "licenziato_il", "licenziatoil", "pranzo", "pranzo", "cena", "CENA", "alloggio", "ALLOGGIO",
+        "lun", "giorno_settimana_1", "mar", "giorno_settimana_2", "mer", "giorno_settimana_3", "gio", "giorno_settimana_4", "ven", "giorno_settimana_5",
+        "sab", "giorno_settimana_6", "dom", "giorno_settimana_7", "retribuzione_oraria", "retribuzione_oraria", "retribuzione_lorda", "retribuzione_lorda",
+        "tfr", "tfr", "tfr_rivalutazione", "tfr_rivalutazione", "num_scatti", "num_scatti", "NON_autorizza_rivaluta_scatti", "NON_autorizza_rivaluta_scatti",
+        "bonus_scatti", "bonus_scatti", "data_ultimo_scatto", "data_ultimo_scatto", "ferie_residue_anno_precedente", "ferie_residue_anno_prec",
+        "ferie_godute", "FERIE_GODUTE", "ferie_maturate", "FERIE_MATURATE", "assegni_famigliari", "assegni", "tfr_anticipato", "tfr_anticipato",
+        "tfr2000", "tfr2000", "tfr_anticipato2000", "tfr_anticipato2000", "tfr_rivalutazione2000", "tfr_rivalutazione2000", "mesi_x_tredicesima", "mesi_x_13ma",
+        "STAMPA_TFR", "stampa_tfr_cedolino", "STAMPA_FERIE", "stampa_ferie_cedolino", "cassa_colf", "cassa_colf", "lavoro_tempo_determinato", "lavoro_tempo_determinato",
+        "anticipa_tfr", "anticipa_tfr_nel_mese", "anticipa_13a", "anticipa_13a_nel_mese", "giorni_preavviso", "giorni_preavviso",
+        "conferisci_tfr_a_fondo", "conferisci_tfr_a_fondo", "c_o", "c_o_LAVORATORE", "non_stampa_presenze", "non_stampare_foglio_presenze",
+        "pagabase", "paga_base", "indennita", "indennita", "superminimo", "super_minimo", "premio", "premio", "varie", "varie",
+        "super_minimo_NON_assorbibile", "super_minimo_NON_assorbibile", "indennita_art34_3", "indennita_art34_3", "indennita_art34_4", "indennita_art34_4",
+        "indennita_art34_7", "indennita_art34_7", "indennità_art34", "indennità_art34", "contributi_lavoratore_al_50", "contributi_lavoratore_al_50",
+        "arrotonda_netto_contributi_lavoratore", "arrotonda_netto_contributi_lavoratore", "trattenuta_del_quinto", "trattenuta_del_quinto", "Arrotonda_netto_a", "arrotonda_netto_a"}
+
+    ''' <summary>
+    ''' Shows the current row of rs on the controls of finestra named in campi (column, control
+    ''' pairs): check boxes and radio buttons checked for a true or non-zero value, the others as
+    ''' text; Null leaves a box empty or unchecked.
+    ''' </summary>
+    Public Sub carica_campi(ByVal rs As ADODB.Recordset, ByVal finestra As Form, ByVal campi() As String)
+        Dim i As Integer
+        Dim valore As Object
+        Dim controllo As Object
+        For i = 0 To campi.Length - 1 Step 2
+            valore = rs.Fields(campi(i)).Value
+            controllo = finestra.Controls.Find(campi(i + 1).TrimStart("!"c), True)(0)
+            If TypeOf controllo Is CheckBox Or TypeOf controllo Is RadioButton Then
+                controllo.Checked = (Not IsDBNull(valore) AndAlso CBool(valore)) Xor campi(i + 1).StartsWith("!")
+            Else
+                controllo.Text = If(IsDBNull(valore), "", CStr(valore))
+            End If
+        Next i
+    End Sub
+
+    ''' <summary>
+    ''' Fills the pages for the node selected in the tree: an employer node (ToolTipText dl_id) the
+    ''' DATORE page; a worker node (ToolTipText l_id) the LAVORATORE and CONTRATTO pages and the
+    ''' DATORE page with his employer, with the cassa colf rates of his month.
+    ''' </summary>
+    Public Sub carica_pagine_nodo()
+        Dim dl_id As Object = Val(obridex.TreeView1.SelectedNode.ToolTipText)
+        If obridex.TreeView1.SelectedNode.Level = 2 Then
+            apri_con_parametri(tab_contratto, "SELECT * FROM lavoratore where l_id= ?", Val(obridex.TreeView1.SelectedNode.ToolTipText))
+            carica_campi(tab_contratto, obridex, campi_lavoratore)
+            dl_id = tab_contratto.Fields("dl_id").Value
+            obridex.tot_ore.Text = rendinumero(tab_contratto!lun) + rendinumero(tab_contratto!mar) + rendinumero(tab_contratto!mer) + rendinumero(tab_contratto!gio) + rendinumero(tab_contratto!ven) + rendinumero(tab_contratto!sab) + rendinumero(tab_contratto!dom)
+            obridex.ferie_residue.Text = rendinumero(tab_contratto!ferie_residue_anno_precedente) + rendinumero(tab_contratto!ferie_maturate) - rendinumero(tab_contratto!ferie_godute)
+            obridex.ultimo_mese_calcolato.Text = If(IsDBNull(tab_contratto!ultimo_mese_calcolato), "", Format(tab_contratto!ultimo_mese_calcolato, "MM/yyyy"))
+            obridex.codice_istat_LAVORATORE.Text = descrizione_codice("COD_comuni_istat", "codice_istat", tab_contratto!istat)
+            obridex.codice_asl_LAVORATORE.Text = descrizione_codice("COD_ASL", "codice_asl", tab_contratto!asl)
+            Dim cod_contratto As Object = tab_contratto!cod_contratto, cod_livello As Object = tab_contratto!cod_LIVELLO
+            tab_contratto.Close()
+            obridex.contratto.Text = ""
+            obridex.livello.Text = ""
+            apri_con_parametri(tab_contratto, "SELECT * FROM COD_CONTRATTI where cod_contratto=?", cod_contratto & "")
+            If Not tab_contratto.EOF Then obridex.contratto.Text = tab_contratto.Fields("CONTRATTO").Value
+            tab_contratto.Close()
+            apri_con_parametri(tab_contratto, "SELECT * FROM COD_LIVELLI where cod_contratto=? AND COD_LIVELLO=?", cod_contratto & "", Val(cod_livello & ""))
+            If Not tab_contratto.EOF Then obridex.livello.Text = tab_contratto.Fields("LIVELLO").Value
+            tab_contratto.Close()
+            imposta_valori_cassa()
+        End If
+        apri_con_parametri(TAB_DATORE, "SELECT * FROM Datoredilavoro where dl_id= ?", Val(dl_id & ""))
+        If Not TAB_DATORE.EOF Then
+            carica_campi(TAB_DATORE, obridex, campi_datore)
+            obridex.codice_istat_datore.Text = descrizione_codice("COD_comuni_istat", "codice_istat", TAB_DATORE!istat)
+        End If
+        TAB_DATORE.Close()
+    End Sub
+
+    ''' <summary>
+    ''' A municipality or ASL code as its lists show it, "comune (provincia) -->codice"; "" when the
+    ''' code is Null or not in the table.
+    ''' </summary>
+    Private Function descrizione_codice(ByVal tabella As String, ByVal colonna As String, ByVal codice As Object) As String
+        descrizione_codice = ""
+        If IsDBNull(codice) Then Exit Function
+        apri_con_parametri(TABSET_edit, "SELECT * FROM " & tabella & " where " & colonna & "=?", CStr(codice))
+        If Not TABSET_edit.EOF Then descrizione_codice = TABSET_edit.Fields("comune").Value & " (" & TABSET_edit.Fields("provincia").Value & ") -->" & TABSET_edit.Fields(colonna).Value
+        TABSET_edit.Close()
+    End Function
     Public Function carica_albero_obridex() As Integer
         Dim N_LAVORATORI_EFFETTIVI As Integer = 0
         Dim numero_datori As Integer

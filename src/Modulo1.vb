@@ -356,6 +356,19 @@ Partial Module MODULO1
     End Function
 
     ''' <summary>
+    ''' Opens rs on sql, its ? markers bound in order to valori.
+    ''' </summary>
+    Public Sub apri_con_parametri(ByVal rs As ADODB.Recordset, ByVal sql As String, ByVal ParamArray valori() As Object)
+        Dim comando As New ADODB.Command
+        comando.ActiveConnection = rs.ActiveConnection
+        comando.CommandText = sql
+        For Each valore As Object In valori
+            comando.Parameters.Append(comando.CreateParameter("", If(TypeOf valore Is Date, ADODB.DataTypeEnum.adDate, If(TypeOf valore Is String, ADODB.DataTypeEnum.adVarWChar, ADODB.DataTypeEnum.adDouble)), ADODB.ParameterDirectionEnum.adParamInput, , valore))
+        Next
+        rs.Open(comando)
+    End Sub
+
+    ''' <summary>
     ''' Opens the chosen database once before work starts and closes it again; connetti then opens
     ''' it for the session.
     ''' </summary>

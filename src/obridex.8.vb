@@ -420,16 +420,17 @@ Partial Public Class obridex
     ''' </summary>
     ''' <summary>
     ''' Creates one row of the day grid on tab page number pagina: the header cell at index 0, at
-    ''' sinistra and seven columns wide, then one cell of width larghezza for each index up to
-    ''' ultimo. The cells show a border until the caller removes it.
+    ''' sinistra and as wide as the page leaves, then one cell of width larghezza for each index up
+    ''' to ultimo. The cells show a border until the caller removes it.
     ''' </summary>
     Private Sub AGGIUNGI_TEXTBOX_TABPAGE(ByVal pagina As Integer, ByVal sinistra As Integer, ByVal alto As Integer, ByVal altezza As Integer, ByVal larghezza As Integer, ByVal etichette() As Label, ByVal ultimo As Integer)
         Dim indice As Integer
+        Dim intestazione As Integer = Math.Max(larghezza, tabella.TabPages(pagina - 1).ClientSize.Width - sinistra - ultimo * larghezza - 4)
         For indice = 0 To ultimo
             etichette(indice) = New Label
             etichette(indice).BorderStyle = BorderStyle.FixedSingle
             etichette(indice).TextAlign = If(indice = 0, ContentAlignment.MiddleLeft, ContentAlignment.MiddleCenter)
-            etichette(indice).SetBounds(If(indice = 0, sinistra, sinistra + (6 + indice) * larghezza), alto, If(indice = 0, 7 * larghezza, larghezza), altezza)
+            etichette(indice).SetBounds(If(indice = 0, sinistra, sinistra + intestazione + (indice - 1) * larghezza), alto, If(indice = 0, intestazione, larghezza), altezza)
             tabella.TabPages(pagina - 1).Controls.Add(etichette(indice))
             etichette(indice).BringToFront()
         Next indice

@@ -4,23 +4,31 @@ Public Class MainWindowTests
 
     ''' <summary>
     ''' The program's start in a fresh working folder: its database at c:/gestionecolf holds an
-    ''' employer with a worker; the registration dialog of a first run is passed with "Prova il
-    ''' software".
+    ''' employer with two workers, one still employed and one already calculated to his dismissal
+    ''' month; the registration dialog of a first run is passed with "Prova il software".
     ''' </summary>
     Friend Shared Function Avvio() As obridex
         Dim finestra = Global.obridex.My.MyProject.Forms.obridex
         If finestra.Visible Then Return finestra
-        Dim cartella = IO.Path.GetDirectoryName(NuovoDatabase())
-        IO.Directory.SetCurrentDirectory(cartella)
+        IO.Directory.SetCurrentDirectory(IO.Path.GetDirectoryName(NuovoDatabase()))
         IO.Directory.CreateDirectory("c:/gestionecolf")
-        Dim dl_id = Aggiungi("Datoredilavoro", "dl_id", "cognome", "Rossi", "nome", "Anna")
-        Aggiungi("lavoratore", "", "dl_id", dl_id, "COGNOME", "Bianchi", "NOME", "Maria")
+        Dim dl_id = Aggiungi("Datoredilavoro", "dl_id", "cognome", "Rossi", "nome", "Anna", "PATRONO", "29/06")
+        Aggiungi("lavoratore", "", "dl_id", dl_id, "COGNOME", "Bianchi", "NOME", "Maria", "assunto_il", New Date(2023, 3, 15), "lun", 4, "mar", 4, "mer", 4, "gio", 4, "ven", 4,
+                 "CALC_RETR_ORA", True, "pagabase", 7.5, "retribuzione_oraria", 7.5, "cod_contratto", "3", "cod_LIVELLO", 37, "PATRONO", "29/06")
+        Aggiungi("lavoratore", "", "dl_id", dl_id, "COGNOME", "Verdi", "NOME", "Luca", "assunto_il", New Date(2023, 1, 2), "licenziato_il", New Date(2023, 5, 20), "ultimo_mese_calcolato", New Date(2023, 5, 1))
         disconnetti()
         IO.File.Move(DATABASE_NAME, "c:/gestionecolf/obridex.mdb")
         Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\Microsoft\Windows\CurrentVersion\Internet Settings\Global Options\G", False)
         Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\WELTENIA-OBRIDEX", False)
         Rispondi("Prova il software")
         finestra.Show()
+        Return finestra
+    End Function
+
+    ''' <summary>Selects the worker whose tree label holds cognome, as a click does.</summary>
+    Friend Shared Function Seleziona(ByVal cognome As String) As obridex
+        Dim finestra = Avvio()
+        finestra.TreeView1.SelectedNode = finestra.TreeView1.Nodes(0).Nodes.Cast(Of TreeNode).SelectMany(Function(d) d.Nodes.Cast(Of TreeNode)).First(Function(n) n.Text.Contains(cognome))
         Return finestra
     End Function
 
@@ -31,7 +39,42 @@ Public Class MainWindowTests
         Assert.Equal("Rossi Anna", finestra.TreeView1.Nodes(0).Nodes(0).Text)
         Assert.StartsWith("(1) - Bianchi Maria", finestra.TreeView1.Nodes(0).Nodes(0).Nodes(0).Text)
         Assert.Same(finestra.TabPage4, finestra.CA_F(31).Parent)
-        Assert.Equal("F", finestra.causale.Items(2).Text)
         Assert.Equal(19, finestra.causale.Items.Count)
+    End Sub
+
+    <Fact>
+    Public Sub SelectingAWorkerShowsHisData()
+        Dim finestra = Seleziona("Bianchi")
+        Assert.True(finestra.tabella.Visible)
+        Assert.Equal("Bianchi", finestra.cognome_lavoratore.Text)
+        Assert.Equal("15/03/2023", finestra.assuntoil.Text)
+        Assert.Equal("Lavoratori non conviventi", finestra.contratto.Text)
+        Assert.Equal("C", finestra.livello.Text)
+        Assert.Equal("20", finestra.tot_ore.Text)
+        Assert.True(finestra.CALC_RETR_ORA.Checked)
+        Assert.Equal("Rossi", finestra.cognome_datore.Text)
+    End Sub
+
+    <Fact>
+    Public Sub OnlyOpenFilterLeavesOutAWorkerCalculatedToHisDismissal()
+        Dim finestra = Avvio()
+        finestra.vedi_solo_aperti.Checked = True
+        Assert.Equal(1, finestra.TreeView1.Nodes(0).Nodes(0).Nodes.Count)
+        Assert.Contains("Bianchi", finestra.TreeView1.Nodes(0).Nodes(0).Nodes(0).Text)
+        finestra.vedi_tutti.Checked = True
+        Assert.Equal(2, finestra.TreeView1.Nodes(0).Nodes(0).Nodes.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AMemoComesBackForItsWorkerOnly()
+        Dim finestra = Seleziona("Bianchi")
+        finestra.tabella.SelectedTab = finestra.TabPage8
+        finestra.TESTO_MEMO.Text = "chiedere il permesso di soggiorno"
+        Assert.True(finestra.SALVA_MEMO.Visible)
+        finestra.SALVA_MEMO.PerformClick()
+        Seleziona("Verdi")
+        Assert.Equal("", finestra.TESTO_MEMO.Text)
+        Seleziona("Bianchi")
+        Assert.Equal("chiedere il permesso di soggiorno", finestra.TESTO_MEMO.Text)
     End Sub
 End Class

@@ -26,6 +26,7 @@ Namespace ADODB
     End Enum
 
     Public Enum DataTypeEnum
+        adDouble = 5
         adDate = 7
         adVarWChar = 202
     End Enum
