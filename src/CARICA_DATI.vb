@@ -441,6 +441,53 @@ Module CARICA_DATI
         If Not TABSET_edit.EOF Then descrizione_codice = TABSET_edit.Fields("comune").Value & " (" & TABSET_edit.Fields("provincia").Value & ") -->" & TABSET_edit.Fields(colonna).Value
         TABSET_edit.Close()
     End Function
+    ''' <summary>
+    ''' Writes the controls of finestra named in campi into the current row of rs, the other way
+    ''' round from carica_campi: check boxes and radio buttons as yes/no, a masked box left empty
+    ''' (rendi_data_vuota) as Null, any other text as it stands.
+    ''' </summary>
+    Public Sub salva_campi(ByVal rs As ADODB.Recordset, ByVal finestra As Form, ByVal campi() As String)
+        Dim i As Integer
+        Dim controllo As Object
+        For i = 0 To campi.Length - 1 Step 2
+            If campi(i + 1).StartsWith("!") Then Continue For
+            controllo = finestra.Controls.Find(campi(i + 1), True)(0)
+            If TypeOf controllo Is CheckBox Or TypeOf controllo Is RadioButton Then
+                rs.Fields(campi(i)).Value = controllo.Checked
+            ElseIf TypeOf controllo Is MaskedTextBox AndAlso rendi_data_vuota(controllo.Text) = 1 Then
+                rs.Fields(campi(i)).Value = DBNull.Value
+            Else
+                rs.Fields(campi(i)).Value = controllo.Text
+            End If
+        Next i
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the workers that match condizione (with one ? for valore) and what hangs on them:
+    ''' their monthly sheets, day grids, quarterly contributions and memos.
+    ''' </summary>
+    Public Sub cancella_lavoratori(ByVal condizione As String, ByVal valore As Object)
+        For Each nome_tabella As String In {"fogli_presenza", "fogli_presenza_dettagli", "contributi_trimestrali"}
+            apri_con_parametri(rsEsegui, "DELETE FROM " & nome_tabella & " WHERE l_id IN (SELECT l_id FROM lavoratore WHERE " & condizione & ")", valore)
+        Next
+        apri_con_parametri(rsEsegui, "DELETE FROM TABLE_MEMO WHERE cod_lavoratore IN (SELECT l_id FROM lavoratore WHERE " & condizione & ")", valore)
+        apri_con_parametri(rsEsegui, "DELETE FROM lavoratore WHERE " & condizione, valore)
+    End Sub
+
+    ''' <summary>
+    ''' Rebuilds the tree and selects the node of the employer (livello 1) or worker (livello 2)
+    ''' whose id is codice, which shows it on the pages; nothing is selected when the tree's
+    ''' filter leaves it out.
+    ''' </summary>
+    Public Sub ricarica_albero_e_seleziona(ByVal livello As Integer, ByVal codice As Object)
+        carica_albero_obridex()
+        For Each datore As TreeNode In obridex.TreeView1.Nodes(0).Nodes
+            If livello = 1 And datore.ToolTipText = CStr(codice) Then obridex.TreeView1.SelectedNode = datore
+            For Each lavoratore As TreeNode In datore.Nodes
+                If livello = 2 And lavoratore.ToolTipText = CStr(codice) Then obridex.TreeView1.SelectedNode = lavoratore
+            Next
+        Next
+    End Sub
     Public Function carica_albero_obridex() As Integer
         Dim N_LAVORATORI_EFFETTIVI As Integer = 0
         Dim numero_datori As Integer

@@ -72,6 +72,38 @@ Public Class EDIT_CREATE_DATORE
 
     End Sub
 
+    ''' <summary>
+    ''' SALVA MODIFICHE: with every required (coloured) field filled, writes the employer into
+    ''' Datoredilavoro, a new row or the one being edited, with the columns ME_Load reads, then
+    ''' shows him in the tree and on the DATORE page and closes. A missing field keeps the dialog
+    ''' open and writes nothing.
+    ''' </summary>
+    Private Sub COMMAND1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        For Each campo As Control In {denominazione_datore, cognome_datore, nome_datore, codfisc_datore, stato_datore, indirizzo_datore, citta_datore, provincia_datore, cap_datore, c_o_datore, indirizzo_datore2, citta_datore2, provincia_datore2, cap_datore2}
+            If campo.BackColor = indirizzo_datore.BackColor And Trim(campo.Text) = "" Then
+                MsgBox("Attenzione : i campi colorati sono obbligatori")
+                campo.Focus()
+                Exit Sub
+            End If
+        Next
+        apri_con_parametri(TABSET_edit, "SELECT * FROM Datoredilavoro where dl_id= ?", If(crea_edit_dl = 1, Val(obridex.TreeView1.SelectedNode.ToolTipText), 0))
+        If crea_edit_dl <> 1 Then TABSET_edit.AddNew()
+        salva_campi(TABSET_edit, Me, campi_datore)
+        TABSET_edit!tel_casa = RIEMPI_NUMERO_TELEFONO(tel_casa_datore.Text)
+        TABSET_edit!tel_uff = RIEMPI_NUMERO_TELEFONO(tel_uff_datore.Text)
+        TABSET_edit!tel_cell = RIEMPI_NUMERO_TELEFONO(tel_cell_datore.Text)
+        TABSET_edit!fax = RIEMPI_NUMERO_TELEFONO(fax_datore.Text)
+        TABSET_edit!tel_casa_bollettini = RIEMPI_NUMERO_TELEFONO(TEL_CASA_DATORE2.Text)
+        TABSET_edit!tel_cell_bollettini = RIEMPI_NUMERO_TELEFONO(TEL_CELL_DATORE2.Text)
+        TABSET_edit!fax_bollettini = RIEMPI_NUMERO_TELEFONO(FAX_DATORE2.Text)
+        ' The list shows "comune (PR) -->codice"; the blank item means no municipality.
+        TABSET_edit!istat = If(InStr(codice_istat_datore.Text, "-->") > 0, Mid(codice_istat_datore.Text, InStr(codice_istat_datore.Text, "-->") + 3), DBNull.Value)
+        TABSET_edit.Update()
+        Dim dl_id As Object = TABSET_edit!dl_id
+        TABSET_edit.Close()
+        ricarica_albero_e_seleziona(1, dl_id)
+        Me.Close()
+    End Sub
     Private Sub Form_Load()
 
 

@@ -48,17 +48,13 @@ Partial Public Class obridex
     End Sub
 
     ''' <summary>
-    ''' A right click selects the node under the mouse, so the context menu acts on it.
-    ''' </summary>
-    Private Sub TreeView1_NodeMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
-        If e.Button = MouseButtons.Right Then TreeView1.SelectedNode = e.Node
-    End Sub
-
-    ''' <summary>
-    ''' The menu offers what fits the selected node: employers anywhere, a worker's employer from
-    ''' the worker too, the worker's own items only on a worker.
+    ''' The menu acts on the node under the mouse, which it selects, and offers what fits it:
+    ''' employers anywhere, a worker's employer from the worker too, the worker's own items only on
+    ''' a worker.
     ''' </summary>
     Private Sub ContextMenuStrip1_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip1.Opening
+        Dim nodo As TreeNode = TreeView1.GetNodeAt(TreeView1.PointToClient(Control.MousePosition))
+        If nodo IsNot Nothing Then TreeView1.SelectedNode = nodo
         Dim livello_nodo As Integer = If(TreeView1.SelectedNode Is Nothing, 0, TreeView1.SelectedNode.Level)
         modificadatore.Enabled = livello_nodo >= 1
         cancelladatore.Enabled = livello_nodo >= 1
@@ -67,6 +63,31 @@ Partial Public Class obridex
         cancellalavoratore.Enabled = livello_nodo = 2
     End Sub
 
+    Private Sub aggiungiDatore_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles aggiungiDatore.Click
+        crea_edit_dl = 0
+        EDIT_CREATE_DATORE.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' Modifica and Cancella act on the employer, also when one of his workers is selected.
+    ''' </summary>
+    Private Sub modificadatore_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles modificadatore.Click
+        If TreeView1.SelectedNode.Level = 2 Then TreeView1.SelectedNode = TreeView1.SelectedNode.Parent
+        crea_edit_dl = 1
+        EDIT_CREATE_DATORE.ShowDialog()
+    End Sub
+
+    Private Sub cancelladatore_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cancelladatore.Click
+        If TreeView1.SelectedNode.Level = 2 Then TreeView1.SelectedNode = TreeView1.SelectedNode.Parent
+        If MsgBox("Cancellare il datore di lavoro " & TreeView1.SelectedNode.Text & " con i suoi lavoratori e i loro cedolini?", vbYesNo) <> vbYes Then Exit Sub
+        Dim dl_id As Object = Val(TreeView1.SelectedNode.ToolTipText)
+        cancella_lavoratori("dl_id = ?", dl_id)
+        apri_con_parametri(rsEsegui, "DELETE FROM TABLE_MEMO WHERE cod_datore = ?", dl_id)
+        apri_con_parametri(rsEsegui, "DELETE FROM Datoredilavoro WHERE dl_id = ?", dl_id)
+        tabella.Visible = False
+        Picture1.Visible = True
+        carica_albero_obridex()
+    End Sub
     Private Sub vedi_tutti_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vedi_tutti.CheckedChanged
         If Visible Then carica_albero_obridex()
     End Sub
