@@ -54,6 +54,7 @@ Public Class EmployerDialogTests
         Dim dialogo = Apri(1)
         Assert.Equal("Rossi", dialogo.cognome_datore.Text)
         Compila(dialogo, "Rossi")
+        dialogo.nome_datore.Text = "Anna"
         dialogo.indirizzo_datore.Text = "Via Nuova"
         dialogo.COMMAND1.PerformClick()
         Assert.Equal(altri, Conta())
