@@ -343,7 +343,8 @@ Module CARICA_DATI
     ''' <summary>
     ''' Columns of lavoratore and the controls of the LAVORATORE and CONTRATTO pages that show
     ''' them, as pairs; the worker dialog has controls of the same names. A name starting with "!"
-    ''' is the other button of a yes/no pair and shows the opposite.
+    ''' is the other button of a yes/no pair and shows the opposite; one starting with "#" shows a
+    ''' number.
     ''' </summary>
     Public ReadOnly campi_lavoratore() As String = {"COGNOME", "cognome_lavoratore", "NOME", "nome_lavoratore", "indirizzo", "indirizzo_lavoratore",
         "città", "citta_lavoratore", "provincia", "provincia_lavoratore", "cap", "cap_lavoratore", "stato", "stato_lavoratore", "tel_casa", "tel_casa_lavoratore",
@@ -355,24 +356,24 @@ Module CARICA_DATI
         "scadenza_PERMESSO", "scadenza_permesso", "indirizzo_lavoro", "indirizzo_LAVORATORE2", "città_lavoro", "citta_LAVORATORE2", "provincia_lavoro", "provincia_LAVORATORE2",
         "cap_lavoro", "cap_LAVORATORE2", "tel_casa_lavoro", "TEL_CASA_LAVORATORE2", "tel_cell_lavoro", "TEL_CELL_LAVORATORE2", "fax_lavoro", "FAX_LAVORATORE2",
         "ASSICURATO_INPS", "assicurato_inps", "EMERSIONE", "emersione", "PENSIONE", "pensione", "codice_inps", "codice_INPS", "num_civico", "NUM_CIV_LAVORATORE",
-        "num_civico_lettera", "NUM_CIV_lettera_LAVORATORE", "tfr_totale_conferito_a_fondo", "tfr_conferito_a_fondo", "indirizzo_DOMICILIO", "indirizzo_lavoratore_DOMICILIO",
+        "num_civico_lettera", "NUM_CIV_lettera_LAVORATORE", "tfr_totale_conferito_a_fondo", "#tfr_conferito_a_fondo", "indirizzo_DOMICILIO", "indirizzo_lavoratore_DOMICILIO",
         "città_DOMICILIO", "citta_lavoratore_DOMICILIO", "provincia_DOMICILIO", "provincia_lavoratore_DOMICILIO", "CAP_DOMICILIO", "cap_lavoratore_DOMICILIO",
         "num_civico_DOMICILIO", "NUM_CIV_LAVORATORE_DOMICILIO", "num_civico_lettera_DOMICILIO", "NUM_CIV_lettera_LAVORATORE_DOMICILIO", "qualifica", "qualifica",
         "COLF_", "colf_", "COLF_", "!badante", "CALC_RETR_ORA", "CALC_RETR_ORA", "CALC_RETR_ORA", "!CALC_RETR_MESE", "CALC_FERIE_ORA", "CALC_FERIE_ORA", "CALC_FERIE_ORA", "!CALC_FERIE_MESE",
-        "assunto_il", "assuntoil", "licenziato_il", "licenziatoil", "pranzo", "pranzo", "cena", "CENA", "alloggio", "ALLOGGIO",
-        "lun", "giorno_settimana_1", "mar", "giorno_settimana_2", "mer", "giorno_settimana_3", "gio", "giorno_settimana_4", "ven", "giorno_settimana_5",
-        "sab", "giorno_settimana_6", "dom", "giorno_settimana_7", "retribuzione_oraria", "retribuzione_oraria", "retribuzione_lorda", "retribuzione_lorda",
-        "tfr", "tfr", "tfr_rivalutazione", "tfr_rivalutazione", "num_scatti", "num_scatti", "NON_autorizza_rivaluta_scatti", "NON_autorizza_rivaluta_scatti",
-        "bonus_scatti", "bonus_scatti", "data_ultimo_scatto", "data_ultimo_scatto", "ferie_residue_anno_precedente", "ferie_residue_anno_prec",
-        "ferie_godute", "FERIE_GODUTE", "ferie_maturate", "FERIE_MATURATE", "assegni_famigliari", "assegni", "tfr_anticipato", "tfr_anticipato",
-        "tfr2000", "tfr2000", "tfr_anticipato2000", "tfr_anticipato2000", "tfr_rivalutazione2000", "tfr_rivalutazione2000", "mesi_x_tredicesima", "mesi_x_13ma",
+        "assunto_il", "assuntoil", "licenziato_il", "licenziatoil", "pranzo", "#pranzo", "cena", "#CENA", "alloggio", "#ALLOGGIO",
+        "lun", "#giorno_settimana_1", "mar", "#giorno_settimana_2", "mer", "#giorno_settimana_3", "gio", "#giorno_settimana_4", "ven", "#giorno_settimana_5",
+        "sab", "#giorno_settimana_6", "dom", "#giorno_settimana_7", "retribuzione_oraria", "#retribuzione_oraria", "retribuzione_lorda", "#retribuzione_lorda",
+        "tfr", "#tfr", "tfr_rivalutazione", "#tfr_rivalutazione", "num_scatti", "#num_scatti", "NON_autorizza_rivaluta_scatti", "NON_autorizza_rivaluta_scatti",
+        "bonus_scatti", "#bonus_scatti", "data_ultimo_scatto", "data_ultimo_scatto", "ferie_residue_anno_precedente", "#ferie_residue_anno_prec",
+        "ferie_godute", "#FERIE_GODUTE", "ferie_maturate", "#FERIE_MATURATE", "assegni_famigliari", "assegni", "tfr_anticipato", "#tfr_anticipato",
+        "tfr2000", "#tfr2000", "tfr_anticipato2000", "#tfr_anticipato2000", "tfr_rivalutazione2000", "#tfr_rivalutazione2000", "mesi_x_tredicesima", "#mesi_x_13ma",
         "STAMPA_TFR", "stampa_tfr_cedolino", "STAMPA_FERIE", "stampa_ferie_cedolino", "cassa_colf", "cassa_colf", "lavoro_tempo_determinato", "lavoro_tempo_determinato",
-        "anticipa_tfr", "anticipa_tfr_nel_mese", "anticipa_13a", "anticipa_13a_nel_mese", "giorni_preavviso", "giorni_preavviso",
+        "anticipa_tfr", "anticipa_tfr_nel_mese", "anticipa_13a", "anticipa_13a_nel_mese", "giorni_preavviso", "#giorni_preavviso",
         "conferisci_tfr_a_fondo", "conferisci_tfr_a_fondo", "c_o", "c_o_LAVORATORE", "non_stampa_presenze", "non_stampare_foglio_presenze",
-        "pagabase", "paga_base", "indennita", "indennita", "superminimo", "super_minimo", "premio", "premio", "varie", "varie",
-        "super_minimo_NON_assorbibile", "super_minimo_NON_assorbibile", "indennita_art34_3", "indennita_art34_3", "indennita_art34_4", "indennita_art34_4",
-        "indennita_art34_7", "indennita_art34_7", "indennità_art34", "indennità_art34", "contributi_lavoratore_al_50", "contributi_lavoratore_al_50",
-        "arrotonda_netto_contributi_lavoratore", "arrotonda_netto_contributi_lavoratore", "trattenuta_del_quinto", "trattenuta_del_quinto", "Arrotonda_netto_a", "arrotonda_netto_a"}
+        "pagabase", "#paga_base", "indennita", "#indennita", "superminimo", "#super_minimo", "premio", "#premio", "varie", "#varie",
+        "super_minimo_NON_assorbibile", "#super_minimo_NON_assorbibile", "indennita_art34_3", "#indennita_art34_3", "indennita_art34_4", "indennita_art34_4",
+        "indennita_art34_7", "indennita_art34_7", "indennità_art34", "#indennità_art34", "contributi_lavoratore_al_50", "contributi_lavoratore_al_50",
+        "arrotonda_netto_contributi_lavoratore", "arrotonda_netto_contributi_lavoratore", "trattenuta_del_quinto", "#trattenuta_del_quinto", "Arrotonda_netto_a", "#arrotonda_netto_a"}
 
     ''' <summary>
     ''' Shows the current row of rs on the controls of finestra named in campi (column, control
@@ -385,7 +386,7 @@ Module CARICA_DATI
         Dim controllo As Object
         For i = 0 To campi.Length - 1 Step 2
             valore = rs.Fields(campi(i)).Value
-            controllo = finestra.Controls.Find(campi(i + 1).TrimStart("!"c), True)(0)
+            controllo = finestra.Controls.Find(campi(i + 1).TrimStart("!"c, "#"c), True)(0)
             If TypeOf controllo Is CheckBox Or TypeOf controllo Is RadioButton Then
                 controllo.Checked = (Not IsDBNull(valore) AndAlso CBool(valore)) Xor campi(i + 1).StartsWith("!")
             Else
@@ -443,17 +444,20 @@ Module CARICA_DATI
     End Function
     ''' <summary>
     ''' Writes the controls of finestra named in campi into the current row of rs, the other way
-    ''' round from carica_campi: check boxes and radio buttons as yes/no, a masked box left empty
-    ''' (rendi_data_vuota) as Null, any other text as it stands.
+    ''' round from carica_campi: check boxes and radio buttons as 1 or 0, numbers through
+    ''' rendinumero, a masked box left empty (rendi_data_vuota) as Null, any other text as it
+    ''' stands.
     ''' </summary>
     Public Sub salva_campi(ByVal rs As ADODB.Recordset, ByVal finestra As Form, ByVal campi() As String)
         Dim i As Integer
         Dim controllo As Object
         For i = 0 To campi.Length - 1 Step 2
             If campi(i + 1).StartsWith("!") Then Continue For
-            controllo = finestra.Controls.Find(campi(i + 1), True)(0)
+            controllo = finestra.Controls.Find(campi(i + 1).TrimStart("#"c), True)(0)
             If TypeOf controllo Is CheckBox Or TypeOf controllo Is RadioButton Then
-                rs.Fields(campi(i)).Value = controllo.Checked
+                rs.Fields(campi(i)).Value = If(controllo.Checked, 1, 0)
+            ElseIf campi(i + 1).StartsWith("#") Then
+                rs.Fields(campi(i)).Value = rendinumero(controllo.Text)
             ElseIf TypeOf controllo Is MaskedTextBox AndAlso rendi_data_vuota(controllo.Text) = 1 Then
                 rs.Fields(campi(i)).Value = DBNull.Value
             Else

@@ -1,11 +1,53 @@
 Partial Public Class EDIT_CREATE_LAVORATORE
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ExecuteFile("https://telematici.agenziaentrate.gov.it/VerificaCF/Scegli.jsp")
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    ''' <summary>
+    ''' SALVA MODIFICHE: with the required (coloured) fields filled and the pay checked against the
+    ''' level's minimum, writes the worker into lavoratore with the columns the Load reads, a new row
+    ''' for the selected employer or the selected worker's own row; then shows him in the tree and
+    ''' on the pages and closes.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        For Each campo As Control In {cognome_lavoratore, nome_lavoratore, codfisc_lavoratore, natoil_lavoratore, natoa_lavoratore, stato_lavoratore, contratto, livello, assuntoil}
+            If Trim(campo.Text) = "" Or (TypeOf campo Is MaskedTextBox AndAlso rendi_data_vuota(campo.Text) = 1) Then
+                MsgBox("Attenzione : i campi colorati sono obbligatori")
+                campo.Focus()
+                Exit Sub
+            End If
+        Next
+        controlla_miminmi()
+        Dim nodo As TreeNode = obridex.TreeView1.SelectedNode
+        apri_con_parametri(TABSET_edit, "SELECT * FROM lavoratore where l_id= ?", If(crea_edit_l = 1, Val(nodo.ToolTipText), 0))
+        If crea_edit_l <> 1 Then
+            TABSET_edit.AddNew()
+            TABSET_edit!dl_id = Val(If(nodo.Level = 2, nodo.Parent, nodo).ToolTipText)
+        End If
+        salva_campi(TABSET_edit, Me, campi_lavoratore)
+        TABSET_edit!tel_casa = RIEMPI_NUMERO_TELEFONO(tel_casa_lavoratore.Text)
+        TABSET_edit!tel_uff = RIEMPI_NUMERO_TELEFONO(tel_uff_lavoratore.Text)
+        TABSET_edit!tel_cell = RIEMPI_NUMERO_TELEFONO(tel_cell_lavoratore.Text)
+        TABSET_edit!FAX = RIEMPI_NUMERO_TELEFONO(fax_lavoratore.Text)
+        TABSET_edit!tel_casa_lavoro = RIEMPI_NUMERO_TELEFONO(TEL_CASA_LAVORATORE2.Text)
+        TABSET_edit!tel_cell_lavoro = RIEMPI_NUMERO_TELEFONO(TEL_CELL_LAVORATORE2.Text)
+        TABSET_edit!fax_lavoro = RIEMPI_NUMERO_TELEFONO(FAX_LAVORATORE2.Text)
+        ' The lists show "comune (PR) -->codice"; the blank item means none.
+        TABSET_edit!istat = If(InStr(codice_istat_LAVORATORE.Text, "-->") > 0, Mid(codice_istat_LAVORATORE.Text, InStr(codice_istat_LAVORATORE.Text, "-->") + 3), DBNull.Value)
+        TABSET_edit!asl = If(InStr(codice_asl_LAVORATORE.Text, "-->") > 0, Mid(codice_asl_LAVORATORE.Text, InStr(codice_asl_LAVORATORE.Text, "-->") + 3), DBNull.Value)
+        TABSET_edit!cod_contratto = livellocontratto(livello.SelectedIndex, 1)
+        TABSET_edit!cod_LIVELLO = livellocontratto(livello.SelectedIndex, 2)
+        ' The last calculated month is shown as mm/yyyy and kept as its first day.
+        TABSET_edit!ultimo_mese_calcolato = If(rendi_data_vuota(ultimo_mese_calcolato.Text) = 1, DBNull.Value, CDate("01/" & ultimo_mese_calcolato.Text))
+        TABSET_edit.Update()
+        Dim l_id As Object = TABSET_edit!l_id
+        TABSET_edit.Close()
+        ricarica_albero_e_seleziona(2, l_id)
+        Me.Close()
+    End Sub
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.Close()
     End Sub
 
@@ -156,7 +198,8 @@ Partial Public Class EDIT_CREATE_LAVORATORE
                         ' keeps its value.
                         If tot_ore.Text <> 0 Then paga_base.Text = Math.Round((rendinumero(var_pagabase_CCNL) / (tot_ore.Text * 4.333)), 4)
                         If var_superminimo_assorbibile > 0 Then
-                            Paga_base_eventualmenet_proporzionata = rendinumero(var_pagabase_CCNL) - rendinumero(paga_base.Text)  ' differenza con quanto impostato in anagrafica
+                            ' The monthly shortfall against the old base, brought back to the hour.
+                            Paga_base_eventualmenet_proporzionata = (rendinumero(var_pagabase_CCNL) - var_paga_oraria_base) / (tot_ore.Text * 4.333)  ' differenza con quanto impostato in anagrafica
                             var_superminimo_assorbibile = var_superminimo_assorbibile - Paga_base_eventualmenet_proporzionata
                             If var_superminimo_assorbibile < 0 Then var_superminimo_assorbibile = 0
                             super_minimo.Text = var_superminimo_assorbibile
@@ -258,9 +301,9 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         TOT_indennità = 0
 
         indennità_esposta = rendinumero(indennità_art34.Text)
-        ' With no level chosen (index 0) the contract value stays 0. A prompt can then appear only
+        ' With no level chosen (index -1) the contract value stays 0. A prompt can then appear only
         ' if the shown amount is negative.
-        If Me.livello.SelectedIndex > 0 Then
+        If Me.livello.SelectedIndex >= 0 Then
             INDENNITA_TRASFERTA = 0
             ' Column 12 is multiplied by the quantity chosen in indennita_art34_3. Columns 13 and
             ' 14 are flat amounts added when their boxes are ticked.

@@ -68,7 +68,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
     ''' CHECKDIGITINPUT returning 0 swaps the typed key for Chr(9). Every KeyPress handler in this
     ''' form uses this same filter.
     ''' </summary>
-    Private Sub ALLOGGIO_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub ALLOGGIO_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ALLOGGIO.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, ALLOGGIO.Text)
         If cancellanumero = 0 Then
@@ -77,7 +77,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub ALLOGGIO_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ALLOGGIO_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ALLOGGIO.TextChanged
         ' When controlla_importi_orari is 0, the field changes without any pay recalculation.
         If controlla_importi_orari = 0 Then
             Exit Sub
@@ -85,7 +85,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         ricalcola_retribuzione()
     End Sub
 
-    Private Sub pranzo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub pranzo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles pranzo.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, pranzo.Text)
         If cancellanumero = 0 Then
@@ -94,14 +94,14 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub pranzo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pranzo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles pranzo.TextChanged
         If controlla_importi_orari = 0 Then
             Exit Sub
         End If
         ricalcola_retribuzione()
     End Sub
 
-    Private Sub CENA_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub CENA_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles CENA.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, CENA.Text)
         If cancellanumero = 0 Then
@@ -110,7 +110,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub CENA_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CENA_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CENA.TextChanged
         If controlla_importi_orari = 0 Then
             Exit Sub
         End If
@@ -118,7 +118,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         ricalcola_retribuzione()
     End Sub
 
-    Private Sub paga_base_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub paga_base_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles paga_base.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, paga_base.Text)
         If cancellanumero = 0 Then
@@ -130,16 +130,16 @@ Partial Public Class EDIT_CREATE_LAVORATORE
     ''' <summary>
     ''' Unlike TextChanged, KeyUp recalculates whatever the value of controlla_importi_orari is.
     ''' </summary>
-    Private Sub paga_base_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub paga_base_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles paga_base.KeyUp
         ricalcola_retribuzione()
     End Sub
 
-    Private Sub paga_base_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub paga_base_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles paga_base.LostFocus
 
         If Button2.Focused = True Then Exit Sub
     End Sub
 
-    Private Sub paga_base_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub paga_base_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles paga_base.TextChanged
         If controlla_importi_orari = 0 Then
             Exit Sub
         End If
@@ -148,7 +148,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         aggiorna_scatti()
     End Sub
 
-    Private Sub FERIE_GODUTE_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FERIE_GODUTE_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FERIE_GODUTE.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, FERIE_GODUTE.Text)
         If cancellanumero = 0 Then
@@ -157,14 +157,14 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub FERIE_GODUTE_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FERIE_GODUTE_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FERIE_GODUTE.TextChanged
         ' Remaining leave = previous-year balance + accrued - used, rounded to 2 decimals. For
         ' example, 3.5 + 12.25 - 5 gives 10.75. The same formula appears in the three leave
         ' handlers and must stay identical.
         ferie_residue.Text = Math.Round((rendinumero(ferie_residue_anno_prec.Text) + rendinumero(FERIE_MATURATE.Text)) - rendinumero(FERIE_GODUTE.Text), 2)
     End Sub
 
-    Private Sub FERIE_MATURATE_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FERIE_MATURATE_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FERIE_MATURATE.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, FERIE_MATURATE.Text)
         If cancellanumero = 0 Then
@@ -173,12 +173,12 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub FERIE_MATURATE_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FERIE_MATURATE_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FERIE_MATURATE.TextChanged
         ferie_residue.Text = Math.Round((rendinumero(ferie_residue_anno_prec.Text) + rendinumero(FERIE_MATURATE.Text)) - rendinumero(FERIE_GODUTE.Text), 2)
 
     End Sub
 
-    Private Sub ferie_residue_anno_prec_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub ferie_residue_anno_prec_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ferie_residue_anno_prec.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, ferie_residue_anno_prec.Text)
         If cancellanumero = 0 Then
@@ -187,7 +187,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub ferie_residue_anno_prec_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ferie_residue_anno_prec_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ferie_residue_anno_prec.TextChanged
         ' Only a minus after the first character is removed, so a leading minus, and with it a
         ' negative carry-over, is kept. "5-" becomes "5", while "-5" stays as it is. Setting Text
         ' fires this handler again, and the second pass finds no minus and stops.
@@ -198,7 +198,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub ferie_residue_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub ferie_residue_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ferie_residue.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, ferie_residue.Text)
         If cancellanumero = 0 Then
@@ -207,7 +207,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub ferie_residue_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ferie_residue_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ferie_residue.TextChanged
         ' Same rule as ferie_residue_anno_prec: a leading minus stays, and any minus after the
         ' first character is stripped.
         If InStr(1, Me.ferie_residue.Text, "-") > 1 Then
@@ -216,7 +216,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub giorni_preavviso_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub giorni_preavviso_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles giorni_preavviso.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, giorni_preavviso.Text)
         If cancellanumero = 0 Then
@@ -225,7 +225,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub giorni_preavviso_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub giorni_preavviso_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles giorni_preavviso.LostFocus
         If Button2.Focused = True Then Exit Sub
         ' An empty notice period becomes "0" when the field loses focus, unless focus is moving to
         ' Button2.
@@ -234,7 +234,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub indennita_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub indennita_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles indennita.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, indennita.Text)
         If cancellanumero = 0 Then
@@ -243,16 +243,16 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub indennita_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub indennita_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles indennita.KeyUp
         ricalcola_retribuzione()
     End Sub
 
-    Private Sub indennita_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub indennita_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles indennita.LostFocus
 
         If Button2.Focused = True Then Exit Sub
     End Sub
 
-    Private Sub indennita_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub indennita_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles indennita.TextChanged
 
         If controlla_importi_orari = 0 Then
             Exit Sub
@@ -262,7 +262,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub num_scatti_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub num_scatti_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles num_scatti.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, num_scatti.Text)
         If cancellanumero = 0 Then
@@ -272,11 +272,11 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub num_scatti_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub num_scatti_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles num_scatti.KeyUp
         aggiorna_scatti()
     End Sub
 
-    Private Sub num_scatti_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub num_scatti_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles num_scatti.LostFocus
 
         If Button2.Focused = True Then Exit Sub
 
@@ -381,7 +381,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
     ''' places. aggiorna_scatti runs before the limit check, so it also runs with more than 7
     ''' scatti.
     ''' </summary>
-    Private Sub num_scatti_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub num_scatti_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles num_scatti.TextChanged
         Dim data As Date
         Dim giorno, mese, anno As Object
 
@@ -424,7 +424,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub super_minimo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub super_minimo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles super_minimo.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, super_minimo.Text)
         If cancellanumero = 0 Then
@@ -433,7 +433,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub super_minimo_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub super_minimo_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles super_minimo.KeyUp
         If controlla_importi_orari = 0 Then
             Exit Sub
         End If
@@ -442,13 +442,13 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub super_minimo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub super_minimo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles super_minimo.LostFocus
 
         If Button2.Focused = True Then Exit Sub
 
     End Sub
 
-    Private Sub super_minimo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub super_minimo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles super_minimo.TextChanged
         If controlla_importi_orari = 0 Then
             Exit Sub
         End If
@@ -456,7 +456,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         aggiorna_scatti()
     End Sub
 
-    Private Sub premio_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub premio_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles premio.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, premio.Text)
         If cancellanumero = 0 Then
@@ -465,15 +465,15 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub premio_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub premio_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles premio.KeyUp
         ricalcola_retribuzione()
     End Sub
 
-    Private Sub premio_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub premio_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles premio.LostFocus
         If Button2.Focused = True Then Exit Sub
     End Sub
 
-    Private Sub premio_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub premio_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles premio.TextChanged
         If controlla_importi_orari = 0 Then
             Exit Sub
         End If
@@ -482,7 +482,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub retribuzione_lorda_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub retribuzione_lorda_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles retribuzione_lorda.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, retribuzione_lorda.Text)
         If cancellanumero = 0 Then
@@ -491,7 +491,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub retribuzione_lorda_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub retribuzione_lorda_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles retribuzione_lorda.KeyUp
         Dim reto
         If Not rendinumero(tot_ore.Text) = 0 Then
             ' Hourly pay is monthly pay / (tot_ore × 4.333). For example, 1500 / (40 × 4.333) =
@@ -506,11 +506,11 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub retribuzione_lorda_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub retribuzione_lorda_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles retribuzione_lorda.LostFocus
         If Button2.Focused = True Then Exit Sub
 
     End Sub
-    Private Sub retribuzione_oraria_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub retribuzione_oraria_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles retribuzione_oraria.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, retribuzione_oraria.Text)
         If cancellanumero = 0 Then
@@ -525,17 +525,17 @@ Partial Public Class EDIT_CREATE_LAVORATORE
     ''' conversions run on KeyUp, not TextChanged, so writing the other box from code does not
     ''' trigger a conversion back.
     ''' </summary>
-    Private Sub retribuzione_oraria_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub retribuzione_oraria_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles retribuzione_oraria.KeyUp
         Dim reto
         reto = rendinumero(retribuzione_oraria.Text) * rendinumero(tot_ore.Text) * 4.333
         retribuzione_lorda.Text = Math.Round(reto, 4)
     End Sub
 
-    Private Sub retribuzione_oraria_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub retribuzione_oraria_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles retribuzione_oraria.LostFocus
         If Button2.Focused = True Then Exit Sub
     End Sub
 
-    Private Sub varie_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub varie_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles varie.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, varie.Text)
         If cancellanumero = 0 Then
@@ -544,16 +544,16 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub varie_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub varie_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles varie.KeyUp
         ricalcola_retribuzione()
 
     End Sub
 
-    Private Sub varie_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub varie_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles varie.LostFocus
         If Button2.Focused = True Then Exit Sub
     End Sub
 
-    Private Sub varie_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub varie_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles varie.TextChanged
         If controlla_importi_orari = 0 Then
             Exit Sub
         End If
@@ -563,7 +563,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub tfr_anticipato_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub tfr_anticipato_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tfr_anticipato.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, tfr_anticipato.Text)
         If cancellanumero = 0 Then
@@ -572,7 +572,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub tfr_anticipato2000_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub tfr_anticipato2000_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tfr_anticipato2000.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, tfr_anticipato2000.Text)
         If cancellanumero = 0 Then
@@ -581,7 +581,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub tfr2000_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub tfr2000_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tfr2000.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, tfr2000.Text)
         If cancellanumero = 0 Then
@@ -590,7 +590,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub tfr_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub tfr_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tfr.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, tfr.Text)
         If cancellanumero = 0 Then
@@ -600,7 +600,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub tfr_rivalutazione2000_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub tfr_rivalutazione2000_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tfr_rivalutazione2000.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, tfr_rivalutazione2000.Text)
         If cancellanumero = 0 Then
@@ -609,7 +609,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub tfr_rivalutazione_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub tfr_rivalutazione_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tfr_rivalutazione.KeyPress
         Dim cancellanumero As Long
         cancellanumero = CHECKDIGITINPUT(e.KeyChar, tfr_rivalutazione.Text)
         If cancellanumero = 0 Then

@@ -3,7 +3,7 @@ Imports ADODB
 Partial Public Class EDIT_CREATE_LAVORATORE
     Inherits System.Windows.Forms.Form
 
-    Private Sub tfr_conferito_a_fondo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub tfr_conferito_a_fondo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tfr_conferito_a_fondo.KeyPress
 
         ' When CHECKDIGITINPUT returns 0, the typed character is replaced by a Tab character.
         Dim check As Long = CHECKDIGITINPUT(e.KeyChar, tfr_conferito_a_fondo.Text)
@@ -14,7 +14,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub mesi_x_13ma_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub mesi_x_13ma_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles mesi_x_13ma.KeyPress
 
 
         Dim check As Long = CHECKDIGITINPUT(e.KeyChar, mesi_x_13ma.Text)
@@ -25,7 +25,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub bonus_scatti_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub bonus_scatti_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles bonus_scatti.KeyPress
 
 
         Dim check As Long = CHECKDIGITINPUT(e.KeyChar, bonus_scatti.Text)
@@ -37,7 +37,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
     End Sub
 
 
-    Private Sub assuntoil_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub assuntoil_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles assuntoil.LostFocus
 
 
         ' Moving focus to Button2 skips all date validation.
@@ -146,7 +146,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub _CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub _CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NON_autorizza_rivaluta_scatti.CheckedChanged
 
         ' The recalculation belongs to the Else branch: it runs only when the box is unchecked,
         ' which also locks the field.
@@ -155,7 +155,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
     End Sub
 
 
-    Private Sub CALC_RETR_MESE_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CALC_RETR_MESE_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CALC_RETR_MESE.CheckedChanged
 
 
     End Sub
@@ -165,7 +165,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
     ''' programmatic changes below cannot start a second conversion. Leaving early also skips the
     ''' final reset to 1.
     ''' </summary>
-    Private Sub CALC_RETR_ORA_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CALC_RETR_ORA_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CALC_RETR_ORA.CheckedChanged
 
         If controlla_importi_orari = 0 Then Exit Sub
         controlla_importi_orari = 0
@@ -227,7 +227,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
             If CALC_FERIE_MESE.Checked = False Then
                 CALC_FERIE_MESE.Checked = True
                 CALC_FERIE_MESE.[Enabled] = True
-                CALC_FERIE_ORA.Checked = True
+                CALC_FERIE_ORA.Checked = False
                 CALC_FERIE_ORA.[Enabled] = True
 
                 ' Only a warning: the seventh-day value is left as it is.
@@ -267,7 +267,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub conferisci_tfr_a_fondo_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub conferisci_tfr_a_fondo_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles conferisci_tfr_a_fondo.CheckedChanged
 
         ' Sending the severance fund to a pension fund excludes the monthly advance. Unchecking
         ' re-enables the option but does not tick it again.
@@ -280,7 +280,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub contratto_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub contratto_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles contratto.SelectedIndexChanged
 
         ' The old levels are cleared first, so none from the previous contract can stay selected.
         livello.Items.Clear()
@@ -385,43 +385,43 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Function
 
-    Private Sub giorno_settimana_1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub giorno_settimana_1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles giorno_settimana_1.TextChanged
 
         aggiorna_ore_lavorate_a_settimana()
 
     End Sub
 
-    Private Sub giorno_settimana_2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub giorno_settimana_2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles giorno_settimana_2.TextChanged
 
         aggiorna_ore_lavorate_a_settimana()
 
     End Sub
 
-    Private Sub giorno_settimana_3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub giorno_settimana_3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles giorno_settimana_3.TextChanged
 
         aggiorna_ore_lavorate_a_settimana()
 
     End Sub
 
-    Private Sub giorno_settimana_4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub giorno_settimana_4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles giorno_settimana_4.TextChanged
 
         aggiorna_ore_lavorate_a_settimana()
 
     End Sub
 
-    Private Sub giorno_settimana_5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub giorno_settimana_5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles giorno_settimana_5.TextChanged
 
         aggiorna_ore_lavorate_a_settimana()
 
     End Sub
 
-    Private Sub giorno_settimana_6_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub giorno_settimana_6_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles giorno_settimana_6.TextChanged
 
         aggiorna_ore_lavorate_a_settimana()
 
     End Sub
 
-    Private Sub giorno_settimana_7_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub giorno_settimana_7_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles giorno_settimana_7.TextChanged
 
         aggiorna_ore_lavorate_a_settimana()
 

@@ -54,7 +54,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub licenziatoil_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub licenziatoil_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles licenziatoil.LostFocus
         ' verifico se il cursore si è spostato perchè è stato premuto il tasto ANNULLA
         If Button2.Focused = True Then Exit Sub
         ' An empty termination date needs no checks.
@@ -109,7 +109,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub livello_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub livello_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles livello.Click
         ' "  /  /" is the text of the empty date mask. Levels are loaded only once a hire date
         ' exists.
         If assuntoil.Text = "  /  /" Then
@@ -120,7 +120,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         Call CARICA_LIVELLI()
     End Sub
 
-    Private Sub livello_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub livello_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles livello.GotFocus
 
 
     End Sub
@@ -129,7 +129,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
     ''' Sets the pay mode, minimum labels, art.34 options and meal and lodging defaults for the
     ''' chosen level. Columns of livellocontratto are read by SelectedIndex.
     ''' </summary>
-    Private Sub livello_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub livello_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles livello.SelectedIndexChanged
 
         Dim messaggio As String
         Dim stringa As Integer = 0
@@ -255,7 +255,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
     Private Sub aggiorna_indennita_art_34()
         indennità_art34.Text = "0"
         Dim ind_art34 As Single
-        If livello.SelectedIndex > 0 Then
+        If livello.SelectedIndex >= 0 Then
             ind_art34 = 0
             If livellocontratto(livello.SelectedIndex, 12) > 0 And Not indennita_art34_3.Text = 0 Then
                 ' The comma 3 amount is multiplied by the chosen quantity. For example, an amount
@@ -294,7 +294,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub natoil_lavoratore_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub natoil_lavoratore_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles natoil_lavoratore.LostFocus
         If Button2.Focused = True Then Exit Sub
         ' verifico se il cursore si è spostato perchè è stato premuto il tasto ANNULLA:
         If natoil_lavoratore.Focused = True Then Exit Sub
@@ -315,7 +315,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub ultimo_mese_calcolato_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ultimo_mese_calcolato_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ultimo_mese_calcolato.LostFocus
         If Button2.Focused = True Then Exit Sub
         ' Without a hire date there is nothing to compare against.
         If assuntoil.Text = "  /  /" Then Exit Sub
@@ -359,9 +359,8 @@ Partial Public Class EDIT_CREATE_LAVORATORE
                 Exit Sub
             End If
 
-            ' The first of the month is compared with the full hire date. A hire on 15/03
-            ' therefore rejects 03 of the same year.
-            If CDate("01/" & ultimo_mese_calcolato.Text) < data_assunzione Then
+            ' The month may be the hire month itself, so it is compared with the first of that month.
+            If CDate("01/" & ultimo_mese_calcolato.Text) < DateSerial(Year(data_assunzione), Month(data_assunzione), 1) Then
                 MsgBox("Errore : la data specificata non può essere precedente all'assunzione!")
                 ultimo_mese_calcolato.Focus()
                 Exit Sub

@@ -8,7 +8,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
     ''' first of the next month, and the last increment plus one month must land on that day and
     ''' month. The year gap must be even, at most 14, and half of it must equal num_scatti.
     ''' </summary>
-    Private Sub data_ultimo_scatto_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub data_ultimo_scatto_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles data_ultimo_scatto.LostFocus
         If rendi_data_vuota(data_ultimo_scatto.Text) <> 1 Then
             If rendinumero(num_scatti.Text) = 0 Then
                 MsgBox("Errore : la data specificata non è valida: non hai impostato degli scatti!")
@@ -23,7 +23,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
             ' This is an implicit string-to-DateTime conversion, which throws if assuntoil or
             ' data_ultimo_scatto does not hold a valid date.
-            Dim primo_scatto_data_ultimo_scatto As DateTime = obridex.assuntoil.Text
+            Dim primo_scatto_data_ultimo_scatto As DateTime = assuntoil.Text
             Dim data_ultimo_scatto_in_input As DateTime = data_ultimo_scatto.Text
             Dim primo_scatto_data_ultimo_scatto_gg As Integer = primo_scatto_data_ultimo_scatto.Day
             Dim primo_scatto_data_ultimo_scatto_MM As Integer = primo_scatto_data_ultimo_scatto.Month
@@ -85,7 +85,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
     ''' No check runs while Button2 holds focus, so clicking Button2 never triggers a message or
     ''' pulls focus back to this field.
     ''' </summary>
-    Private Sub scadenza_documento_lavoratore_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub scadenza_documento_lavoratore_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles scadenza_documento_lavoratore.LostFocus
         If Button2.Focused = True Then
             Exit Sub
         End If
@@ -114,7 +114,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
     ''' Same rules as the document expiry date: a blank mask is accepted, and a filled one must be a
     ''' full 10-character date.
     ''' </summary>
-    Private Sub scadenza_permesso_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub scadenza_permesso_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles scadenza_permesso.LostFocus
         If Button2.Focused = True Then
             Exit Sub
         End If
@@ -137,13 +137,13 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub licenziatoil_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs)
+    Private Sub licenziatoil_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles licenziatoil.MaskInputRejected
     End Sub
 
     ''' <summary>
     ''' The patron-saint holiday holds only day and month (GG/MM).
     ''' </summary>
-    Private Sub patrono_LAVORATORE_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub patrono_LAVORATORE_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles patrono_LAVORATORE.LostFocus
         If Button2.Focused = True Then
             Exit Sub
         End If
@@ -170,7 +170,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub patrono_LAVORATORE_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs)
+    Private Sub patrono_LAVORATORE_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles patrono_LAVORATORE.MaskInputRejected
     End Sub
 
     Private Sub data_ultimo_scatto_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs)
@@ -196,7 +196,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
             End If
 
             ' The hire date is rounded in the same way as in data_ultimo_scatto_LostFocus.
-            Dim primo_scatto_data_ultimo_scatto As DateTime = obridex.assuntoil.Text
+            Dim primo_scatto_data_ultimo_scatto As DateTime = assuntoil.Text
             Dim data_ultimo_scatto_in_input As DateTime = data_ultimo_scatto.Text
             Dim primo_scatto_data_ultimo_scatto_gg As Integer = primo_scatto_data_ultimo_scatto.Day
             Dim primo_scatto_data_ultimo_scatto_MM As Integer = primo_scatto_data_ultimo_scatto.Month
@@ -242,7 +242,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         End If
     End Sub
 
-    Private Sub assuntoil_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs)
+    Private Sub assuntoil_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles assuntoil.MaskInputRejected
     End Sub
 
     ''' <summary>
@@ -276,7 +276,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         aggiorna_ore_lavorate_a_settimana()
     End Sub
 
-    Private Sub GroupBox4_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub GroupBox4_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox4.Enter
 
     End Sub
 
@@ -287,16 +287,16 @@ Partial Public Class EDIT_CREATE_LAVORATORE
     Private Sub COMMAND1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub natoil_lavoratore_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs)
+    Private Sub natoil_lavoratore_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles natoil_lavoratore.MaskInputRejected
     End Sub
 
-    Private Sub scadenza_documento_lavoratore_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs)
+    Private Sub scadenza_documento_lavoratore_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles scadenza_documento_lavoratore.MaskInputRejected
     End Sub
 
-    Private Sub scadenza_permesso_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs)
+    Private Sub scadenza_permesso_MaskInputRejected(ByVal sender As Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles scadenza_permesso.MaskInputRejected
     End Sub
 
-    Private Sub GroupBox6_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub GroupBox6_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox6.Enter
     End Sub
 
     ''' <summary>
@@ -304,7 +304,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
     ''' means days become hours, and unchecked means hours become days. Example: with tot_ore 40 the
     ''' factor is 6.6667, so 10 days becomes 66.6667 hours and converts back to 10.
     ''' </summary>
-    Private Sub CALC_FERIE_ORA_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CALC_FERIE_ORA_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CALC_FERIE_ORA.CheckedChanged
         If controlla_importi_orari = 0 Then
             Exit Sub
         End If
@@ -346,35 +346,35 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         ferie_residue.Text = CStr(Math.Round(rendinumero(ferie_residue.Text), 4))
     End Sub
 
-    Private Sub anticipa_tfr_nel_mese_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub anticipa_tfr_nel_mese_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles anticipa_tfr_nel_mese.CheckedChanged
     End Sub
 
-    Private Sub stampa_tfr_cedolino_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub stampa_tfr_cedolino_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stampa_tfr_cedolino.CheckedChanged
     End Sub
 
-    Private Sub anticipa_13a_nel_mese_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub anticipa_13a_nel_mese_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles anticipa_13a_nel_mese.CheckedChanged
     End Sub
 
-    Private Sub stampa_ferie_cedolino_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub stampa_ferie_cedolino_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stampa_ferie_cedolino.CheckedChanged
     End Sub
 
-    Private Sub non_stampare_foglio_presenze_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub non_stampare_foglio_presenze_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles non_stampare_foglio_presenze.CheckedChanged
     End Sub
 
-    Private Sub indirizzo_lavoratore_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub indirizzo_lavoratore_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles indirizzo_lavoratore.TextChanged
     End Sub
 
-    Private Sub GroupBox9_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GroupBox9_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox9.Enter
     End Sub
 
-    Private Sub GroupBox5_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GroupBox5_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox5.Enter
     End Sub
 
     ''' <summary>
     ''' When CHECKDIGITINPUT returns 0, the typed character is replaced by a tab character instead
     ''' of being inserted.
     ''' </summary>
-    Private Sub super_minimo_NON_assorbibile_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub super_minimo_NON_assorbibile_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles super_minimo_NON_assorbibile.KeyPress
         Dim X As Long
         X = CHECKDIGITINPUT(e.KeyChar, super_minimo_NON_assorbibile.Text)
         If X = 0 Then
@@ -384,7 +384,7 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub super_minimo_NON_assorbibile_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub super_minimo_NON_assorbibile_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles super_minimo_NON_assorbibile.KeyUp
         If controlla_importi_orari = 0 Then
             Exit Sub
         End If
@@ -395,14 +395,14 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         aggiorna_scatti()
     End Sub
 
-    Private Sub super_minimo_NON_assorbibile_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub super_minimo_NON_assorbibile_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles super_minimo_NON_assorbibile.LostFocus
         If Button2.Focused = True Then
             Exit Sub
         End If
     End Sub
 
 
-    Private Sub super_minimo_NON_assorbibile_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub super_minimo_NON_assorbibile_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles super_minimo_NON_assorbibile.TextChanged
         If controlla_importi_orari = 0 Then
             Exit Sub
         End If
@@ -429,27 +429,27 @@ Partial Public Class EDIT_CREATE_LAVORATORE
 
     End Sub
 
-    Private Sub indennita_art34_4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub indennita_art34_4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles indennita_art34_4.CheckedChanged
         aggiorna_indennita_art_34()
 
     End Sub
 
-    Private Sub indennita_art34_7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub indennita_art34_7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles indennita_art34_7.CheckedChanged
         aggiorna_indennita_art_34()
 
     End Sub
 
-    Private Sub indennita_art34_3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub indennita_art34_3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles indennita_art34_3.SelectedIndexChanged
         aggiorna_indennita_art_34()
     End Sub
 
-    Private Sub GroupBox1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GroupBox1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox1.Enter
     End Sub
 
-    Private Sub retribuzione_oraria_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub retribuzione_oraria_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles retribuzione_oraria.TextChanged
     End Sub
 
-    Private Sub arrotonda_netto_a_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub arrotonda_netto_a_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles arrotonda_netto_a.KeyPress
         Dim X As Long
         X = CHECKDIGITINPUT(e.KeyChar, arrotonda_netto_a.Text)
         If X = 0 Then

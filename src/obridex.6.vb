@@ -88,6 +88,27 @@ Partial Public Class obridex
         Picture1.Visible = True
         carica_albero_obridex()
     End Sub
+    ''' <summary>
+    ''' Aggiungi lavoratore adds a worker for the selected employer (or the selected worker's);
+    ''' Modifica lavoratore edits the selected worker.
+    ''' </summary>
+    Private Sub aggiungilavoratore_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles aggiungilavoratore.Click
+        crea_edit_l = 0
+        EDIT_CREATE_LAVORATORE.ShowDialog()
+    End Sub
+
+    Private Sub modificalavoratore_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles modificalavoratore.Click
+        crea_edit_l = 1
+        EDIT_CREATE_LAVORATORE.ShowDialog()
+    End Sub
+
+    Private Sub cancellalavoratore_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cancellalavoratore.Click
+        If MsgBox("Cancellare il lavoratore " & TreeView1.SelectedNode.Text & " con i suoi cedolini?", vbYesNo) <> vbYes Then Exit Sub
+        cancella_lavoratori("l_id = ?", Val(TreeView1.SelectedNode.ToolTipText))
+        tabella.Visible = False
+        Picture1.Visible = True
+        carica_albero_obridex()
+    End Sub
     Private Sub vedi_tutti_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vedi_tutti.CheckedChanged
         If Visible Then carica_albero_obridex()
     End Sub
