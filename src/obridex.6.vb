@@ -109,6 +109,14 @@ Partial Public Class obridex
         Picture1.Visible = True
         carica_albero_obridex()
     End Sub
+    ''' <summary>
+    ''' Cerca..: the search window, whose rows select their employer or worker in the tree. Its
+    ''' Load puts the cursor back.
+    ''' </summary>
+    Private Sub Button_SEARCH_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_SEARCH.Click
+        Me.Cursor = Cursors.WaitCursor
+        search.Show()
+    End Sub
     Private Sub vedi_tutti_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vedi_tutti.CheckedChanged
         If Visible Then carica_albero_obridex()
     End Sub

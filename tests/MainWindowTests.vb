@@ -1,6 +1,7 @@
 Imports Microsoft.Win32
 
 Public Class MainWindowTests
+    Private Shared database_avvio As String
 
     ''' <summary>
     ''' The program's start in a fresh working folder: its database at c:/gestionecolf holds an
@@ -9,7 +10,14 @@ Public Class MainWindowTests
     ''' </summary>
     Friend Shared Function Avvio() As obridex
         Dim finestra = Global.obridex.My.MyProject.Forms.obridex
-        If finestra.Visible Then Return finestra
+        If finestra.Visible Then
+            ' Other tests open databases of their own: the window's one comes back.
+            If DATABASE_NAME <> database_avvio Then
+                DATABASE_NAME = database_avvio
+                connetti(DATABASE_NAME)
+            End If
+            Return finestra
+        End If
         IO.Directory.SetCurrentDirectory(IO.Path.GetDirectoryName(NuovoDatabase()))
         IO.Directory.CreateDirectory("c:/gestionecolf")
         Dim dl_id = Aggiungi("Datoredilavoro", "dl_id", "cognome", "Rossi", "nome", "Anna", "PATRONO", "29/06")
@@ -22,6 +30,7 @@ Public Class MainWindowTests
         Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\WELTENIA-OBRIDEX", False)
         Rispondi("Prova il software")
         finestra.Show()
+        database_avvio = DATABASE_NAME
         Return finestra
     End Function
 
@@ -30,6 +39,10 @@ Public Class MainWindowTests
         Dim finestra = Avvio()
         finestra.TreeView1.SelectedNode = finestra.TreeView1.Nodes(0).Nodes.Cast(Of TreeNode).SelectMany(Function(d) d.Nodes.Cast(Of TreeNode)).First(Function(n) n.Text.Contains(cognome))
         Return finestra
+    End Function
+
+    Private Shared Function Lavoratori(ByVal finestra As obridex) As List(Of String)
+        Return finestra.TreeView1.Nodes(0).Nodes.Cast(Of TreeNode).SelectMany(Function(d) d.Nodes.Cast(Of TreeNode)).Select(Function(n) n.Text).ToList()
     End Function
 
     <Fact>
@@ -59,10 +72,10 @@ Public Class MainWindowTests
     Public Sub OnlyOpenFilterLeavesOutAWorkerCalculatedToHisDismissal()
         Dim finestra = Avvio()
         finestra.vedi_solo_aperti.Checked = True
-        Assert.Equal(1, finestra.TreeView1.Nodes(0).Nodes(0).Nodes.Count)
-        Assert.Contains("Bianchi", finestra.TreeView1.Nodes(0).Nodes(0).Nodes(0).Text)
+        Assert.Contains(Lavoratori(finestra), Function(n) n.Contains("Bianchi"))
+        Assert.DoesNotContain(Lavoratori(finestra), Function(n) n.Contains("Verdi"))
         finestra.vedi_tutti.Checked = True
-        Assert.Equal(2, finestra.TreeView1.Nodes(0).Nodes(0).Nodes.Count)
+        Assert.Contains(Lavoratori(finestra), Function(n) n.Contains("Verdi"))
     End Sub
 
     <Fact>
