@@ -281,6 +281,8 @@ Module CARICA_DATI
     ''' The absence and extra-hours rows of the grid, in the order of their causale codes
     ''' A CM F G I IR M MR SM P PR S SN SF IN LS SR CV ON.
     ''' </summary>
+    Public ReadOnly codici_causali() As String = {"A", "CM", "F", "G", "I", "IR", "M", "MR", "SM", "P", "PR", "S", "SN", "SF", "IN", "LS", "SR", "CV", "ON"}
+
     Public Function righe_causali() As Label()()
         Return {obridex.CA_A, obridex.CA_CM, obridex.CA_F, obridex.CA_G, obridex.CA_I, obridex.CA_IR, obridex.CA_M, obridex.CA_MR, obridex.CA_SM, obridex.CA_P, obridex.CA_PR, obridex.CA_S, obridex.CA_SN, obridex.CA_SF, obridex.CA_IN, obridex.CA_LS, obridex.CA_SR, obridex.CA_CV, obridex.CA_ON}
     End Function
@@ -691,6 +693,30 @@ Module CARICA_DATI
     ''' Adds the files of path, then one node per subfolder, and recurses into each. A missing path
     ''' adds nothing.
     ''' </summary>
+    ''' <summary>
+    ''' Under archivio_dir, a folder for each worker (named by his l_id) with the sub-folders the
+    ''' archive tree knows, then the archivio tree rebuilt from the folders.
+    ''' </summary>
+    Public Sub crea_struttura_archivio()
+        If archivio_dir = "" Then Exit Sub
+        TAB_lavoratore.Open("SELECT * FROM lavoratore")
+        Do While Not TAB_lavoratore.EOF
+            For Each cartella As String In {"CEDOLINI", "117", "CUD", "DNA", "LD09", "LETTERE", "CONTRIBUTI", "COMUNICAZIONI", "Q", "MODELLI_R"}
+                IO.Directory.CreateDirectory(percorso_locale(archivio_dir & TAB_lavoratore.Fields("l_id").Value & "\" & cartella))
+            Next
+            TAB_lavoratore.MoveNext()
+        Loop
+        TAB_lavoratore.Close()
+        Dim radice As New TreeNode(archivio_dir)
+        radice.ImageKey = "CARTELLA_APERTA_VERDE"
+        radice.SelectedImageKey = radice.ImageKey
+        radice.ToolTipText = percorso_locale(Left(archivio_dir, Len(archivio_dir) - 1))
+        obridex.archivio.Nodes.Clear()
+        obridex.archivio.Nodes.Add(radice)
+        CREA_ALBERO_ARCHIVIO(archivio_dir, Left(archivio_dir, Len(archivio_dir) - 1), radice)
+        radice.Expand()
+    End Sub
+
     Private Sub CREA_ALBERO_ARCHIVIO(PATHINIZIALE As String, path As String, NODE As TreeNode)
         Dim sub_directory As String
         Dim files As String()
@@ -702,6 +728,8 @@ Module CARICA_DATI
         Dim ESTENSIONE As String
         Dim sub_directories As String()
         Dim vale As Object
+        path = percorso_locale(path)
+        PATHINIZIALE = percorso_locale(PATHINIZIALE)
         If System.IO.Directory.Exists(path) Then
         Else
             Exit Sub
@@ -711,7 +739,7 @@ Module CARICA_DATI
         For i = 0 To files.Length - 1
             sub_directory = files(i)
             ' Node text is the file name alone; the tooltip keeps the full path.
-            nodo_insert = New TreeNode(Replace(sub_directory, path & "\", ""))
+            nodo_insert = New TreeNode(Replace(sub_directory, path & IO.Path.DirectorySeparatorChar, ""))
             ESTENSIONE = UCase(Right(sub_directory, 4))
             If ESTENSIONE = ".DOC" Then
                 nodo_insert.ImageKey = "WORD"
@@ -722,7 +750,7 @@ Module CARICA_DATI
             Else
                 nodo_insert.ImageKey = "PRODOTTO_verde"
             End If
-            nodo_insert.ToolTipText = path & "\" & nodo_insert.Text
+            nodo_insert.ToolTipText = path & IO.Path.DirectorySeparatorChar & nodo_insert.Text
             NODE.Nodes.Add(nodo_insert)
         Next
 
@@ -773,7 +801,7 @@ Module CARICA_DATI
             ' The node is added before recursing so the subfolder contents hang under it.
             NODE.Nodes.Add(Insert_nodo)
             Insert_nodo.ToolTipText = percorso_ROOT
-            Call CREA_ALBERO_ARCHIVIO(percorso_ROOT & "\", percorso_ROOT, Insert_nodo)
+            Call CREA_ALBERO_ARCHIVIO(percorso_ROOT & IO.Path.DirectorySeparatorChar, percorso_ROOT, Insert_nodo)
         Next
     End Sub
     Function leggifileindir(folder, nodo) As Integer

@@ -44,6 +44,8 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         TABSET_edit.Update()
         Dim l_id As Object = TABSET_edit!l_id
         TABSET_edit.Close()
+        ' A new worker gets his archive folders, where his letters and payslips go.
+        crea_struttura_archivio()
         ricarica_albero_e_seleziona(2, l_id)
         Me.Close()
     End Sub

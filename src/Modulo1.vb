@@ -356,6 +356,14 @@ Partial Module MODULO1
     End Function
 
     ''' <summary>
+    ''' A path written the Windows way ("dir\file") as this machine names it: off Windows the
+    ''' separator is "/".
+    ''' </summary>
+    Public Function percorso_locale(ByVal percorso As String) As String
+        Return If(IO.Path.DirectorySeparatorChar = "/"c, Replace(percorso, "\", "/"), percorso)
+    End Function
+
+    ''' <summary>
     ''' Opens rs on sql, its ? markers bound in order to valori.
     ''' </summary>
     Public Sub apri_con_parametri(ByVal rs As ADODB.Recordset, ByVal sql As String, ByVal ParamArray valori() As Object)

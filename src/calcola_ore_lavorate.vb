@@ -57,10 +57,9 @@ Partial Module calcola_importi
     ''' the CAUSALI_ORARIE rows loaded in moltiplicatori_causali_orarie.
     ''' </summary>
     Private Function moltiplicatore_causale(ByVal riga As Integer) As Double
-        Dim codici() As String = {"A", "CM", "F", "G", "I", "IR", "M", "MR", "SM", "P", "PR", "S", "SN", "SF", "IN", "LS", "SR", "CV", "ON"}
         Dim i As Integer
         For i = 1 To 20
-            If moltiplicatori_causali_orarie(i, 0) = codici(riga) Then Return rendinumero(moltiplicatori_causali_orarie(i, 2))
+            If moltiplicatori_causali_orarie(i, 0) = codici_causali(riga) Then Return rendinumero(moltiplicatori_causali_orarie(i, 2))
         Next i
         Return 0
     End Function

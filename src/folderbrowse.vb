@@ -24,8 +24,8 @@ Partial Public Class folderbrowse
                 rsEsegui.Open("UPDATE CONFIG_INI SET archive_dir = '" & Replace(new_directory, "'", "''") & "'")
 
         End Select
-        ' crea_struttura_archivio runs only when the path differs.
-        If new_directory <> archivio_dir Then
+        ' crea_struttura_archivio runs only when a folder was chosen and the path differs.
+        If new_directory <> archivio_dir And new_directory <> "" Then
             archivio_dir = new_directory
 
             CARICA_DATI.crea_struttura_archivio()

@@ -117,6 +117,118 @@ Partial Public Class obridex
         Me.Cursor = Cursors.WaitCursor
         search.Show()
     End Sub
+    ''' <summary>
+    ''' conferma: writes the hours of causale_ore into the row of the chosen causale for the days
+    ''' from causale_dal to causale_al (one day when al is empty), then recalculates the month. A
+    ''' causale counted by the day takes the day's planned hours when no hours are given. Choosing
+    ''' ON first asks the night-presence hourly rate.
+    ''' </summary>
+    Private Sub command3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles command3.Click
+        Dim dal As Integer = Val(causale_dal.Text)
+        Dim al As Integer = If(Strings.Trim(causale_al.Text) = "", dal, Val(causale_al.Text))
+        Dim ore As Double = rendinumero(causale_ore.Text)
+        Dim giorno, riga As Integer
+        If causale.SelectedItems.Count = 0 Then
+            MsgBox("Attenzione : scegliere una causale")
+            Exit Sub
+        End If
+        If dal < 1 Or al < dal Or al > Date.DaysInMonth(mese_da_calcolare().Year, mese_da_calcolare().Month) Then
+            MsgBox("Attenzione : giorni non validi per il mese di calcolo")
+            Exit Sub
+        End If
+        riga = Array.IndexOf(codici_causali, causale.SelectedItems(0).Text)
+        ' Column 3 of causaleoraria is calcoloagiorno.
+        If ore = 0 And Not Enumerable.Range(0, 51).Any(Function(r) causaleoraria(r, 0) = codici_causali(riga) AndAlso rendinumero(causaleoraria(r, 3)) = 1) Then
+            MsgBox("Attenzione : inserire le ore")
+            Exit Sub
+        End If
+        If codici_causali(riga) = "ON" Then compila_retributione_oraria_per_ore_presenza_notturna.ShowDialog()
+        For giorno = dal To al
+            Dim valore As Double = If(ore > 0, ore, rendinumero(ORE_LAVORATE(giorno).Text))
+            righe_causali()(riga)(giorno).Text = If(valore > 0, Format(valore, "0.##"), "")
+        Next giorno
+        formatta_tabella()
+        CALCOLA_ORE_LAVORATE()
+    End Sub
+
+    Private Sub causale_ore_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles causale_ore.KeyPress
+        If CHECKDIGITINPUT(e.KeyChar, causale_ore.Text) = 0 Then e.KeyChar = Chr(9)
+    End Sub
+
+    Private Sub causale_giorni_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles causale_dal.KeyPress, causale_al.KeyPress
+        If CHECKDIGIT(e.KeyChar, sender.Text) = 0 Then e.KeyChar = Chr(9)
+    End Sub
+
+    ''' <summary>
+    ''' A column click sorts the causali by that column, ascending and then descending, as the
+    ''' search window sorts; the header shows "> " or "< ".
+    ''' </summary>
+    Private Sub causale_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles causale.ColumnClick
+        Dim ordine As SortOrder = If(m_SortingColumn Is causale.Columns(e.Column) AndAlso m_SortingColumn.Text.StartsWith("> "), SortOrder.Descending, SortOrder.Ascending)
+        If m_SortingColumn IsNot Nothing Then m_SortingColumn.Text = m_SortingColumn.Text.Substring(2)
+        m_SortingColumn = causale.Columns(e.Column)
+        m_SortingColumn.Text = If(ordine = SortOrder.Ascending, "> ", "< ") & m_SortingColumn.Text
+        causale.ListViewItemSorter = New ListViewComparer(e.Column, ordine)
+        causale.Sort()
+    End Sub
+
+    ''' <summary>
+    ''' FESTIVITA' ?: puts back the holidays taken off the month by clicking their "F" and reloads
+    ''' the sheet as a click on a holiday does.
+    ''' </summary>
+    Private Sub BOTTONE_FESTIVITA_Click()
+        Non_fare_domande = 1
+        prepara_cedolino()
+        Non_fare_domande = 0
+    End Sub
+    ''' <summary>
+    ''' IMPOSTA CARTELLA PER ARCHIVIO: the folder dialog, whose Activated handler stores the choice
+    ''' and builds the archive.
+    ''' </summary>
+    Private Sub arbutton2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles arbutton2.Click
+        folderbrowse.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' The ARCHIVIO page shows the archive as the folders stand now.
+    ''' </summary>
+    Private Sub tabella_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabella.SelectedIndexChanged
+        If tabella.SelectedTab Is TabPage6 Then crea_struttura_archivio()
+    End Sub
+
+    Private Sub archivio_NodeMouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles archivio.NodeMouseDoubleClick
+        If IO.File.Exists(e.Node.ToolTipText) Then ExecuteFile(e.Node.ToolTipText)
+    End Sub
+
+    ''' <summary>
+    ''' A folder can get a new sub-folder or a copied file; a file or a folder below the archive
+    ''' folder can be deleted.
+    ''' </summary>
+    Private Sub archivio_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles archivio.AfterSelect
+        CREA_NODO.Enabled = IO.Directory.Exists(e.Node.ToolTipText)
+        SPOSTA_FILE.Enabled = CREA_NODO.Enabled
+        CANCELLA_NODO.Enabled = e.Node.Level > 0
+    End Sub
+
+    Private Sub CREA_NODO_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CREA_NODO.Click
+        Dim nome As String = Strings.Trim(InputBox("nome della nuova cartella", CREA_NODO.Text))
+        If nome = "" Then Exit Sub
+        IO.Directory.CreateDirectory(IO.Path.Combine(archivio.SelectedNode.ToolTipText, nome))
+        crea_struttura_archivio()
+    End Sub
+
+    Private Sub CANCELLA_NODO_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CANCELLA_NODO.Click
+        Dim percorso As String = archivio.SelectedNode.ToolTipText
+        If MsgBox("Cancellare " & percorso & " ?", vbYesNo) <> vbYes Then Exit Sub
+        If IO.Directory.Exists(percorso) Then IO.Directory.Delete(percorso, True) Else IO.File.Delete(percorso)
+        crea_struttura_archivio()
+    End Sub
+
+    Private Sub SPOSTA_FILE_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SPOSTA_FILE.Click
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        IO.File.Copy(OpenFileDialog1.FileName, IO.Path.Combine(archivio.SelectedNode.ToolTipText, IO.Path.GetFileName(OpenFileDialog1.FileName)), True)
+        crea_struttura_archivio()
+    End Sub
     Private Sub vedi_tutti_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vedi_tutti.CheckedChanged
         If Visible Then carica_albero_obridex()
     End Sub

@@ -165,6 +165,6 @@ CREATE TABLE tabella_rivalutazioni_istat (anno_rivalutazione INTEGER, mese_rival
  PRIMARY KEY (anno_rivalutazione, mese_rivalutazione));
 
 CREATE TABLE CONFIG_INI (archive_dir TEXT(255));
-INSERT INTO CONFIG_INI VALUES ('C:\GESTIONECOLF\ARCHIVIO\');
+INSERT INTO CONFIG_INI VALUES ('c:\gestionecolf\archivio\');
 
 CREATE TABLE TABLE_MEMO (cod_datore INTEGER, cod_lavoratore INTEGER, inprimopiano INTEGER, TESTO MEMO);

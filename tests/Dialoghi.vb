@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Answers the modal dialogs the program opens during a test, in order: a queued text that is a
 ''' button's caption clicks that button, an input box gets the next queued text, a message box
-''' the next queued "SI"/"NO" (else No, or OK when it has no No).
+''' the next queued "SI"/"NO" (else No, or OK when it has no No); "Cancel" cancels any other dialog.
 ''' The texts the dialogs showed are kept in Messaggi.
 ''' </summary>
 Module Dialoghi
@@ -37,6 +37,9 @@ Module Dialoghi
                 Else
                     finestra.DialogResult = If(no, DialogResult.No, DialogResult.OK)
                 End If
+            ElseIf risposte.Count > 0 AndAlso risposte.Peek() = "Cancel" Then
+                risposte.Dequeue()
+                finestra.DialogResult = DialogResult.Cancel
             ElseIf casella IsNot Nothing Then
                 Messaggi.Add(String.Join(" ", Controlli(finestra).Select(Function(c) c.Text)))
                 If risposte.Count > 0 Then casella.Text = risposte.Dequeue()

@@ -23,6 +23,8 @@ Public Class MainWindowTests
         Dim dl_id = Aggiungi("Datoredilavoro", "dl_id", "cognome", "Rossi", "nome", "Anna", "PATRONO", "29/06")
         Aggiungi("lavoratore", "", "dl_id", dl_id, "COGNOME", "Bianchi", "NOME", "Maria", "assunto_il", New Date(2023, 3, 15), "lun", 4, "mar", 4, "mer", 4, "gio", 4, "ven", 4,
                  "CALC_RETR_ORA", True, "pagabase", 7.5, "retribuzione_oraria", 7.5, "cod_contratto", "3", "cod_LIVELLO", 37, "PATRONO", "29/06")
+        Aggiungi("lavoratore", "", "dl_id", dl_id, "COGNOME", "Neri", "NOME", "Lia", "assunto_il", New Date(2023, 1, 2), "ultimo_mese_calcolato", New Date(2023, 3, 1), "lun", 4, "mar", 4, "mer", 4, "gio", 4, "ven", 4,
+                 "CALC_RETR_ORA", True, "pagabase", 7.5, "retribuzione_oraria", 7.5, "cod_contratto", "3", "cod_LIVELLO", 37)
         Aggiungi("lavoratore", "", "dl_id", dl_id, "COGNOME", "Verdi", "NOME", "Luca", "assunto_il", New Date(2023, 1, 2), "licenziato_il", New Date(2023, 5, 20), "ultimo_mese_calcolato", New Date(2023, 5, 1))
         disconnetti()
         IO.File.Move(DATABASE_NAME, "c:/gestionecolf/obridex.mdb")
