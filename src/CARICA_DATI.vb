@@ -223,6 +223,26 @@ Module CARICA_DATI
             End If
         Next giorno
         imposta_valori_cassa()
+        carica_fasce_contributive(inizio.Year)
+    End Sub
+
+    ''' <summary>
+    ''' The INPS bands of the year into FASCE_CONTRIBUTIVE (row = band 1 to 4 less one; columns:
+    ''' hourly pay up to, hourly contribution, worker's part): those of the latest year of the table
+    ''' not after anno, or of its first year.
+    ''' </summary>
+    Public Sub carica_fasce_contributive(ByVal anno As Integer)
+        tab_contratto.Open("SELECT * FROM FASCE_CONTRIBUTIVE ORDER BY anno, fascia")
+        Dim primo_anno As Integer = If(tab_contratto.EOF, anno, tab_contratto!anno)
+        Do While Not tab_contratto.EOF
+            If tab_contratto!anno <= Math.Max(anno, primo_anno) Then
+                FASCE_CONTRIBUTIVE(tab_contratto!fascia - 1, 0) = tab_contratto!retribuzione_fino_a
+                FASCE_CONTRIBUTIVE(tab_contratto!fascia - 1, 1) = tab_contratto!contributo
+                FASCE_CONTRIBUTIVE(tab_contratto!fascia - 1, 2) = tab_contratto!quota_lavoratore
+            End If
+            tab_contratto.MoveNext()
+        Loop
+        tab_contratto.Close()
     End Sub
 
     ''' <summary>
@@ -424,6 +444,12 @@ Module CARICA_DATI
             If Not tab_contratto.EOF Then obridex.livello.Text = tab_contratto.Fields("LIVELLO").Value
             tab_contratto.Close()
             imposta_valori_cassa()
+            ' The carried figures of the registered months, kept on the hidden part of the CONTRATTO page.
+            apri_con_parametri(tab_contratto, "SELECT * FROM lavoratore where l_id= ?", Val(obridex.TreeView1.SelectedNode.ToolTipText))
+            For Each campo As String In {"malattia", "infortunio", "GG_malattia_anno", "tredicesima_stampata", "conguaglio_dat", "conguaglio_lav", "ore_eff_u_sett"}
+                obridex.Controls.Find(campo, True)(0).Text = rendinumero(tab_contratto.Fields(campo).Value)
+            Next
+            tab_contratto.Close()
         End If
         apri_con_parametri(TAB_DATORE, "SELECT * FROM Datoredilavoro where dl_id= ?", Val(dl_id & ""))
         If Not TAB_DATORE.EOF Then

@@ -39,6 +39,8 @@ CREATE TABLE lavoratore (
  assegni_famigliari BIT NOT NULL DEFAULT 0, tfr_anticipato DOUBLE DEFAULT 0, tfr2000 DOUBLE DEFAULT 0,
  tfr_anticipato2000 DOUBLE DEFAULT 0, tfr_rivalutazione2000 DOUBLE DEFAULT 0, MESI_X_TREDICESIMA DOUBLE DEFAULT 0,
  STAMPA_TFR BIT NOT NULL DEFAULT 0, STAMPA_FERIE BIT NOT NULL DEFAULT 0, cassa_colf INTEGER DEFAULT 0,
+ malattia DOUBLE DEFAULT 0, infortunio DOUBLE DEFAULT 0, GG_malattia_anno DOUBLE DEFAULT 0, tredicesima_stampata DOUBLE DEFAULT 0,
+ conguaglio_dat DOUBLE DEFAULT 0, conguaglio_lav DOUBLE DEFAULT 0, ore_eff_u_sett DOUBLE DEFAULT 0,
  lavoro_tempo_determinato BIT NOT NULL DEFAULT 0, anticipa_tfr BIT NOT NULL DEFAULT 0, anticipa_13a BIT NOT NULL DEFAULT 0,
  giorni_preavviso DOUBLE DEFAULT 0, conferisci_tfr_a_fondo BIT NOT NULL DEFAULT 0, c_o TEXT(255),
  non_stampa_presenze BIT NOT NULL DEFAULT 0, pagabase DOUBLE DEFAULT 0, indennita DOUBLE DEFAULT 0,
@@ -92,7 +94,9 @@ CREATE TABLE fogli_presenza_dettagli (l_id INTEGER, MESE DATETIME, anno INTEGER,
 CREATE TABLE contributi_trimestrali (l_id INTEGER, anno INTEGER, mese INTEGER,
  TRIMS1 INTEGER, TRIMS2 INTEGER, TRIMS3 INTEGER, TRIMS4 INTEGER, TRIMS5 INTEGER, TRIMS6 INTEGER,
  S1 DOUBLE DEFAULT 0, S2 DOUBLE DEFAULT 0, S3 DOUBLE DEFAULT 0, S4 DOUBLE DEFAULT 0, S5 DOUBLE DEFAULT 0, S6 DOUBLE DEFAULT 0,
- lav1_caf DOUBLE DEFAULT 0, dat1_caf DOUBLE DEFAULT 0);
+ lav1_caf DOUBLE DEFAULT 0, dat1_caf DOUBLE DEFAULT 0,
+ C1 DOUBLE DEFAULT 0, C2 DOUBLE DEFAULT 0, C3 DOUBLE DEFAULT 0, C4 DOUBLE DEFAULT 0, C5 DOUBLE DEFAULT 0, C6 DOUBLE DEFAULT 0,
+ L1 DOUBLE DEFAULT 0, L2 DOUBLE DEFAULT 0, L3 DOUBLE DEFAULT 0, L4 DOUBLE DEFAULT 0, L5 DOUBLE DEFAULT 0, L6 DOUBLE DEFAULT 0);
 
 CREATE TABLE cod_contratti (cod_contratto TEXT(50), contratto TEXT(100), ore_max_sett INTEGER NOT NULL DEFAULT 40);
 INSERT INTO cod_contratti VALUES ('1', 'Lavoratori conviventi', 54);
@@ -160,6 +164,16 @@ INSERT INTO CAUSALI_ORARIE VALUES
  ('CV', 'congedo per vittime di violenza', 18, 0, 1, 0, 0, 0, 0),
  ('ON', 'prest. in pres. notturna (dalle 21 alle 8)', 19, 0, 1, 1, 0, 0, 0),
  ('IR', 'infortunio con ricovero o a domicilio', 20, 1, 0, 1, 0, 1, 0);
+
+-- INPS contributions of domestic work by year: for bands 1-3 the effective hourly pay up to which
+-- they apply (band 3 has no limit), band 4 the rate of more than 24 hours a week; the hourly
+-- contribution and the worker's part of it.
+CREATE TABLE FASCE_CONTRIBUTIVE (anno INTEGER, fascia INTEGER, retribuzione_fino_a DOUBLE, contributo DOUBLE, quota_lavoratore DOUBLE);
+INSERT INTO FASCE_CONTRIBUTIVE VALUES
+ (2022, 1, 8.25, 1.47, 0.37), (2022, 2, 10.05, 1.66, 0.42), (2022, 3, 0, 2.02, 0.51), (2022, 4, 0, 1.07, 0.27),
+ (2023, 1, 9.04, 1.56, 0.39), (2023, 2, 11.01, 1.76, 0.44), (2023, 3, 0, 2.15, 0.54), (2023, 4, 0, 1.14, 0.29),
+ (2024, 1, 9.40, 1.62, 0.41), (2024, 2, 11.44, 1.83, 0.46), (2024, 3, 0, 2.23, 0.56), (2024, 4, 0, 1.18, 0.30),
+ (2025, 1, 9.61, 1.66, 0.42), (2025, 2, 11.70, 1.87, 0.47), (2025, 3, 0, 2.28, 0.57), (2025, 4, 0, 1.21, 0.30);
 
 CREATE TABLE tabella_rivalutazioni_istat (anno_rivalutazione INTEGER, mese_rivalutazione INTEGER, rivalutazione_ISTAT DOUBLE,
  PRIMARY KEY (anno_rivalutazione, mese_rivalutazione));
