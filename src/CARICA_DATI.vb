@@ -170,7 +170,8 @@ Module CARICA_DATI
     ''' <summary>
     ''' Loads the month to calculate into the CEDOLINO grid: day numbers and weekday codes (LU MA
     ''' ME GI VE SA DO), holidays (the national ones, Easter and Easter Monday, the patron day of
-    ''' patrono_LAVORATORE) except days whose togli_festivita is 1, the hours planned by
+    ''' patrono_LAVORATORE) except days whose togli_festivita is 1, with their hours (a sixth of the
+    ''' weekly ones) on the days of the employment, the hours planned by
     ''' giorno_settimana_1..7 (Monday to Sunday) on the days of the employment into ORE_LAVORATE
     ''' and ore_o, the title "periodo di calcolo: MMM yyyy" and the cassa colf rates.
     ''' </summary>
@@ -215,9 +216,9 @@ Module CARICA_DATI
             obridex.GIORNO(giorno).Text = sigle(data.DayOfWeek)
             If togli_festivita(giorno) = 0 And (Array.IndexOf(festivita, Format(data, "dd/MM")) >= 0 Or Format(data, "dd/MM") = data_patrono) Then
                 obridex.FESTIVO(giorno).Visible = True
-                obridex.ORE_FESTIVITA(giorno).Text = Format(rendinumero(obridex.tot_ore.Text) / 6, "0.##")
+                If giorno >= primo_giorno And giorno <= ultimo_giorno Then obridex.ORE_FESTIVITA(giorno).Text = Format(rendinumero(obridex.tot_ore.Text) / 6, "0.##")
             End If
-            If giorno >= primo_giorno And giorno <= ultimo_giorno And Not obridex.FESTIVO(giorno).Visible Then
+            If giorno >= primo_giorno And giorno <= ultimo_giorno And obridex.ORE_FESTIVITA(giorno).Text = "" Then
                 ore_o(giorno) = rendinumero(orario(data.DayOfWeek).Text)
                 If ore_o(giorno) > 0 Then obridex.ORE_LAVORATE(giorno).Text = Format(ore_o(giorno), "0.##")
             End If

@@ -577,7 +577,7 @@ prosegui:
                     End If
                 End If
                 If tot_ore_sf > 0 Then
-                    conversi = nettocp * tot_ore_sf - (retrib_totale_Sr - RITENUTE_lav_ore_sf)
+                    conversi = nettocp * tot_ore_sf - (retrib_totale_sf - RITENUTE_lav_ore_sf)
                     If conversi > 0 Then
                         iv = iv + conversi
                     End If

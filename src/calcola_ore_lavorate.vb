@@ -29,6 +29,11 @@ Partial Module calcola_importi
         obridex.ore_lavorabili_mese_x_info.Text = ore_mese
         obridex.retribuzione_oraria_effettiva.Text = Format(oraria, "0.00##")
         ORE_SETTIMANA = New Double(7) {}
+        ' The hours the weekly timetable plans for each day of the month.
+        Dim ore_del_giorno(31) As Double
+        For giorno = 1 To Date.DaysInMonth(mese.Year, mese.Month)
+            ore_del_giorno(giorno) = rendinumero(CType(obridex.Controls.Find("giorno_settimana_" & (Weekday(DateSerial(mese.Year, mese.Month, giorno), FirstDayOfWeek.Monday)), True)(0), ComboBox).Text)
+        Next
         numero_settimana = 1
         tot_ore_o = 0
         tot_festivita = 0
@@ -55,15 +60,15 @@ Partial Module calcola_importi
                 End Select
             Next riga
             ore_previste = rendinumero(obridex.ORE_LAVORATE(giorno).Text)
-            ore_periodo += ore_previste
+            ore_periodo += If(obridex.ORE_FESTIVITA(giorno).Text <> "", ore_del_giorno(giorno), ore_previste)
             ore_o(giorno) = Math.Max(0, ore_previste - assenze)
             tot_ore_o += ore_o(giorno)
             ' A holiday of the employment is paid as one sixth of the weekly hours.
             ore_festivita(giorno) = 0
-            If obridex.FESTIVO(giorno).Visible And obridex.ORE_FESTIVITA(giorno).Text <> "" Then
+            If obridex.ORE_FESTIVITA(giorno).Text <> "" Then
                 tot_festivita += 1
                 If obridex.GIORNO(giorno).Text = "DO" Then ore_festivita(giorno) = 1 Else ore_festivita(giorno) = 0
-                pagate += ore_settimanali / 6
+                pagate += rendinumero(obridex.ORE_FESTIVITA(giorno).Text)
             End If
             obridex.TOT_CAUSALI(giorno).Text = If(ore_o(giorno) + assenze + straordinari > 0, Format(ore_o(giorno) + assenze + straordinari, "0.##"), "")
             SETTIMANA(giorno) = numero_settimana
@@ -82,17 +87,13 @@ Partial Module calcola_importi
         ' The night presence is paid at the hourly rate chosen for it.
         retrib_totale_on = tot_ore_on * If(importo_orario_causale_on > 0, importo_orario_causale_on, oraria)
         paghe(18) = retrib_totale_on
-        tot_ore_festivita = ore_settimanali / 6
+        tot_ore_festivita = Math.Round(ore_settimanali / 6, 2)
 
         ' Hourly pay: the hours worked, the holidays and every causale at its multiplier. Monthly
         ' pay: the month's salary (for the part of the month in the employment), holidays included
         ' except those on a Sunday, paid as one more day (a 26th), less the unpaid absences, plus
         ' the extra hours.
         Dim lordo As Double
-        Dim ore_mese_intero As Double = 0
-        For giorno = 1 To Date.DaysInMonth(mese.Year, mese.Month)
-            ore_mese_intero += rendinumero(CType(obridex.Controls.Find("giorno_settimana_" & (Weekday(DateSerial(mese.Year, mese.Month, giorno), FirstDayOfWeek.Monday)), True)(0), ComboBox).Text)
-        Next
         If obridex.CALC_RETR_ORA.Checked Then
             retrib_totale_o = tot_ore_o * oraria
             retrib_totale_fest = tot_festivita * tot_ore_festivita * oraria
@@ -103,7 +104,7 @@ Partial Module calcola_importi
             For riga = 0 To righe.Length - 1
                 If moltiplicatore_causale(riga, 1) = 0 And "IN S SN SF LS SR ON".Split(" "c).Contains(codici_causali(riga)) = False Then non_pagate += totali(riga)
             Next
-            retrib_totale_o = If(ore_mese_intero > 0, mensile * ore_periodo / ore_mese_intero, 0) - non_pagate * oraria
+            retrib_totale_o = If(ore_del_giorno.Sum() > 0, mensile * ore_periodo / ore_del_giorno.Sum(), 0) - non_pagate * oraria
             lordo = retrib_totale_o + retrib_totale_fest
             For Each codice In {"S", "SN", "SF", "LS", "SR", "ON", "IN"}
                 lordo += paghe(Array.IndexOf(codici_causali, codice))

@@ -60,10 +60,41 @@ Partial Public Class info
         ' An InactiveCaption background leaves the cell fill unchanged.
         If OGGETTO.backcolor.name = "InactiveCaption" Then
         Else
-            CELLA.INTERIOR.COLOR = OGGETTO.backcolor
+            CELLA.INTERIOR.COLOR = ColorTranslator.ToOle(OGGETTO.backcolor)
         End If
-        CELLA.FONT.COLOR = OGGETTO.FORECOLOR
-        CELLA.HorizontalAlignment = rendinumero(Strings.Left(OGGETTO.TextAlign, 1))
+        CELLA.FONT.COLOR = ColorTranslator.ToOle(OGGETTO.FORECOLOR)
+        ' Excel's xlLeft, xlCenter and xlRight for the label's left, centre and right alignments.
+        CELLA.HorizontalAlignment = If(OGGETTO.TextAlign.ToString.EndsWith("Left"), -4131, If(OGGETTO.TextAlign.ToString.EndsWith("Center"), -4108, -4152))
         CELLA.FONT.BOLD = OGGETTO.FONT.BOLD
     End Function
+
+    ''' <summary>
+    ''' Writes the window to nomefile as an Excel sheet: each visible label in the cell of its row
+    ''' and column on the window (labels less than half a label's height apart share a row or a
+    ''' column), through FORMATTA_CELLA_EXCEL.
+    ''' </summary>
+    Sub CREA_EXCEL_INFO(ByVal nomefile As String)
+        obridex.Cursor = Cursors.WaitCursor
+        Dim etichette As List(Of Label) = Controls.OfType(Of Label)().Where(Function(etichetta) etichetta.Visible).ToList()
+        Dim tolleranza As Integer = etichette.Min(Function(etichetta) etichetta.Height) \ 2
+        Dim posizioni = Function(valori As IEnumerable(Of Integer))
+                            Dim inizi As New List(Of Integer)
+                            For Each valore In valori.Distinct().OrderBy(Function(v) v)
+                                If inizi.Count = 0 OrElse valore - inizi.Last() > tolleranza Then inizi.Add(valore)
+                            Next
+                            Return inizi
+                        End Function
+        Dim righe As List(Of Integer) = posizioni(etichette.Select(Function(etichetta) etichetta.Top))
+        Dim colonne As List(Of Integer) = posizioni(etichette.Select(Function(etichetta) etichetta.Left))
+        Dim xls As Object = CreateObject("Excel.Application")
+        xls.DisplayAlerts = False
+        Dim cartella As Object = xls.Workbooks.Add()
+        For Each etichetta In etichette
+            FORMATTA_CELLA_EXCEL(cartella.Worksheets(1).Cells(righe.FindLastIndex(Function(y) y <= etichetta.Top) + 1, colonne.FindLastIndex(Function(x) x <= etichetta.Left) + 1), etichetta)
+        Next
+        cartella.SaveAs(nomefile, 56)
+        cartella.Close()
+        xls.Quit()
+        obridex.Cursor = Cursors.Default
+    End Sub
 End Class

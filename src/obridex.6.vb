@@ -190,10 +190,12 @@ Partial Public Class obridex
     End Sub
 
     ''' <summary>
-    ''' The ARCHIVIO page shows the archive as the folders stand now.
+    ''' The ARCHIVIO page shows the archive as the folders stand now. The CEDOLINO page calculates
+    ''' the worker's month again on showing, since the calculation reads which days of its grid show.
     ''' </summary>
     Private Sub tabella_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabella.SelectedIndexChanged
         If tabella.SelectedTab Is TabPage6 Then crea_struttura_archivio()
+        If tabella.SelectedTab Is TabPage4 AndAlso TreeView1.SelectedNode IsNot Nothing AndAlso TreeView1.SelectedNode.Level = 2 Then CALCOLA_ORE_LAVORATE()
     End Sub
 
     Private Sub archivio_NodeMouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles archivio.NodeMouseDoubleClick
@@ -296,6 +298,23 @@ Partial Public Class obridex
         TABSET_edit.Update()
         TABSET_edit.Close()
         SALVA_MEMO.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' The month's contributions week by week, for the worker whose month is on the CEDOLINO page.
+    ''' </summary>
+    Private Sub info_calcoli_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles info_calcoli.Click
+        Using finestra As New info
+            finestra.ShowDialog()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The month is calculated again when the TFR advance or the correction (amount, text, counted
+    ''' for TFR) is changed.
+    ''' </summary>
+    Private Sub correzione_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles tfr_anticipato_mese.Validated, varie_esenticontributi.Validated, descr_varie_esenticontributi.Validated, includi_correzione.CheckedChanged
+        If TreeView1.SelectedNode IsNot Nothing AndAlso TreeView1.SelectedNode.Level = 2 Then CALCOLA_ORE_LAVORATE()
     End Sub
 
 End Class

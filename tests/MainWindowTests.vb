@@ -5,8 +5,9 @@ Public Class MainWindowTests
 
     ''' <summary>
     ''' The program's start in a fresh working folder: its database at c:/gestionecolf holds an
-    ''' employer with two workers, one still employed and one already calculated to his dismissal
-    ''' month; the registration dialog of a first run is passed with "Prova il software".
+    ''' employer with workers paid by the hour, one still employed and one already calculated to his
+    ''' dismissal month, and two paid by the month (20 and 40 hours a week) whose May 2023 is next;
+    ''' the registration dialog of a first run is passed with "Prova il software".
     ''' </summary>
     Friend Shared Function Avvio() As obridex
         Dim finestra = Global.obridex.My.MyProject.Forms.obridex
@@ -26,6 +27,10 @@ Public Class MainWindowTests
         Aggiungi("lavoratore", "", "dl_id", dl_id, "COGNOME", "Neri", "NOME", "Lia", "assunto_il", New Date(2023, 1, 2), "ultimo_mese_calcolato", New Date(2023, 3, 1), "lun", 4, "mar", 4, "mer", 4, "gio", 4, "ven", 4,
                  "CALC_RETR_ORA", True, "pagabase", 7.5, "retribuzione_oraria", 7.5, "cod_contratto", "3", "cod_LIVELLO", 37)
         Aggiungi("lavoratore", "", "dl_id", dl_id, "COGNOME", "Verdi", "NOME", "Luca", "assunto_il", New Date(2023, 1, 2), "licenziato_il", New Date(2023, 5, 20), "ultimo_mese_calcolato", New Date(2023, 5, 1))
+        For Each mensile In {({"Gialli", 700, 4}), ({"Galli", 1200, 8})}
+            Aggiungi("lavoratore", "", "dl_id", dl_id, "COGNOME", mensile(0), "NOME", "Sara", "assunto_il", New Date(2023, 1, 2), "ultimo_mese_calcolato", New Date(2023, 4, 1), "lun", mensile(2), "mar", mensile(2), "mer", mensile(2), "gio", mensile(2), "ven", mensile(2),
+                     "CALC_RETR_ORA", False, "pagabase", mensile(1), "retribuzione_lorda", mensile(1), "cod_contratto", "3", "cod_LIVELLO", 37)
+        Next
         disconnetti()
         IO.File.Move(DATABASE_NAME, "c:/gestionecolf/obridex.mdb")
         Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\Microsoft\Windows\CurrentVersion\Internet Settings\Global Options\G", False)

@@ -1,7 +1,7 @@
 Public Class MonthlySheetTests
 
     ''' <summary>The worker's month on the CEDOLINO page, shown as a user looks at it.</summary>
-    Private Shared Function Foglio(ByVal cognome As String) As obridex
+    Friend Shared Function Foglio(ByVal cognome As String) As obridex
         Dim finestra = MainWindowTests.Seleziona(cognome)
         finestra.tabella.SelectedTab = finestra.TabPage4
         Return finestra

@@ -1,4 +1,0 @@
-Partial Class info
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,0 +1,74 @@
+Imports NPOI.HSSF.UserModel
+
+Public Class CalculationTests
+
+    <Fact>
+    Public Sub RendinumeroReadsTheProgramsNumbersAndGivesZeroForNothing()
+        Assert.Equal(1234.5, rendinumero("1.234,50"))
+        Assert.Equal(0.0, rendinumero(""))
+        Assert.Equal(0.0, rendinumero(DBNull.Value))
+        Assert.Equal(0.0, rendinumero("-"))
+    End Sub
+
+    ''' <summary>
+    ''' May 2023 at 700 a month for 20 hours a week (Monday to Friday): the pay is the whole salary,
+    ''' 1 May counting as one sixth of the weekly hours for contributions. Effective hourly pay
+    ''' 700 / 86.66 × 1.0833 = 8.75 is in the first 2023 band (1.56 an hour, 0.39 the worker's);
+    ''' the weeks hold 19.33, 20, 20, 20 and, straddling June, 20 hours.
+    ''' </summary>
+    <Fact>
+    Public Sub AFullMonthAtAMonthlyPay()
+        Dim finestra = MonthlySheetTests.Foglio("Gialli")
+        Assert.Equal("periodo di calcolo: MAG 2023", finestra.TITOLO.Text)
+        Assert.Equal("700,00", finestra.retr_lorda.Text)
+        Assert.Equal("91,33", finestra.tot_ore_mese.Text)
+        Assert.Equal(Format(22.62 + 4 * 23.4, "standard"), finestra.ritenute_dat.Text)
+        Assert.Equal(Format(7.54 + 4 * 7.8, "standard"), finestra.ritenute.Text)
+        Assert.Equal(Format(700 - 7.54 - 4 * 7.8, "standard"), finestra.retr_netta.Text)
+        Assert.Equal("51,85", finestra.tfr_mese.Text)
+        Assert.Equal("2,17", finestra.ferie_mat.Text)
+    End Sub
+
+    <Fact>
+    Public Sub MoreThan24HoursAWeekTakeTheirOwnBand()
+        Dim finestra = MonthlySheetTests.Foglio("Galli")
+        ' 40 hours at 0.85 and 0.29 (2023, over 24 hours), not at the pay band's 1.17 and 0.39.
+        Assert.Equal("34,00", finestra.contr_sett(2).Text)
+        Assert.Equal("11,60", finestra.contr_sett_lav(2).Text)
+    End Sub
+
+    <Fact>
+    Public Sub AnUnpaidAbsenceLowersTheHourlyPay()
+        Dim finestra = MonthlySheetTests.Foglio("Bianchi")
+        Dim prima As Double = rendinumero(finestra.retr_lorda.Text)
+        finestra.causale.Items.Cast(Of ListViewItem).First(Function(r) r.Text = "A").Selected = True
+        finestra.causale_ore.Text = "4"
+        finestra.causale_dal.Text = "27"
+        finestra.causale_al.Text = "27"
+        finestra.command3.PerformClick()
+        Assert.Equal(prima - 4 * 7.5, rendinumero(finestra.retr_lorda.Text), 2)
+    End Sub
+
+    ''' <summary>
+    ''' The info window's weekly contributions add up to the month's, and its export writes them
+    ''' into the worker's archive folder.
+    ''' </summary>
+    <Fact>
+    Public Sub TheInfoWindowExportsTheWeeklyContributionsOfTheMonth()
+        Dim finestra = MonthlySheetTests.Foglio("Gialli")
+        Dim file As String = percorso_locale(archivio_dir & finestra.TreeView1.SelectedNode.ToolTipText & "\contributi\conteggio_contributi_Gialli-Sara MAG 2023.xls")
+        Rispondi("ESPORTA SU EXCEL", "Cancel")
+        finestra.info_calcoli.PerformClick()
+        Dim righe As New List(Of List(Of Object))
+        Using flusso = IO.File.OpenRead(file)
+            For Each riga As NPOI.SS.UserModel.IRow In New HSSFWorkbook(flusso).GetSheetAt(0)
+                righe.Add(riga.Cells.Select(Function(c) If(c.CellType = NPOI.SS.UserModel.CellType.Numeric, CObj(c.NumericCellValue), c.StringCellValue)).ToList())
+            Next
+        End Using
+        For Each quota In {({"DATORE", finestra.ritenute_dat.Text}), ({"LAVORATORE", finestra.ritenute.Text})}
+            Assert.Contains(righe, Function(r) r(0).Equals(quota(0)) AndAlso r.Count = 8 AndAlso
+                                Math.Abs(r.Skip(1).Take(6).Sum(Function(v) If(TypeOf v Is Double, CDbl(v), 0)) - rendinumero(quota(1))) < 0.005 AndAlso
+                                r(7).Equals(rendinumero(quota(1))))
+        Next
+    End Sub
+End Class
