@@ -41,9 +41,13 @@ Public Class MainWindowTests
         Return finestra
     End Function
 
-    ''' <summary>Selects the worker whose tree label holds cognome, as a click does.</summary>
+    ''' <summary>
+    ''' Selects the worker whose tree label holds cognome, as a click does, after the tree's root, so
+    ''' that his pages load afresh even when he was selected already.
+    ''' </summary>
     Friend Shared Function Seleziona(ByVal cognome As String) As obridex
         Dim finestra = Avvio()
+        finestra.TreeView1.SelectedNode = finestra.TreeView1.Nodes(0)
         finestra.TreeView1.SelectedNode = finestra.TreeView1.Nodes(0).Nodes.Cast(Of TreeNode).SelectMany(Function(d) d.Nodes.Cast(Of TreeNode)).First(Function(n) n.Text.Contains(cognome))
         Return finestra
     End Function
