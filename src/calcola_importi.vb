@@ -613,14 +613,15 @@ prosegui:
         var_perc_quinto = MODULO1.rendinumero(obridex.trattenuta_del_quinto.Text) / 100
         perc_quinto = " (" & Format(MODULO1.rendinumero(obridex.trattenuta_del_quinto.Text), "standard") & "%) "
 
-        ' The simulated payslip net is one of the deduction bases.
+        ' The simulated payslip net already holds retr_netta, the anticipated TFR and the
+        ' correction, so it is not a base of its own.
         netto_per_quinto = SIMULA_stampa_cedolino()
         If var_perc_quinto <> 0 Then
 
-            ' The deduction is stored as a negative amount: the percentage of simulated net,
-            ' retr_netta, anticipated TFR and rounding together. Example: at 20% with bases 800,
-            ' 0, 0 and 10 it is −162.
-            MODULO1.valore_trattenuta_del_quinto_su_netto = -(MODULO1.rendinumero(netto_per_quinto) * var_perc_quinto) - (MODULO1.rendinumero(obridex.retr_netta.Text) * var_perc_quinto) - (MODULO1.rendinumero(obridex.tfr_anticipato_mese.Text) * var_perc_quinto) - (MODULO1.rendinumero(importo_per_arrotondamento_lavoratore) * var_perc_quinto)
+            ' The deduction is stored as a negative amount: the percentage of retr_netta,
+            ' anticipated TFR and rounding together. Example: at 20% with bases 800, 0 and 10 it
+            ' is −162.
+            MODULO1.valore_trattenuta_del_quinto_su_netto = -(MODULO1.rendinumero(obridex.retr_netta.Text) * var_perc_quinto) - (MODULO1.rendinumero(obridex.tfr_anticipato_mese.Text) * var_perc_quinto) - (MODULO1.rendinumero(importo_per_arrotondamento_lavoratore) * var_perc_quinto)
             MODULO1.valore_trattenuta_del_quinto_su_tredicesima = -(MODULO1.rendinumero(obridex.tredicesima.Text) * var_perc_quinto)
             MODULO1.valore_varie_esenti_su_tredicesima = MODULO1.valore_trattenuta_del_quinto_su_tredicesima
         Else

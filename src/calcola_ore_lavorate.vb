@@ -187,7 +187,7 @@ Partial Module calcola_importi
 
         ' 13th month: due in December, in the dismissal month or when anticipated, one month's pay
         ' a year for the months accrued this year.
-        Dim mesi_tredicesima As Double = rendinumero(obridex.mesi_x_13ma.Text) + If(includi_mese_in_calcolo_competenze = 0 And calcola_assenze_nel_mese() > 15, 0, 1)
+        Dim mesi_tredicesima As Double = mesi_per_tredicesima()
         Dim licenziato As Boolean = rendi_data_vuota(obridex.licenziatoil.Text) = 0 AndAlso Format(CDate(obridex.licenziatoil.Text), "MM/yyyy") = Format(mese, "MM/yyyy")
         If mese.Month = 12 Or licenziato Or obridex.anticipa_13a_nel_mese.Checked Then
             obridex.tredicesima.Text = Format(Math.Round(mensile * Math.Min(12, mesi_tredicesima) / 12, 2), "standard")
@@ -223,6 +223,14 @@ Partial Module calcola_importi
         aggiorna_correzione_a_retribuzione(0)
         obridex.nuovo_netto.Text = Format(rendinumero(obridex.retr_netta.Text) + rendinumero(obridex.varie_esenticontributi.Text) + rendinumero(obridex.tfr_anticipato_mese.Text), "standard")
     End Sub
+
+    ''' <summary>
+    ''' The months the 13th month is owed for, this one included unless it is left out of the
+    ''' accruals (more than 15 days of unpaid absence).
+    ''' </summary>
+    Public Function mesi_per_tredicesima() As Double
+        Return rendinumero(obridex.mesi_x_13ma.Text) + If(includi_mese_in_calcolo_competenze = 0 And calcola_assenze_nel_mese() > 15, 0, 1)
+    End Function
 
     ''' <summary>
     ''' The contributions of the months of this year already registered, by quarter (1 to 4, 5 the

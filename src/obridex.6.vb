@@ -45,6 +45,7 @@ Partial Public Class obridex
         TipoCedolino = 1
         formatta_tabella()
         CALCOLA_ORE_LAVORATE()
+        elenca_cedolini()
     End Sub
 
     ''' <summary>
@@ -317,4 +318,41 @@ Partial Public Class obridex
         If TreeView1.SelectedNode IsNot Nothing AndAlso TreeView1.SelectedNode.Level = 2 Then CALCOLA_ORE_LAVORATE()
     End Sub
 
+
+    ''' <summary>
+    ''' The draft payslip of the month, written to a new file of the temporary folder and opened.
+    ''' </summary>
+    Private Sub command1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles command1.Click
+        Dim nomefile As String = IO.Path.Combine(IO.Path.GetTempPath(), "facsimile_cedolino_" & Format(Now, "yyyyMMddHHmmss") & ".pdf")
+        stampa.stampa_cedolino(nomefile, "FACSIMILE CEDOLINO")
+        ExecuteFile(nomefile)
+    End Sub
+
+    Private Sub command2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles command2.Click
+        registra_cedolino()
+    End Sub
+
+    ''' <summary>
+    ''' The 13th month on the payslip in turn: with the month, alone, left out.
+    ''' </summary>
+    Private Sub bottone13a_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bottone13a.Click
+        Dim scelte() As String = {"stampa tredicesima", "solo 13a", "Annulla stampa 13ma"}
+        bottone13a.Text = scelte((Array.IndexOf(scelte, bottone13a.Text) + 1) Mod scelte.Length)
+        CALCOLA_ORE_LAVORATE()
+    End Sub
+
+    Private Sub vedi_cedolino_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles vedi_cedolino.SelectionChangeCommitted
+        Dim nomefile As String = percorso_locale(file_cedolino(CDate("01/" & vedi_cedolino.SelectedItem)) & ".pdf")
+        If IO.File.Exists(nomefile) Then
+            ExecuteFile(nomefile)
+        Else
+            MsgBox("Il cedolino di " & vedi_cedolino.SelectedItem & " non è nell'archivio")
+        End If
+    End Sub
+
+    Private Sub ripristina_cedolino_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles ripristina_cedolino.SelectionChangeCommitted
+        If MsgBox("Riportare il lavoratore al cedolino di " & ripristina_cedolino.SelectedItem & "? I cedolini registrati dopo saranno cancellati.", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "ripristina cedolino") = MsgBoxResult.Yes Then
+            ripristina_al_cedolino(CDate("01/" & ripristina_cedolino.SelectedItem))
+        End If
+    End Sub
 End Class

@@ -68,7 +68,17 @@ CREATE TABLE fogli_presenza (
  rispondi_a_domanda_se_spalmare_ferie INTEGER, Arrotonda_netto_a SINGLE DEFAULT 0, contributi_lavoratore_al_50 INTEGER DEFAULT 0,
  arrotonda_netto_contributi_lavoratore INTEGER DEFAULT 0, trattenuta_del_quinto SINGLE DEFAULT 0,
  valore_trattenuta_del_quinto SINGLE DEFAULT 0, varie_esenti_su_tredicesima SINGLE DEFAULT 0,
- valore_trattenuta_del_quinto_su_tredicesima SINGLE DEFAULT 0, UNIQUE (l_id, mese));
+ valore_trattenuta_del_quinto_su_tredicesima SINGLE DEFAULT 0,
+ ultimo_mese_calcolato DATETIME, retribuzione_oraria DOUBLE DEFAULT 0, cod_contratto TEXT(50), cod_LIVELLO INTEGER,
+ num_scatti INTEGER DEFAULT 0, bonus_scatti DOUBLE DEFAULT 0, ferie_residue_anno_precedente DOUBLE DEFAULT 0,
+ ferie_godute DOUBLE DEFAULT 0, ferie_maturate DOUBLE DEFAULT 0, malattia DOUBLE DEFAULT 0, infortunio DOUBLE DEFAULT 0,
+ GG_malattia_anno DOUBLE DEFAULT 0, tredicesima_stampata DOUBLE DEFAULT 0, conguaglio_dat DOUBLE DEFAULT 0,
+ conguaglio_lav DOUBLE DEFAULT 0, ore_eff_u_sett DOUBLE DEFAULT 0,
+ tot_ore_mese DOUBLE DEFAULT 0, tot_giorni_mese DOUBLE DEFAULT 0, festivita DOUBLE DEFAULT 0, retr_lorda DOUBLE DEFAULT 0,
+ ritenute DOUBLE DEFAULT 0, ritenute_dat DOUBLE DEFAULT 0, retr_netta DOUBLE DEFAULT 0, nuovo_netto DOUBLE DEFAULT 0,
+ tredicesima DOUBLE DEFAULT 0, ferie_mat DOUBLE DEFAULT 0, ferie_god DOUBLE DEFAULT 0, conguaglio_mese_dat DOUBLE DEFAULT 0,
+ conguaglio_mese_lav DOUBLE DEFAULT 0, varie_esenticontributi DOUBLE DEFAULT 0, descr_varie_esenticontributi TEXT(255),
+ UNIQUE (l_id, mese));
 
 CREATE TABLE fogli_presenza_dettagli (l_id INTEGER, MESE DATETIME, anno INTEGER, cod_causale TEXT(5),
  G1 DOUBLE NOT NULL DEFAULT 0, G2 DOUBLE NOT NULL DEFAULT 0, G3 DOUBLE NOT NULL DEFAULT 0, G4 DOUBLE NOT NULL DEFAULT 0,

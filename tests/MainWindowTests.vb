@@ -27,10 +27,8 @@ Public Class MainWindowTests
         Aggiungi("lavoratore", "", "dl_id", dl_id, "COGNOME", "Neri", "NOME", "Lia", "assunto_il", New Date(2023, 1, 2), "ultimo_mese_calcolato", New Date(2023, 3, 1), "lun", 4, "mar", 4, "mer", 4, "gio", 4, "ven", 4,
                  "CALC_RETR_ORA", True, "pagabase", 7.5, "retribuzione_oraria", 7.5, "cod_contratto", "3", "cod_LIVELLO", 37)
         Aggiungi("lavoratore", "", "dl_id", dl_id, "COGNOME", "Verdi", "NOME", "Luca", "assunto_il", New Date(2023, 1, 2), "licenziato_il", New Date(2023, 5, 20), "ultimo_mese_calcolato", New Date(2023, 5, 1))
-        For Each mensile In {({"Gialli", 700, 4}), ({"Galli", 1200, 8})}
-            Aggiungi("lavoratore", "", "dl_id", dl_id, "COGNOME", mensile(0), "NOME", "Sara", "assunto_il", New Date(2023, 1, 2), "ultimo_mese_calcolato", New Date(2023, 4, 1), "lun", mensile(2), "mar", mensile(2), "mer", mensile(2), "gio", mensile(2), "ven", mensile(2),
-                     "CALC_RETR_ORA", False, "pagabase", mensile(1), "retribuzione_lorda", mensile(1), "cod_contratto", "3", "cod_LIVELLO", 37)
-        Next
+        AggiungiMensile(dl_id, "Gialli", 700, 4)
+        AggiungiMensile(dl_id, "Galli", 1200, 8)
         disconnetti()
         IO.File.Move(DATABASE_NAME, "c:/gestionecolf/obridex.mdb")
         Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\Microsoft\Windows\CurrentVersion\Internet Settings\Global Options\G", False)
@@ -39,6 +37,15 @@ Public Class MainWindowTests
         finestra.Show()
         database_avvio = DATABASE_NAME
         Return finestra
+    End Function
+
+    ''' <summary>
+    ''' Adds a worker Sara cognome of employer dl_id paid mensile a month for ore hours a day from
+    ''' Monday to Friday, hired on 2 January 2023 and calculated to April 2023; returns his l_id.
+    ''' </summary>
+    Friend Shared Function AggiungiMensile(ByVal dl_id As Object, ByVal cognome As String, ByVal mensile As Double, ByVal ore As Double) As Object
+        Return Aggiungi("lavoratore", "l_id", "dl_id", dl_id, "COGNOME", cognome, "NOME", "Sara", "assunto_il", New Date(2023, 1, 2), "ultimo_mese_calcolato", New Date(2023, 4, 1), "lun", ore, "mar", ore, "mer", ore, "gio", ore, "ven", ore,
+                        "CALC_RETR_ORA", False, "pagabase", mensile, "retribuzione_lorda", mensile, "cod_contratto", "3", "cod_LIVELLO", 37)
     End Function
 
     ''' <summary>

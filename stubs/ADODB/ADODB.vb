@@ -113,9 +113,16 @@ Namespace ADODB
         Friend Sub New(ByVal rs As Recordset)
             Me.rs = rs
         End Sub
+        ''' <summary>The field named Index, or the Index-th (from 0) when it is a number.</summary>
         Default Public ReadOnly Property Item(ByVal Index As Object) As Field
             Get
+                If TypeOf Index Is Integer Then Return New Field(rs, CInt(Index))
                 Return New Field(rs, rs.ColumnIndex(CStr(Index)))
+            End Get
+        End Property
+        Public ReadOnly Property Count As Integer
+            Get
+                Return rs.Columns.Count
             End Get
         End Property
     End Class
