@@ -206,8 +206,9 @@ Partial Module calcola_importi
         obridex.ferie_god.Text = Format(godute, "0.00")
         obridex.ferie_res.Text = Format(rendinumero(obridex.ferie_residue.Text) + maturate - godute, "0.00")
 
-        ' TFR: the month's pay (and the correction, when it counts for TFR) over 13.5.
-        Dim tfr_mese As Double = (lordo + If(obridex.includi_correzione.Checked, rendinumero(obridex.varie_esenticontributi.Text), 0)) / 13.5
+        ' TFR: the month's pay, the 13th month paid with it and the correction when it counts for
+        ' TFR, over 13.5.
+        Dim tfr_mese As Double = (lordo + If(tredicesima_in_cedolino(), rendinumero(obridex.tredicesima.Text), 0) + If(obridex.includi_correzione.Checked, rendinumero(obridex.varie_esenticontributi.Text), 0)) / 13.5
         obridex.tfr_mese.Text = Format(tfr_mese, "standard")
         obridex.tfr_mese_prec.Text = Format(rendinumero(obridex.tfr.Text) + rendinumero(obridex.tfr_rivalutazione.Text), "standard")
         obridex.tfr_anticipato_prec.Text = Format(rendinumero(obridex.tfr_anticipato.Text), "standard")
@@ -223,6 +224,13 @@ Partial Module calcola_importi
         aggiorna_correzione_a_retribuzione(0)
         obridex.nuovo_netto.Text = Format(rendinumero(obridex.retr_netta.Text) + rendinumero(obridex.varie_esenticontributi.Text) + rendinumero(obridex.tfr_anticipato_mese.Text), "standard")
     End Sub
+
+    ''' <summary>
+    ''' True when the payslip pays the 13th month: bottone13a shows "stampa tredicesima" or "solo 13a".
+    ''' </summary>
+    Public Function tredicesima_in_cedolino() As Boolean
+        Return obridex.bottone13a.Visible And (obridex.bottone13a.Text = "stampa tredicesima" Or obridex.bottone13a.Text = "solo 13a")
+    End Function
 
     ''' <summary>
     ''' The months the 13th month is owed for, this one included unless it is left out of the

@@ -36,7 +36,7 @@ Partial Module registrazione_cedolini
         If rivaluta AndAlso leggi_scrivi_coeff_rivalutazione(rivalutazione, coefficiente, modifica_vecchio, mese.Year, mese.Month) = 1 Then Return 0
         Dim nomefile As String = stampa.verifica_se_doc_esiste_gia(file_cedolino(mese), ".pdf")
         If nomefile = "" Then Return 0
-        Dim tredicesima_stampata As Boolean = obridex.bottone13a.Visible And (obridex.bottone13a.Text = "stampa tredicesima" Or obridex.bottone13a.Text = "solo 13a")
+        Dim tredicesima_stampata As Boolean = tredicesima_in_cedolino()
         stampa.stampa_cedolino(nomefile, "CEDOLINO PAGA")
 
         apri_con_parametri(TAB_lavoratore, "SELECT * FROM lavoratore WHERE l_id = ?", l_id)

@@ -26,7 +26,6 @@ Partial Module stampa
     ''' prints it alone, any other text leaves it out. Returns the net it prints.
     ''' </summary>
     Private Function cedolino(ByVal pdf As Object, ByVal titolo As String) As Double
-        Dim scelta As String = If(obridex.bottone13a.Visible, obridex.bottone13a.Text, "")
         Dim y As Double = 40
         Dim scrivi = Sub(testo As String, x As Double)
                          If pdf IsNot Nothing Then pdf.TextOut(testo, x, y)
@@ -58,7 +57,7 @@ Partial Module stampa
         carattere(10, False)
 
         Dim netto As Double = 0
-        If scelta <> "solo 13a" Then
+        If Not (obridex.bottone13a.Visible And obridex.bottone13a.Text = "solo 13a") Then
             Dim righe As Label()() = righe_causali()
             Dim ore_giorno()() As Double = {ore_A, ore_cm, ore_f, ore_g, ORE_I, ore_iR, ore_m, ore_mr, ore_SM, ore_p, ore_pr, ore_s, ore_Sn, ore_sf, ore_IN, ore_ls, ore_Sr, ore_CV, ore_on}
             Dim ore() As Double = {tot_ore_a, tot_ore_cm, tot_ore_f, tot_ore_g, tot_ore_i, tot_ore_iR, tot_ore_m, tot_ore_mr, tot_ore_SM, tot_ore_p, tot_ore_pr, tot_ore_s, tot_ore_Sn, tot_ore_sf, tot_ore_IN, tot_ore_ls, tot_ore_Sr, tot_ore_cv, tot_ore_on}
@@ -78,7 +77,7 @@ Partial Module stampa
             If rendinumero(obridex.tfr_anticipato_mese.Text) <> 0 Then voce("anticipo TFR", "", rendinumero(obridex.tfr_anticipato_mese.Text))
             netto += rendinumero(obridex.tfr_anticipato_mese.Text)
         End If
-        If scelta = "stampa tredicesima" Or scelta = "solo 13a" Then
+        If tredicesima_in_cedolino() Then
             voce("tredicesima mensilità", mesi_per_tredicesima() & " mesi", rendinumero(obridex.tredicesima.Text))
             netto += rendinumero(obridex.tredicesima.Text)
         End If
