@@ -279,6 +279,8 @@ Partial Public Class info
         End If
 
         Dim indennita_vitto_alloggio_arrotondata_perfetta_per_reg_indennita_ore As Object
+        ' pdf_indennita is this worker's only after this call.
+        carica_valori_per_pdf()
 
         ' Only the exact text "0" takes the zero branch. Any other text goes to the division, so
         ' tot_ore must be nonzero there.

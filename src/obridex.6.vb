@@ -355,4 +355,19 @@ Partial Public Class obridex
             ripristina_al_cedolino(CDate("01/" & ripristina_cedolino.SelectedItem))
         End If
     End Sub
+
+    ''' <summary>
+    ''' The letters of the STAMPE page, for the selected worker, into his archive folder LETTERE.
+    ''' </summary>
+    Private Sub lettere_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles arbutton_6.Click, arbutton_7.Click, arbutton_2.Click, arbutton_3.Click, arbutton_1.Click, arbutton_13.Click
+        If TreeView1.SelectedNode Is Nothing OrElse TreeView1.SelectedNode.Level <> 2 Then Exit Sub
+        Dim al_lavoratore As Func(Of String) = AddressOf DOC_OK_rendi_testo_destinatario
+        Dim alla_pubblica_sicurezza As Func(Of String) = AddressOf DOC_OK_rendi_testo_destinatario_aut_pub_sicurezza_raccomandata
+        If sender Is arbutton_6 Then DOC_OK_STAMPA_LETTERA_ASSUNZIONE()
+        If sender Is arbutton_7 Then DOC_OK_STAMPA_LETTERA("LETTERA_LICENZIAMENTO", al_lavoratore, "Lettera di licenziamento.", AddressOf DOC_OK_rendi_testo_lettera_di_licenziamento)
+        If sender Is arbutton_2 Then DOC_OK_STAMPA_LETTERA("INIZIO_OSPITALITA", alla_pubblica_sicurezza, "Comunicazione di inizio ospitalità.", AddressOf DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari)
+        If sender Is arbutton_3 Then DOC_OK_STAMPA_LETTERA("FINE_OSPITALITA", alla_pubblica_sicurezza, "Comunicazione di fine ospitalità.", AddressOf DOC_OK_rendi_testo_fine_ospitalita_extracomunitari)
+        If sender Is arbutton_1 Then DOC_OK_STAMPA_LETTERA("NULLA_A_PRETENDERE", Function() "", "Dichiarazione di nulla a pretendere.", AddressOf DOC_OK_rendi_testo_nulla_a_pretendere)
+        If sender Is arbutton_13 Then DOC_OK_STAMPA_LETTERA("LETTERA", al_lavoratore, "", Function() "")
+    End Sub
 End Class

@@ -479,7 +479,7 @@ uscita:
         If obridex.CALC_RETR_ORA.Checked = True Then
             DOC_OK_rendi_testo_lettera_assunzione = DOC_OK_rendi_testo_lettera_assunzione & " base oraria LORDA DI € " & pdf_retribuzione_oraria
         Else
-            DOC_OK_rendi_testo_lettera_assunzione = DOC_OK_rendi_testo_lettera_assunzione & "  base mensile LORDA DI € " & pdf_retribuzione_oraria
+            DOC_OK_rendi_testo_lettera_assunzione = DOC_OK_rendi_testo_lettera_assunzione & "  base mensile LORDA DI € " & pdf_retribuzione
 
         End If
 

@@ -20,4 +20,68 @@ Partial Module stampa
         Loop
         Return percorso_locale(base & "_" & numero & ext)
     End Function
+
+    ''' <summary>
+    ''' The pay amounts of the selected worker the letters print, as text in the program's number
+    ''' format: hourly and monthly pay, minimum, scatti, superminimi, allowances, bonus, sundries.
+    ''' </summary>
+    Public Sub carica_valori_per_pdf()
+        Dim importo = Function(casella As TextBox) Format(rendinumero(casella.Text), "standard")
+        pdf_retribuzione_oraria = importo(obridex.retribuzione_oraria)
+        pdf_retribuzione = importo(obridex.retribuzione_lorda)
+        pdf_paga_base = importo(obridex.paga_base)
+        pdf_valore_scatto = importo(obridex.bonus_scatti)
+        pdf_super_minimo_NON_assorbibile = importo(obridex.super_minimo_NON_assorbibile)
+        pdf_super_minimo = importo(obridex.super_minimo)
+        pdf_indennita = importo(obridex.indennita)
+        pdf_indennita_ART_34 = importo(obridex.indennità_art34)
+        pdf_premio = importo(obridex.premio)
+        pdf_varie = importo(obridex.varie)
+    End Sub
+
+    ''' <summary>
+    ''' Writes a letter of the selected worker into his archive folder LETTERE as nome, the way the
+    ''' hiring letter is written (a Word .doc when Word is there, else .rtf), and opens it: the
+    ''' employer's header and tax code, the addressee block, "OGGETTO: " and oggetto when there is
+    ''' one, and the body. Nothing is written when the user gives up the file name.
+    ''' </summary>
+    Public Function DOC_OK_STAMPA_LETTERA(ByVal nome As String, ByVal destinatario As Func(Of String), ByVal oggetto As String, ByVal corpo As Func(Of String)) As Integer
+        DOC_OK_STAMPA_LETTERA = 0
+        Dim esiste As Integer = verifica_se_esiste_word_installato()
+        Dim nomedoc As String = verifica_se_doc_esiste_gia(archivio_dir & obridex.TreeView1.SelectedNode.ToolTipText & "\LETTERE\" & nome, If(esiste = 1, ".doc", ".rtf"))
+        If nomedoc = "" Then Exit Function
+        System.Threading.Thread.CurrentThread.CurrentCulture = System.Globalization.CultureInfo.CreateSpecificCulture("it-it")
+        Dim parti As New List(Of Tuple(Of String, Font)) From {
+            Tuple.Create(DOC_OK_rendi_testo_intestazione_sinistra(), New Font("Calibri", 12, FontStyle.Bold)),
+            Tuple.Create("cod. fisc. : " & UCase(obridex.codfisc_datore.Text) & vbNewLine & vbNewLine & vbNewLine, New Font("Calibri", 8, FontStyle.Bold)),
+            Tuple.Create(destinatario() & vbNewLine & vbNewLine, New Font("Calibri", 11, FontStyle.Regular)),
+            Tuple.Create(If(oggetto = "", "", "OGGETTO: " & oggetto & vbNewLine & vbNewLine), New Font("Calibri", 12, FontStyle.Bold)),
+            Tuple.Create(corpo(), New Font("Calibri", 11, FontStyle.Regular))}
+        Try
+            If esiste = 1 Then
+                Dim word As New Microsoft.Office.Interop.Word.Application
+                word.Visible = True
+                word.Documents.Add()
+                For Each parte In parti
+                    word.Selection.Font.Size = parte.Item2.Size
+                    word.Selection.Font.Bold = parte.Item2.Bold
+                    word.Selection.TypeText(parte.Item1)
+                Next
+                word.ActiveDocument.SaveAs(nomedoc)
+            Else
+                obridex.RichTextBox1.Clear()
+                For Each parte In parti
+                    Dim inizio As Integer = obridex.RichTextBox1.TextLength
+                    obridex.RichTextBox1.AppendText(parte.Item1)
+                    obridex.RichTextBox1.Select(inizio, obridex.RichTextBox1.TextLength - inizio)
+                    obridex.RichTextBox1.SelectionFont = parte.Item2
+                Next
+                obridex.RichTextBox1.Select(0, 0)
+                System.IO.File.WriteAllText(nomedoc, obridex.RichTextBox1.Rtf)
+                ExecuteFile(nomedoc)
+            End If
+        Catch
+            MsgBox("NON RIESCO A SALVARE IL DOCUMENTO CREATO!!")
+        End Try
+    End Function
 End Module

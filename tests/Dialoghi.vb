@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Answers the modal dialogs the program opens during a test, in order: a queued text that is a
 ''' button's caption clicks that button, an input box gets the next queued text, a message box
-''' the next queued "SI"/"NO" (else No, or OK when it has no No); "Cancel" cancels any other dialog.
+''' the next queued "SI"/"NO"/"Cancel" (else No, or OK when it has no No); "Cancel" cancels any other dialog.
 ''' The texts the dialogs showed are kept in Messaggi.
 ''' </summary>
 Module Dialoghi
@@ -32,8 +32,8 @@ Module Dialoghi
             If testo IsNot Nothing Then
                 Messaggi.Add(testo.GetValue(finestra))
                 Dim no As Boolean = Controlli(finestra).Any(Function(c) c.Text = "No")
-                If risposte.Count > 0 AndAlso (risposte.Peek() = "SI" Or risposte.Peek() = "NO") Then
-                    finestra.DialogResult = If(risposte.Dequeue() = "SI", DialogResult.Yes, DialogResult.No)
+                If risposte.Count > 0 AndAlso {"SI", "NO", "Cancel"}.Contains(risposte.Peek()) Then
+                    finestra.DialogResult = {DialogResult.Yes, DialogResult.No, DialogResult.Cancel}(Array.IndexOf({"SI", "NO", "Cancel"}, risposte.Dequeue()))
                 Else
                     finestra.DialogResult = If(no, DialogResult.No, DialogResult.OK)
                 End If
