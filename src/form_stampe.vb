@@ -135,4 +135,49 @@ Public Class form_stampe
         rispondi_a_domanda_se_spalmare_ferie = -1
         obridex.tabella.Visible = True
     End Sub
+
+    ''' <summary>
+    ''' Every employer, then every worker: a line of column names before each of the two, then
+    ''' one line of values per record.
+    ''' </summary>
+    Private Function anagrafiche() As List(Of Object())
+        Dim righe As New List(Of Object())
+        For Each tabella As String In {"Datoredilavoro", "lavoratore"}
+            TABSET_edit.Open("SELECT * FROM " & tabella)
+            righe.Add(Enumerable.Range(0, TABSET_edit.Fields.Count).Select(Function(c) CObj(TABSET_edit.Fields(c).Name)).ToArray())
+            Do While Not TABSET_edit.EOF
+                righe.Add(Enumerable.Range(0, TABSET_edit.Fields.Count).Select(Function(c) If(IsDBNull(TABSET_edit.Fields(c).Value), "", TABSET_edit.Fields(c).Value)).ToArray())
+                TABSET_edit.MoveNext()
+            Loop
+            TABSET_edit.Close()
+        Next
+        Return righe
+    End Function
+
+    ''' <summary>The employers and workers into an Excel sheet the user names.</summary>
+    Private Sub Button4_Click(sender As Object, e As EventArgs)
+        Dim nomefile As String = InputBox("file in cui esportare le anagrafiche:", "ESPORTA SU EXCEL", archivio_dir & "anagrafiche.xls")
+        If nomefile = "" Then Exit Sub
+        Dim xls As Object = CreateObject("Excel.Application")
+        xls.DisplayAlerts = False
+        Dim cartella As Object = xls.Workbooks.Add()
+        Dim righe As List(Of Object()) = anagrafiche()
+        For riga As Integer = 0 To righe.Count - 1
+            For colonna As Integer = 0 To righe(riga).Length - 1
+                cartella.Worksheets(1).Cells(riga + 1, colonna + 1).Value = If(TypeOf righe(riga)(colonna) Is Date, Format(righe(riga)(colonna), "dd/MM/yyyy"), righe(riga)(colonna))
+            Next
+        Next
+        cartella.SaveAs(percorso_locale(nomefile), 56)
+        cartella.Close()
+        xls.Quit()
+        ExecuteFile(percorso_locale(nomefile))
+    End Sub
+
+    ''' <summary>The employers and workers into a text file the user names, fields split by ";".</summary>
+    Private Sub Button5_Click(sender As Object, e As EventArgs)
+        Dim nomefile As String = InputBox("file in cui esportare le anagrafiche:", "ESPORTA SU FILE DI TESTO", archivio_dir & "anagrafiche.txt")
+        If nomefile = "" Then Exit Sub
+        IO.File.WriteAllLines(percorso_locale(nomefile), anagrafiche().Select(Function(riga) String.Join(";", riga.Select(Function(valore) If(TypeOf valore Is Date, Format(valore, "dd/MM/yyyy"), CStr(valore))))))
+        ExecuteFile(percorso_locale(nomefile))
+    End Sub
 End Class

@@ -194,7 +194,7 @@ Partial Public Class obridex
         Me.command5.TabIndex = 7
         Me.command5.Text = "STAMPA MODULO LD09 - DENUNCIA DI RAPPORTO DI LAVORO DOMESTICO INPS"
         Me.command5.UseVisualStyleBackColor = False
-        Me.command5.Visible = False
+        Me.command5.Visible = True
         Me.command9.BackColor = System.Drawing.SystemColors.ActiveCaption
         Me.command9.FlatStyle = System.Windows.Forms.FlatStyle.Popup
         Me.command9.Location = New System.Drawing.Point(26, 50)

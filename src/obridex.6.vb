@@ -370,4 +370,28 @@ Partial Public Class obridex
         If sender Is arbutton_1 Then DOC_OK_STAMPA_LETTERA("NULLA_A_PRETENDERE", Function() "", "Dichiarazione di nulla a pretendere.", AddressOf DOC_OK_rendi_testo_nulla_a_pretendere)
         If sender Is arbutton_13 Then DOC_OK_STAMPA_LETTERA("LETTERA", al_lavoratore, "", Function() "")
     End Sub
+
+    ''' <summary>
+    ''' The statements of the STAMPE page for the selected worker and a year asked to the user,
+    ''' opened once written; the LD09 form.
+    ''' </summary>
+    Private Sub prospetti_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles arbutton_4.Click, arbutton_5.Click, arbutton_11.Click, command5.Click
+        If TreeView1.SelectedNode Is Nothing OrElse TreeView1.SelectedNode.Level <> 2 Then Exit Sub
+        If sender Is command5 Then
+            Using modulo As New Stampa_ld09
+                modulo.ShowDialog()
+            End Using
+            Exit Sub
+        End If
+        Dim anno As Integer = chiedi_anno()
+        If anno = 0 Then Exit Sub
+        Dim nomefile As String = If(sender Is arbutton_4, stampa_CUD(anno), If(sender Is arbutton_5, stampa_contributi_trimestrali(anno), stampa_contributi_DEDUCIBILI(anno)))
+        If nomefile <> "" Then ExecuteFile(nomefile)
+    End Sub
+
+    Private Sub ARBUTTON3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ARBUTTON3.Click
+        Using finestra As New form_stampe
+            finestra.ShowDialog()
+        End Using
+    End Sub
 End Class

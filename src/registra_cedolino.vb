@@ -45,9 +45,10 @@ Partial Module registrazione_cedolini
         copia_campi_comuni(TAB_lavoratore, TABSET_edit)
         TABSET_edit!l_id = l_id
         TABSET_edit!mese = mese
-        For Each campo As String In {"tot_ore_mese", "tot_giorni_mese", "festivita", "retr_lorda", "ritenute", "ritenute_dat", "retr_netta", "nuovo_netto", "tredicesima", "ferie_mat", "ferie_god", "tfr_mese", "tfr_anticipato_mese", "conguaglio_mese_dat", "conguaglio_mese_lav", "varie_esenticontributi"}
+        For Each campo As String In {"tot_ore_mese", "tot_giorni_mese", "festivita", "retr_lorda", "ritenute", "ritenute_dat", "retr_netta", "nuovo_netto", "ferie_mat", "ferie_god", "tfr_mese", "tfr_anticipato_mese", "conguaglio_mese_dat", "conguaglio_mese_lav", "varie_esenticontributi"}
             TABSET_edit.Fields(campo).Value = rendinumero(obridex.Controls.Find(campo, True)(0).Text)
         Next
+        TABSET_edit!tredicesima = If(tredicesima_stampata, rendinumero(obridex.tredicesima.Text), 0)
         TABSET_edit!descr_varie_esenticontributi = obridex.descr_varie_esenticontributi.Text
         TABSET_edit!includi_mese_in_calcolo_competenze = includi_mese_in_calcolo_competenze
         TABSET_edit!rispondi_a_domanda_se_spalmare_ferie = rispondi_a_domanda_se_spalmare_ferie
@@ -108,8 +109,8 @@ Partial Module registrazione_cedolini
             TABSET_edit.Close()
         Next
 
-        ' The month's weeks: quarter, paid hours, employer's and worker's contributions; the first
-        ' week also takes the adjustment of the week begun in the month before.
+        ' The month's weeks: quarter, paid hours, employer's and worker's contributions, the first
+        ' week with the adjustment of the week begun in the month before; the month's cassa colf.
         Dim trimestri(6) As Object
         associa_trimestri_a_settimane(Format(mese, "MM/yyyy"), trimestri(1), trimestri(2), trimestri(3), trimestri(4), trimestri(5), trimestri(6))
         apri_con_parametri(TABSET_edit, "SELECT * FROM contributi_trimestrali WHERE l_id = ? AND anno = ? AND mese = ?", l_id, mese.Year, mese.Month)
@@ -117,6 +118,8 @@ Partial Module registrazione_cedolini
         TABSET_edit!l_id = l_id
         TABSET_edit!anno = mese.Year
         TABSET_edit!mese = mese.Month
+        TABSET_edit!dat1_caf = Enumerable.Range(1, 6).Sum(Function(w) CALCOLA_RITENUTE_cassa(0, 1, ORE_SETTIMANA(w), 1, 0, 0))
+        TABSET_edit!lav1_caf = Enumerable.Range(1, 6).Sum(Function(w) CALCOLA_RITENUTE_cassa(0, 1, ORE_SETTIMANA(w), 0, 0, 0))
         For settimana As Integer = 1 To 6
             TABSET_edit.Fields("TRIMS" & settimana).Value = trimestri(settimana)
             TABSET_edit.Fields("S" & settimana).Value = ORE_SETTIMANA(settimana)

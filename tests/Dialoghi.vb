@@ -25,7 +25,8 @@ Module Dialoghi
             Dim bottone = Controlli(finestra).OfType(Of Button)().FirstOrDefault(Function(b) risposte.Count > 0 AndAlso b.Text = risposte.Peek())
             If bottone IsNot Nothing Then
                 risposte.Dequeue()
-                bottone.PerformClick()
+                ' Clicked from the dialog's own message loop, so that the dialogs the click opens get their answers too.
+                finestra.BeginInvoke(New Action(AddressOf bottone.PerformClick))
                 Continue For
             End If
             Dim testo = finestra.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)

@@ -3,14 +3,14 @@ Imports iTextSharp.text.pdf
 Public Class RegistrationTests
 
     ''' <summary>A new worker (700 a month, 20 hours a week, calculated to April 2023) on his CEDOLINO page.</summary>
-    Private Shared Function Nuovo(ByVal cognome As String) As obridex
+    Friend Shared Function Nuovo(ByVal cognome As String) As obridex
         Dim finestra = MainWindowTests.Avvio()
         finestra.tabella.SelectedTab = finestra.TabPage4
         ricarica_albero_e_seleziona(2, MainWindowTests.AggiungiMensile(finestra.TreeView1.Nodes(0).Nodes(0).ToolTipText, cognome, 700, 4))
         Return finestra
     End Function
 
-    Private Shared Function Leggi(ByVal sql As String, ByVal ParamArray valori() As Object) As Object
+    Friend Shared Function Leggi(ByVal sql As String, ByVal ParamArray valori() As Object) As Object
         apri_con_parametri(TABSET_edit, sql, valori)
         Leggi = If(TABSET_edit.EOF, Nothing, TABSET_edit.Fields(0).Value)
         TABSET_edit.Close()
@@ -20,10 +20,16 @@ Public Class RegistrationTests
         Return Val(finestra.TreeView1.SelectedNode.ToolTipText)
     End Function
 
+    ''' <summary>The texts the first page of the PDF file shows, in the order they are written.</summary>
+    Friend Shared Function TestiPdf(ByVal file As String) As List(Of String)
+        Dim contenuto As String = Text.Encoding.GetEncoding(1252).GetString(New PdfReader(file).GetPageContent(1))
+        Return Text.RegularExpressions.Regex.Matches(contenuto, "\(((?:\\.|[^\\)])*)\)\s*Tj").Cast(Of Text.RegularExpressions.Match)().Select(
+            Function(m) Text.RegularExpressions.Regex.Replace(m.Groups(1).Value, "\\([0-7]{3}|.)", Function(c) If(c.Groups(1).Value.Length = 3, ChrW(Convert.ToInt32(c.Groups(1).Value, 8)).ToString(), c.Groups(1).Value))).ToList()
+    End Function
+
     ''' <summary>The amount the payslip in file prints beside "NETTO A PAGARE".</summary>
     Private Shared Function NettoStampato(ByVal file As String) As Double
-        Dim contenuto As String = Text.Encoding.GetEncoding(1252).GetString(New PdfReader(file).GetPageContent(1))
-        Dim testi = Text.RegularExpressions.Regex.Matches(contenuto, "\((.*?)\)\s*Tj").Cast(Of Text.RegularExpressions.Match)().Select(Function(m) m.Groups(1).Value).ToList()
+        Dim testi = TestiPdf(file)
         Return rendinumero(testi(testi.IndexOf("NETTO A PAGARE") + 2))
     End Function
 
