@@ -87,15 +87,13 @@ Namespace Microsoft.Office.Interop.Excel
             Me.Cella = cella
         End Sub
 
-        ''' <summary>A number, or text (a leading apostrophe marks text and is not kept).</summary>
-        Public Property Value As Object
-            Get
-                If Cella.CellType = CellType.Numeric Then Return Cella.NumericCellValue
-                Return Cella.StringCellValue
-            End Get
+        ''' <summary>A number, a truth value, or text (a leading apostrophe marks text and is not kept).</summary>
+        Public WriteOnly Property Value As Object
             Set(ByVal valore As Object)
                 If TypeOf valore Is String Then
                     Cella.SetCellValue(CStr(valore).TrimStart("'"c))
+                ElseIf TypeOf valore Is Boolean Then
+                    Cella.SetCellValue(CBool(valore))
                 Else
                     Cella.SetCellValue(CDbl(valore))
                 End If
@@ -106,15 +104,7 @@ Namespace Microsoft.Office.Interop.Excel
         Public ReadOnly Property Font As New Font(Me)
 
         ''' <summary>xlLeft -4131, xlCenter -4108, xlRight -4152, xlGeneral 1.</summary>
-        Public Property HorizontalAlignment As Object
-            Get
-                Select Case Cella.CellStyle.Alignment
-                    Case NPOI.SS.UserModel.HorizontalAlignment.Left : Return -4131
-                    Case NPOI.SS.UserModel.HorizontalAlignment.Center : Return -4108
-                    Case NPOI.SS.UserModel.HorizontalAlignment.Right : Return -4152
-                End Select
-                Return 1
-            End Get
+        Public WriteOnly Property HorizontalAlignment As Object
             Set(ByVal valore As Object)
                 Select Case CInt(valore)
                     Case -4131 : Stile.Alignment = NPOI.SS.UserModel.HorizontalAlignment.Left
@@ -186,10 +176,7 @@ Namespace Microsoft.Office.Interop.Excel
             End Set
         End Property
 
-        Public Property Bold As Boolean
-            Get
-                Return Carattere.IsBold
-            End Get
+        Public WriteOnly Property Bold As Boolean
             Set(ByVal valore As Boolean)
                 Carattere.IsBold = valore
             End Set
