@@ -895,4 +895,32 @@ Function aggiungi_livelli_e_contratti()
 
 End Function
 
+''' <summary>
+''' Brings the tables of the open database up to those of the program: the columns, tables and
+''' corrections of creacampi, with the contract levels it empties put back; contract '6' and its
+''' levels when missing; the ISTAT revaluation coefficients; the monthly pay of the workers paid
+''' by components; the January 2023 correction, once. Running it again changes nothing.
+''' </summary>
+Sub aggiorna_tabelle()
+    Dim livelli As New List(Of Object())
+    TABSET_edit.Open("SELECT * FROM cod_livelli")
+    Do While Not TABSET_edit.EOF
+        livelli.Add({TABSET_edit!cod_contratto, TABSET_edit!cod_livello, TABSET_edit!livello, TABSET_edit!retribuzione_mensile, TABSET_edit!retribuzione_oraria, TABSET_edit!start_date, TABSET_edit!end_date,
+                     TABSET_edit!indennità_colazione, TABSET_edit!indennità_pranzo, TABSET_edit!indennità_cena, TABSET_edit!indennità_alloggio, TABSET_edit!indennità_art34_c3, TABSET_edit!indennità_art34_c4, TABSET_edit!indennità_art34_c7})
+        TABSET_edit.MoveNext()
+    Loop
+    TABSET_edit.Close()
+    creacampi()
+    For Each l In livelli.Select(Function(riga) riga.Select(Function(valore) If(IsDBNull(valore), Nothing, valore)).ToArray())
+        aggiungi_record_in_cod_livelli(l(0), l(1), l(2), l(3), l(4), l(5), l(6), l(7), l(8), l(9), l(10), l(11), l(12), l(13))
+    Next
+    TABSET_edit.Open("SELECT * FROM cod_contratti WHERE cod_contratto = '6'")
+    Dim manca_contratto_6 As Boolean = TABSET_edit.EOF
+    TABSET_edit.Close()
+    If manca_contratto_6 Then aggiungi_livelli_e_contratti()
+    aggiorna_rivalutazioni_ISTAT()
+    reset_valori_retributivi()
+    AGGIORNA_RIVALUTZIONE_GENNAIO_23()
+End Sub
+
 End Module

@@ -377,22 +377,30 @@ Partial Module MODULO1
     End Sub
 
     ''' <summary>
-    ''' Opens the chosen database once before work starts and closes it again; connetti then opens
-    ''' it for the session.
+    ''' Opens the chosen database once before work starts, brings its tables up to date the first
+    ''' time, and closes it again; connetti then opens it for the session.
     ''' </summary>
     Sub apridb(ByVal percorso As String)
         connetti(percorso)
+        ' The tables are brought up to date once for each database: the last step of the upgrade
+        ' leaves the column CORREZIONI in CONFIG_INI.
+        TABSET_edit.Open("SELECT * FROM CONFIG_INI")
+        Dim aggiornato As Boolean = Enumerable.Range(0, TABSET_edit.Fields.Count).Any(Function(i) LCase(TABSET_edit.Fields(i).Name) = "correzioni")
+        TABSET_edit.Close()
+        If Not aggiornato Then aggiorna_tabelle()
         disconnetti()
     End Sub
 
     ''' <summary>
     ''' Copies the database in use beside itself as "<database>_<yyyy><m><d>.BAK", the naming of
-    ''' compattaDB, replacing the copy of the same day. Without a database there is nothing to copy.
+    ''' compattaDB, replacing the copy of the same day, and returns its name; without a database
+    ''' there is nothing to copy and "" is returned.
     ''' </summary>
-    Sub fai_backup_db()
-        If DATABASE_NAME = "" Then Exit Sub
-        FileCopy(DATABASE_NAME, DATABASE_NAME & "_" & Year(Now()) & Month(Now()) & Format(DateAndTime.Day(Now()), "") & ".BAK")
-    End Sub
+    Function fai_backup_db() As String
+        If DATABASE_NAME = "" Then Return ""
+        fai_backup_db = DATABASE_NAME & "_" & Year(Now()) & Month(Now()) & Format(DateAndTime.Day(Now()), "") & ".BAK"
+        FileCopy(DATABASE_NAME, fai_backup_db)
+    End Function
 
     ''' <summary>
     ''' Any value to a Double: text as the program writes numbers (thousands separator

@@ -394,4 +394,21 @@ Partial Public Class obridex
             finestra.ShowDialog()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' A dated copy of the database, then its compaction; the message tells where the copy is.
+    ''' </summary>
+    Private Sub ARButton_8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ARButton_8.Click
+        Dim copia As String = fai_backup_db()
+        If compattaDB(DATABASE_NAME) = 0 Then
+            MsgBox("Copia della base dati salvata in " & copia & vbNewLine & "Base dati compattata.", MsgBoxStyle.Information, "Backup")
+        Else
+            MsgBox("Copia della base dati salvata in " & copia & vbNewLine & "Impossibile compattare la base dati.", MsgBoxStyle.Exclamation, "Backup")
+        End If
+    End Sub
+
+    Private Sub controllatabelle_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles controllatabelle.Click
+        aggiorna_tabelle()
+        MsgBox("Tabelle contrattuali controllate e aggiornate.", MsgBoxStyle.Information)
+    End Sub
 End Class

@@ -74,15 +74,4 @@ Public Class DataLayerTests
         Assert.Equal("C:\ARCHIVIO\", sola_lettura!archive_dir)
         Assert.Throws(Of COMException)(Sub() sola_lettura!archive_dir = "x")
     End Sub
-
-    <Fact>
-    Public Sub CompactionKeepsTheDataAndLeavesABackup()
-        Dim percorso = NuovoDatabase()
-        Aggiungi("Datoredilavoro", "", "cognome", "Rossi")
-        Assert.Equal(0, compattaDB(percorso))
-        Assert.True(IO.File.Exists(percorso & "_" & Year(Now) & Month(Now) & Now.Day & ".BAK"))
-        TAB_DATORE.Open("SELECT * FROM Datoredilavoro")
-        Assert.Equal("Rossi", TAB_DATORE.Fields("cognome").Value)
-        TAB_DATORE.Close()
-    End Sub
 End Class

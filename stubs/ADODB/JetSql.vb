@@ -44,6 +44,9 @@ Namespace ADODB
             sql = Regex.Replace(sql, "^(CREATE\s+TABLE\s+\w+)$", "$1 (jet_id INTEGER PRIMARY KEY)", o)
             ' Index names are per table in Jet and per database in SQLite.
             sql = Regex.Replace(sql, "^CREATE\s+UNIQUE\s+INDEX\s+(\w+)\s+ON\s+(\w+)\s*(\([^)]*\))\s*WITH\s+PRIMARY$", "CREATE UNIQUE INDEX [$1_$2] ON [$2] $3", o)
+            ' Jet names the columns of a one-table UPDATE with their table, SQLite without.
+            Dim u = Regex.Match(sql, "^UPDATE\s+\[?(\w+)\]?\s+SET\b", o)
+            If u.Success Then sql = Regex.Replace(sql, "\[?\b" & u.Groups(1).Value & "\]?\.", "", o)
             Dim j = Regex.Match(sql, "^UPDATE\s+(\w+)\s+INNER\s+JOIN\s+(\w+)\s+ON\s+(.+?)\s+SET\s+(.+?)(?:\s+WHERE\s+(.+))?$", o)
             If j.Success Then
                 ' UPDATE a INNER JOIN b ON c SET b.x = ... WHERE w  ->  UPDATE b SET x = ... FROM a WHERE (c) AND (w)

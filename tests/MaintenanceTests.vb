@@ -1,0 +1,50 @@
+Public Class MaintenanceTests
+
+    Private Shared ReadOnly tabelle() As String = {"Datoredilavoro", "lavoratore", "fogli_presenza", "cod_contratti", "cod_livelli", "CAUSALI_ORARIE", "tabella_rivalutazioni_istat"}
+
+    Private Shared Function Righe() As Integer()
+        Return tabelle.Select(Function(tabella) CInt(RegistrationTests.Leggi("SELECT COUNT(*) FROM " & tabella))).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub OpeningATemplateDatabaseUpgradesItOnceKeepingItsRows()
+        Dim percorso = NuovoDatabase()
+        Aggiungi("Datoredilavoro", "", "cognome", "Rossi")
+        Dim livelli As Integer = RegistrationTests.Leggi("SELECT COUNT(*) FROM cod_livelli")
+        apridb(percorso)
+        connetti(percorso)
+        Assert.Equal(9.974576, RegistrationTests.Leggi("SELECT rivalutazione_ISTAT FROM tabella_rivalutazioni_istat WHERE anno_rivalutazione = 2022 AND mese_rivalutazione = 12"))
+        Assert.Equal(2, CInt(RegistrationTests.Leggi("SELECT COUNT(*) FROM cod_livelli WHERE cod_contratto = '6'")))
+        Assert.Equal(livelli + 2, CInt(RegistrationTests.Leggi("SELECT COUNT(*) FROM cod_livelli")))
+        Assert.Equal("Rossi", RegistrationTests.Leggi("SELECT cognome FROM Datoredilavoro"))
+    End Sub
+
+    <Fact>
+    Public Sub CheckingTheContractTablesAgainChangesNoRowCount()
+        Dim finestra = MainWindowTests.Seleziona("Bianchi")
+        Dim prima() As Integer = Righe()
+        Rispondi()
+        finestra.controllatabelle.PerformClick()
+        Assert.Equal(prima, Righe())
+    End Sub
+
+    <Fact>
+    Public Sub BackupLeavesADatedCopyAndKeepsEveryEmployerAndWorker()
+        Dim finestra = MainWindowTests.Avvio()
+        Dim prima() As Integer = Righe()
+        Dim copia As String = DATABASE_NAME & "_" & Year(Now) & Month(Now) & Now.Day & ".BAK"
+        Rispondi()
+        finestra.ARButton_8.PerformClick()
+        Assert.True(IO.File.Exists(percorso_locale(copia)))
+        Assert.Contains(Messaggi, Function(m) m.Contains(copia) And m.Contains("compattata"))
+        Assert.Equal(prima, Righe())
+    End Sub
+
+    <Fact>
+    Public Sub ACoefficientTheUserConfirmsIsStored()
+        NuovoDatabase()
+        Rispondi("3,5")
+        Assert.Equal(0, leggi_scrivi_coeff_rivalutazione(0, 0, 0, 2030, 6))
+        Assert.Equal(3.5, RegistrationTests.Leggi("SELECT rivalutazione_ISTAT FROM tabella_rivalutazioni_istat WHERE anno_rivalutazione = 2030 AND mese_rivalutazione = 6"))
+    End Sub
+End Class
