@@ -33,7 +33,7 @@ Public Class download_iperiusremote
             ServicePointManager.SecurityProtocol = ServicePointManager.SecurityProtocol Or CType(3072, SecurityProtocolType)
             ' Runs asynchronously, so the Catch only sees failures to start. Network errors end up
             ' in DownloadFileCompleted.
-            Downloader.DownloadFileAsync(New Uri("https://www.vendor-downloads.example/supremo.exe"), System.Windows.Forms.Application.StartupPath & "\supremo.exe")
+            Downloader.DownloadFileAsync(New Uri("https://www.vendor-downloads.example/supremo.exe"), percorso_locale(System.Windows.Forms.Application.StartupPath & "\supremo.exe"))
         Catch ex As Exception
 
 

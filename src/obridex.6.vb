@@ -411,4 +411,21 @@ Partial Public Class obridex
         aggiorna_tabelle()
         MsgBox("Tabelle contrattuali controllate e aggiornate.", MsgBoxStyle.Information)
     End Sub
+
+    Private Sub ARButton_14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ARButton_14.Click
+        controlla_aggiornamenti(0)
+    End Sub
+
+    ''' <summary>
+    ''' Remote assistance: the program beside this one, downloaded first when it is not there.
+    ''' </summary>
+    Private Sub HELP_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HELP.Click
+        Dim assistenza As String = percorso_locale(Application.StartupPath & "\supremo.exe")
+        If Not IO.File.Exists(assistenza) Then
+            Using scaricamento As New download_iperiusremote
+                scaricamento.ShowDialog()
+            End Using
+        End If
+        If IO.File.Exists(assistenza) Then ExecuteFile(assistenza)
+    End Sub
 End Class

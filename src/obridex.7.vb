@@ -24,13 +24,13 @@ dd_mm_yyyy:
         Dim reader As StreamReader
 
 
-        If File.Exists(Application.StartupPath + "\Updater.exe") = True Then
+        If File.Exists(percorso_locale(Application.StartupPath + "\Updater.exe")) = True Then
 
             Dim consenti_aggiornamento As Boolean
 
             consenti_aggiornamento = False
-            If File.Exists(Application.StartupPath + "\obridex1.exe") = True Then
-                File.Delete(Application.StartupPath + "\obridex1.exe")
+            If File.Exists(percorso_locale(Application.StartupPath + "\obridex1.exe")) = True Then
+                File.Delete(percorso_locale(Application.StartupPath + "\obridex1.exe"))
             End If
             Try
                 Select Case "GARRAREN"
@@ -156,7 +156,7 @@ dd_mm_yyyy:
 
 
                 If installa_jet = 1 Then
-                    If File.Exists(Application.StartupPath + "\Updater.exe") = True Then
+                    If File.Exists(percorso_locale(Application.StartupPath + "\Updater.exe")) = True Then
                         Dim msg As String
                         Me.Focus()
                         Me.Refresh()
@@ -167,7 +167,7 @@ dd_mm_yyyy:
 
 
                         If MessageBox.Show(msg, "Aggiornamento disponibile", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
-                            IO.File.CreateText(Application.StartupPath + "\obridex.updater")
+                            IO.File.CreateText(percorso_locale(Application.StartupPath + "\obridex.updater"))
                             lancia_updater()
                             End
                         End If
@@ -194,7 +194,7 @@ dd_mm_yyyy:
         lancia_updater = 0
         Dim procesoTmp As Process = Nothing
         Dim psiTmp As New ProcessStartInfo
-        psiTmp.FileName = Application.StartupPath + "\updater.exe"
+        psiTmp.FileName = percorso_locale(Application.StartupPath + "\Updater.exe")
 
         If System.Environment.OSVersion.Version.Major >= 6 Then
             psiTmp.Verb = "runas"
