@@ -43,6 +43,18 @@ Partial Module stampa
     End Function
 
     ''' <summary>
+    ''' The PDF file of a statement, nome in the selected worker's archive folder; "" when there is
+    ''' nothing to print (with messaggio, unless a batch runs) or the user gives up the name.
+    ''' </summary>
+    Private Function file_prospetto(ByVal dati As Boolean, ByVal messaggio As String, ByVal nome As String) As String
+        If Not dati Then
+            If Non_fare_domande = 0 Then MsgBox(messaggio)
+            Return ""
+        End If
+        Return verifica_se_doc_esiste_gia(archivio_dir & obridex.TreeView1.SelectedNode.ToolTipText & "\" & nome, ".pdf")
+    End Function
+
+    ''' <summary>
     ''' Begins the PDF nomefile of a statement of the selected worker: its title, the employer and
     ''' the worker. y is left below them.
     ''' </summary>
@@ -96,15 +108,11 @@ Partial Module stampa
             TABSET_edit.MoveNext()
         Loop
         TABSET_edit.Close()
-        If totali.Count = 0 Then
-            If Non_fare_domande = 0 Then MsgBox("Nessun cedolino registrato nel " & anno & " per questo lavoratore")
-            Exit Function
-        End If
+        Dim nomefile As String = file_prospetto(totali.Count > 0, "Nessun cedolino registrato nel " & anno & " per questo lavoratore", "CUD\CUD_" & anno)
+        If nomefile = "" Then Exit Function
         If IsDate(obridex.assuntoil.Text) AndAlso CDate(obridex.assuntoil.Text) > dal Then dal = CDate(obridex.assuntoil.Text)
         al = DateAdd(DateInterval.Day, -1, DateAdd(DateInterval.Month, 1, al))
         If IsDate(obridex.licenziatoil.Text) AndAlso CDate(obridex.licenziatoil.Text) < al Then al = CDate(obridex.licenziatoil.Text)
-        Dim nomefile As String = verifica_se_doc_esiste_gia(archivio_dir & obridex.TreeView1.SelectedNode.ToolTipText & "\CUD\CUD_" & anno, ".pdf")
-        If nomefile = "" Then Exit Function
         Dim y As Double
         Dim pdf As Object = inizia_prospetto(nomefile, "DICHIARAZIONE SOSTITUTIVA DEL MODELLO C.U.D. - ANNO " & anno, y)
         Dim lordo As Double = totali("retr_lorda") + totali("tredicesima")
@@ -135,11 +143,7 @@ Partial Module stampa
     Public Function stampa_contributi_trimestrali(ByVal anno As Integer) As String
         stampa_contributi_trimestrali = ""
         Dim settimane As List(Of SettimanaContributi) = settimane_contributi(anno - 1, anno).Where(Function(s) s.anno = anno).ToList()
-        If settimane.Count = 0 Then
-            If Non_fare_domande = 0 Then MsgBox("Nessun cedolino registrato nel " & anno & " per questo lavoratore")
-            Exit Function
-        End If
-        Dim nomefile As String = verifica_se_doc_esiste_gia(archivio_dir & obridex.TreeView1.SelectedNode.ToolTipText & "\CONTRIBUTI\CONTRIBUTI_TRIMESTRALI_" & anno, ".pdf")
+        Dim nomefile As String = file_prospetto(settimane.Count > 0, "Nessun cedolino registrato nel " & anno & " per questo lavoratore", "CONTRIBUTI\CONTRIBUTI_TRIMESTRALI_" & anno)
         If nomefile = "" Then Exit Function
         ' The months of the year as stampavalore_new reads them: 0 the December before, 13 the
         ' January after; a week slot is 1 when whole in its month, 0 when split, 3 past the month.
@@ -213,11 +217,7 @@ Partial Module stampa
         stampa_contributi_DEDUCIBILI = ""
         Dim trimestri() As Tuple(Of Integer, Integer, String) = {Tuple.Create(anno - 1, 4, "gennaio"), Tuple.Create(anno, 1, "aprile"), Tuple.Create(anno, 2, "luglio"), Tuple.Create(anno, 3, "ottobre")}
         Dim settimane As List(Of SettimanaContributi) = settimane_contributi(anno - 2, anno).Where(Function(s) trimestri.Any(Function(t) t.Item1 = s.anno And t.Item2 = s.trimestre)).ToList()
-        If settimane.Count = 0 Then
-            If Non_fare_domande = 0 Then MsgBox("Nessun contributo versato nel " & anno & " per questo lavoratore")
-            Exit Function
-        End If
-        Dim nomefile As String = verifica_se_doc_esiste_gia(archivio_dir & obridex.TreeView1.SelectedNode.ToolTipText & "\CONTRIBUTI\CONTRIBUTI_DEDUCIBILI_" & anno, ".pdf")
+        Dim nomefile As String = file_prospetto(settimane.Count > 0, "Nessun contributo versato nel " & anno & " per questo lavoratore", "CONTRIBUTI\CONTRIBUTI_DEDUCIBILI_" & anno)
         If nomefile = "" Then Exit Function
         Dim y As Double
         Dim pdf As Object = inizia_prospetto(nomefile, "CONTRIBUTI DEDUCIBILI DEL DATORE DI LAVORO - ANNO " & anno, y)
