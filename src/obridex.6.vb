@@ -8,9 +8,15 @@ Partial Public Class obridex
 
     ''' <summary>
     ''' Selecting an employer or a worker (also when other code sets SelectedNode) shows the pages
-    ''' with its data, the worker's month on the CEDOLINO page and the node's memo.
+    ''' with its data, the worker's month on the CEDOLINO page and the node's memo. The payslip
+    ''' actions are offered again only when prepara_cedolino prepares a worker's month.
     ''' </summary>
     Private Sub TreeView1_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
+        command1.Visible = False
+        command2.Visible = False
+        bottone13a.Visible = False
+        vedi_cedolino.Items.Clear()
+        ripristina_cedolino.Items.Clear()
         If e.Node.Level = 0 Then Exit Sub
         Cursor = Cursors.WaitCursor
         tabella.Visible = True
@@ -67,6 +73,7 @@ Partial Public Class obridex
     Private Sub aggiungiDatore_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles aggiungiDatore.Click
         crea_edit_dl = 0
         EDIT_CREATE_DATORE.ShowDialog()
+        EDIT_CREATE_DATORE.Dispose()
     End Sub
 
     ''' <summary>
@@ -76,6 +83,7 @@ Partial Public Class obridex
         If TreeView1.SelectedNode.Level = 2 Then TreeView1.SelectedNode = TreeView1.SelectedNode.Parent
         crea_edit_dl = 1
         EDIT_CREATE_DATORE.ShowDialog()
+        EDIT_CREATE_DATORE.Dispose()
     End Sub
 
     Private Sub cancelladatore_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cancelladatore.Click
@@ -96,11 +104,13 @@ Partial Public Class obridex
     Private Sub aggiungilavoratore_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles aggiungilavoratore.Click
         crea_edit_l = 0
         EDIT_CREATE_LAVORATORE.ShowDialog()
+        EDIT_CREATE_LAVORATORE.Dispose()
     End Sub
 
     Private Sub modificalavoratore_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles modificalavoratore.Click
         crea_edit_l = 1
         EDIT_CREATE_LAVORATORE.ShowDialog()
+        EDIT_CREATE_LAVORATORE.Dispose()
     End Sub
 
     Private Sub cancellalavoratore_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cancellalavoratore.Click
@@ -237,11 +247,12 @@ Partial Public Class obridex
     End Sub
 
     ''' <summary>
-    ''' ESCI closes the database and the program.
+    ''' ESCI closes the program, then the database: closing validates the pages' boxes, whose
+    ''' handlers may still read it.
     ''' </summary>
     Private Sub Button8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button8.Click
-        If DATABASE_NAME <> "" Then disconnetti()
         Me.Close()
+        If DATABASE_NAME <> "" Then disconnetti()
     End Sub
 
     ''' <summary>

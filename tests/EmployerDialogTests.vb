@@ -78,4 +78,42 @@ Public Class EmployerDialogTests
         Assert.Equal(prima, Conta())
         dialogo.Close()
     End Sub
+
+    <Fact>
+    Public Sub EachOpeningFromTheMenuGetsAnEmptyDialog()
+        Dim finestra = MainWindowTests.Avvio()
+        finestra.TreeView1.SelectedNode = finestra.TreeView1.Nodes(0)
+        Dim campi As String = Nothing
+        NelDialogo(Sub(dialogo)
+                       Compila(dialogo, "Bianchetti")
+                       CType(dialogo, EDIT_CREATE_DATORE).COMMAND1.PerformClick()
+                   End Sub)
+        finestra.aggiungiDatore.PerformClick()
+        Assert.Equal("Bianchetti Carla", finestra.TreeView1.SelectedNode.Text)
+        NelDialogo(Sub(dialogo)
+                       Dim datore = CType(dialogo, EDIT_CREATE_DATORE)
+                       campi = datore.cognome_datore.Text & datore.codfisc_datore.Text
+                       datore.COMMAND2.PerformClick()
+                   End Sub)
+        finestra.aggiungiDatore.PerformClick()
+        Assert.Equal("", campi)
+
+        Dim contratti As Integer = 0
+        NelDialogo(Sub(dialogo)
+                       CType(dialogo, EDIT_CREATE_LAVORATORE).cognome_lavoratore.Text = "Popa"
+                       CType(dialogo, EDIT_CREATE_LAVORATORE).Button2.PerformClick()
+                   End Sub)
+        finestra.aggiungilavoratore.PerformClick()
+        NelDialogo(Sub(dialogo)
+                       Dim lavoratore = CType(dialogo, EDIT_CREATE_LAVORATORE)
+                       campi = lavoratore.cognome_lavoratore.Text
+                       contratti = lavoratore.contratto.Items.Count
+                       lavoratore.Button2.PerformClick()
+                   End Sub)
+        finestra.aggiungilavoratore.PerformClick()
+        Assert.Equal("", campi)
+        TABSET_edit.Open("SELECT * FROM cod_contratti")
+        Assert.Equal(TABSET_edit.RecordCount, contratti)
+        TABSET_edit.Close()
+    End Sub
 End Class

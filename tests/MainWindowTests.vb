@@ -34,6 +34,8 @@ Public Class MainWindowTests
         Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\Microsoft\Windows\CurrentVersion\Internet Settings\Global Options\G", False)
         Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\WELTENIA-OBRIDEX", False)
         Rispondi("Prova il software")
+        ' After ESCI the program starts again: its registration dialog is a new one, as at a first start.
+        Global.obridex.My.MyProject.Forms.RegistrationForm = Nothing
         finestra.Show()
         database_avvio = DATABASE_NAME
         Return finestra
@@ -107,5 +109,18 @@ Public Class MainWindowTests
         Assert.Equal("", finestra.TESTO_MEMO.Text)
         Seleziona("Bianchi")
         Assert.Equal("chiedere il permesso di soggiorno", finestra.TESTO_MEMO.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ExitWithAWorkerSelectedClosesTheWindowAndThenTheDatabase()
+        Dim finestra = Seleziona("Bianchi")
+        Dim errori As New List(Of Exception)
+        Dim gestore As Threading.ThreadExceptionEventHandler = Sub(o, e) errori.Add(e.Exception)
+        AddHandler Application.ThreadException, gestore
+        finestra.Button8.PerformClick()
+        RemoveHandler Application.ThreadException, gestore
+        Assert.Empty(errori)
+        Assert.True(finestra.IsDisposed)
+        Assert.Throws(Of Runtime.InteropServices.COMException)(Function() disconnetti())
     End Sub
 End Class

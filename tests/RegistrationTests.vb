@@ -111,4 +111,16 @@ Public Class RegistrationTests
         Assert.Equal(netto, Leggi("SELECT retr_netta FROM fogli_presenza WHERE l_id = ?", l_id))
         Assert.Equal(netto, NettoStampato(percorso_locale(archivio_dir & l_id & "\CEDOLINI\2023\maggio.pdf")))
     End Sub
+
+    <Fact>
+    Public Sub AnEmployerSelectedAfterAWorkerOffersNoPayslipActions()
+        Dim finestra = Nuovo("Bruno")
+        Assert.True(finestra.command2.Visible)
+        finestra.TreeView1.SelectedNode = finestra.TreeView1.SelectedNode.Parent
+        Dim mesi = Leggi("SELECT SUM(julianday(ultimo_mese_calcolato)) FROM lavoratore")
+        finestra.command2.PerformClick()
+        Assert.False(finestra.command1.Visible Or finestra.command2.Visible Or finestra.bottone13a.Visible)
+        Assert.Equal(0, finestra.vedi_cedolino.Items.Count + finestra.ripristina_cedolino.Items.Count)
+        Assert.Equal(mesi, Leggi("SELECT SUM(julianday(ultimo_mese_calcolato)) FROM lavoratore"))
+    End Sub
 End Class
