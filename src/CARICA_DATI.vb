@@ -722,7 +722,8 @@ Module CARICA_DATI
     ''' </summary>
     ''' <summary>
     ''' Under archivio_dir, a folder for each worker (named by his l_id) with the sub-folders the
-    ''' archive tree knows, then the archivio tree rebuilt from the folders.
+    ''' archive tree knows, then the archivio tree rebuilt from the folders with its root selected,
+    ''' so that the page's buttons act on the new tree.
     ''' </summary>
     Public Sub crea_struttura_archivio()
         If archivio_dir = "" Then Exit Sub
@@ -742,6 +743,7 @@ Module CARICA_DATI
         obridex.archivio.Nodes.Add(radice)
         CREA_ALBERO_ARCHIVIO(archivio_dir, Left(archivio_dir, Len(archivio_dir) - 1), radice)
         radice.Expand()
+        obridex.archivio.SelectedNode = radice
     End Sub
 
     Private Sub CREA_ALBERO_ARCHIVIO(PATHINIZIALE As String, path As String, NODE As TreeNode)

@@ -38,4 +38,26 @@ Public Class ArchiveTests
         Global.obridex.My.MyProject.Forms.folderbrowse.ShowDialog()
         Assert.Equal("ARCHIVIO1\", archivio_dir)
     End Sub
+
+    <Fact>
+    Public Sub AfterADeletionTheButtonsActOnTheNewTree()
+        Dim finestra = Archivio()
+        IO.Directory.CreateDirectory("ARCHIVIO1/1/CEDOLINI/2025")
+        finestra.tabella.SelectedTab = finestra.TabPage5
+        finestra.tabella.SelectedTab = finestra.TabPage6
+        Dim nodi = finestra.archivio.Nodes.Cast(Of TreeNode).SelectMany(Function(n) Tutti(n))
+        finestra.archivio.SelectedNode = nodi.First(Function(n) n.ToolTipText.Replace("\", "/").EndsWith("CEDOLINI/2025"))
+        Rispondi("SI")
+        finestra.CANCELLA_NODO.PerformClick()
+        Assert.False(IO.Directory.Exists("ARCHIVIO1/1/CEDOLINI/2025"))
+        Assert.Same(finestra.archivio, finestra.archivio.SelectedNode.TreeView)
+        Assert.Equal(finestra.archivio.SelectedNode.Level > 0, finestra.CANCELLA_NODO.Enabled)
+        Rispondi("NUOVA")
+        finestra.CREA_NODO.PerformClick()
+        Assert.False(IO.Directory.Exists("ARCHIVIO1/1/CEDOLINI/2025"))
+    End Sub
+
+    Private Shared Function Tutti(ByVal nodo As TreeNode) As IEnumerable(Of TreeNode)
+        Return {nodo}.Concat(nodo.Nodes.Cast(Of TreeNode).SelectMany(Function(n) Tutti(n)))
+    End Function
 End Class
