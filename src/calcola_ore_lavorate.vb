@@ -91,8 +91,8 @@ Partial Module calcola_importi
 
         ' Hourly pay: the hours worked, the holidays and every causale at its multiplier. Monthly
         ' pay: the month's salary (for the part of the month in the employment), holidays included
-        ' except those on a Sunday, paid as one more day (a 26th), less the unpaid absences, plus
-        ' the extra hours.
+        ' except those on a Sunday, paid as one more day (a 26th), less the part of the absences
+        ' that their multipliers leave unpaid, plus the extra hours.
         Dim lordo As Double
         If obridex.CALC_RETR_ORA.Checked Then
             retrib_totale_o = tot_ore_o * oraria
@@ -102,9 +102,9 @@ Partial Module calcola_importi
             retrib_totale_fest = ore_festivita.Sum() * mensile / 26
             Dim non_pagate As Double = 0
             For riga = 0 To righe.Length - 1
-                If moltiplicatore_causale(riga, 1) = 0 And "IN S SN SF LS SR ON".Split(" "c).Contains(codici_causali(riga)) = False Then non_pagate += totali(riga)
+                If "IN S SN SF LS SR ON".Split(" "c).Contains(codici_causali(riga)) = False Then non_pagate += totali(riga) * oraria - paghe(riga)
             Next
-            retrib_totale_o = If(ore_del_giorno.Sum() > 0, mensile * ore_periodo / ore_del_giorno.Sum(), 0) - non_pagate * oraria
+            retrib_totale_o = If(ore_del_giorno.Sum() > 0, mensile * ore_periodo / ore_del_giorno.Sum(), 0) - non_pagate
             lordo = retrib_totale_o + retrib_totale_fest
             For Each codice In {"S", "SN", "SF", "LS", "SR", "ON", "IN"}
                 lordo += paghe(Array.IndexOf(codici_causali, codice))

@@ -62,7 +62,15 @@ Partial Module stampa
             Dim ore_giorno()() As Double = {ore_A, ore_cm, ore_f, ore_g, ORE_I, ore_iR, ore_m, ore_mr, ore_SM, ore_p, ore_pr, ore_s, ore_Sn, ore_sf, ore_IN, ore_ls, ore_Sr, ore_CV, ore_on}
             Dim ore() As Double = {tot_ore_a, tot_ore_cm, tot_ore_f, tot_ore_g, tot_ore_i, tot_ore_iR, tot_ore_m, tot_ore_mr, tot_ore_SM, tot_ore_p, tot_ore_pr, tot_ore_s, tot_ore_Sn, tot_ore_sf, tot_ore_IN, tot_ore_ls, tot_ore_Sr, tot_ore_cv, tot_ore_on}
             Dim paghe() As Double = {retrib_totale_a, retrib_totale_cm, retrib_totale_f, retrib_totale_g, retrib_totale_i, retrib_totale_iR, retrib_totale_m, retrib_totale_mr, retrib_totale_SM, retrib_totale_p, retrib_totale_pr, retrib_totale_s, retrib_totale_Sn, retrib_totale_sf, retrib_totale_IN, retrib_totale_ls, retrib_totale_Sr, retrib_totale_cv, retrib_totale_on}
-            voce("retribuzione ordinaria", Format(tot_ore_o, "0.##") & " ore", retrib_totale_o)
+            ' A monthly salary holds the causali it pays: its ordinary line is the gross less the lines below.
+            Dim ordinaria As Double = retrib_totale_o
+            If Not obridex.CALC_RETR_ORA.Checked Then
+                ordinaria = rendinumero(obridex.retr_lorda.Text) - If(tot_festivita > 0, Math.Round(retrib_totale_fest, 2), 0)
+                For riga As Integer = 0 To righe.Length - 1
+                    If ore(riga) > 0 Then ordinaria -= Math.Round(paghe(riga), 2)
+                Next
+            End If
+            voce("retribuzione ordinaria", Format(tot_ore_o, "0.##") & " ore", ordinaria)
             If tot_festivita > 0 Then voce("festività", tot_festivita & " gg", retrib_totale_fest)
             For riga As Integer = 0 To righe.Length - 1
                 If ore(riga) > 0 Then voce(righe(riga)(0).Text, Format(ore(riga), "0.##") & " ore / " & ore_giorno(riga).Count(Function(h) h > 0) & " gg", paghe(riga))

@@ -71,4 +71,21 @@ Public Class CalculationTests
                                 r(7).Equals(rendinumero(quota(1))))
         Next
     End Sub
+
+    ''' <summary>
+    ''' Malattia pays its first three days at half (CAUSALI_ORARIE primi3gg 0,5): a monthly salary
+    ''' loses the other half of those hours.
+    ''' </summary>
+    <Fact>
+    Public Sub SicknessLowersAMonthlyPayByItsUnpaidHalf()
+        Dim finestra = RegistrationTests.Nuovo("Fontana")
+        Dim prima As Double = rendinumero(finestra.retr_lorda.Text)
+        finestra.causale.Items.Cast(Of ListViewItem).First(Function(r) r.Text = "M").Selected = True
+        finestra.causale_ore.Text = ""
+        finestra.causale_dal.Text = "9"
+        finestra.causale_al.Text = "11"
+        finestra.command3.PerformClick()
+        Assert.Equal(700.0, prima)
+        Assert.Equal(prima - 12 * 0.5 * rendinumero(finestra.retribuzione_oraria_effettiva.Text), rendinumero(finestra.retr_lorda.Text), 1)
+    End Sub
 End Class

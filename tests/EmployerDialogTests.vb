@@ -85,11 +85,11 @@ Public Class EmployerDialogTests
         finestra.TreeView1.SelectedNode = finestra.TreeView1.Nodes(0)
         Dim campi As String = Nothing
         NelDialogo(Sub(dialogo)
-                       Compila(dialogo, "Bianchetti")
+                       Compila(dialogo, "Vitali")
                        CType(dialogo, EDIT_CREATE_DATORE).COMMAND1.PerformClick()
                    End Sub)
         finestra.aggiungiDatore.PerformClick()
-        Assert.Equal("Bianchetti Carla", finestra.TreeView1.SelectedNode.Text)
+        Assert.Equal("Vitali Carla", finestra.TreeView1.SelectedNode.Text)
         NelDialogo(Sub(dialogo)
                        Dim datore = CType(dialogo, EDIT_CREATE_DATORE)
                        campi = datore.cognome_datore.Text & datore.codfisc_datore.Text

@@ -123,4 +123,23 @@ Public Class RegistrationTests
         Assert.Equal(0, finestra.vedi_cedolino.Items.Count + finestra.ripristina_cedolino.Items.Count)
         Assert.Equal(mesi, Leggi("SELECT SUM(julianday(ultimo_mese_calcolato)) FROM lavoratore"))
     End Sub
+
+    <Fact>
+    Public Sub TheDraftsPayLinesOfAMonthlyWorkerAddUpToTheGross()
+        Dim finestra = Nuovo("Riva")
+        For Each assenza In {({"F", "10", "10"}), ({"M", "16", "18"})}
+            finestra.causale.Items.Cast(Of ListViewItem).First(Function(r) r.Text = assenza(0)).Selected = True
+            finestra.causale_ore.Text = ""
+            finestra.causale_dal.Text = assenza(1)
+            finestra.causale_al.Text = assenza(2)
+            finestra.command3.PerformClick()
+        Next
+        Dim prima = IO.Directory.GetFiles(IO.Path.GetTempPath(), "facsimile_cedolino_*.pdf")
+        finestra.command1.PerformClick()
+        Dim testi = TestiPdf(IO.Directory.GetFiles(IO.Path.GetTempPath(), "facsimile_cedolino_*.pdf").Except(prima).Single())
+        Dim inizio As Integer = testi.IndexOf("retribuzione ordinaria"), totale As Integer = testi.IndexOf("TOTALE LORDO")
+        Dim righe = Enumerable.Range(0, (totale - inizio) \ 3).Select(Function(r) rendinumero(testi(inizio + 3 * r + 2))).ToList()
+        Assert.Equal(rendinumero(testi(totale + 2)), righe.Sum(), 2)
+        Assert.Equal(finestra.retr_lorda.Text, testi(totale + 2))
+    End Sub
 End Class
