@@ -47,4 +47,17 @@ Public Class MaintenanceTests
         Assert.Equal(0, leggi_scrivi_coeff_rivalutazione(0, 0, 0, 2030, 6))
         Assert.Equal(3.5, RegistrationTests.Leggi("SELECT rivalutazione_ISTAT FROM tabella_rivalutazioni_istat WHERE anno_rivalutazione = 2030 AND mese_rivalutazione = 6"))
     End Sub
+
+    ''' <summary>The upgrade on the first opening writes the levels back: their amounts stay the contract's.</summary>
+    <Fact>
+    Public Sub UpgradedLevelsKeepTheirAmountsAndAPayAtTheMinimumPasses()
+        Dim finestra = MainWindowTests.Avvio()
+        Assert.Equal("6,61", Format(RegistrationTests.Leggi("SELECT retribuzione_oraria FROM cod_livelli WHERE cod_livello = 36"), ""))
+        Dim l_id = Aggiungi("lavoratore", "l_id", "dl_id", finestra.TreeView1.Nodes(0).Nodes(0).ToolTipText, "COGNOME", "Sala", "NOME", "Ada", "assunto_il", New Date(2023, 1, 2),
+                            "lun", 4, "CALC_RETR_ORA", True, "pagabase", 6.61, "retribuzione_oraria", 6.61, "cod_contratto", "3", "cod_LIVELLO", 36)
+        Rispondi()
+        ricarica_albero_e_seleziona(2, l_id)
+        Assert.Equal("B super", finestra.livello.Text)
+        Assert.DoesNotContain(Messaggi, Function(m) m.Contains("inferiore"))
+    End Sub
 End Class

@@ -111,6 +111,9 @@ Namespace ADODB
             If type = "BIT" OrElse type.Contains("BOOL") OrElse type.Contains("YESNO") Then Return CBool(v)
             If Regex.IsMatch(type, "INT|SINGLE|DOUBLE|REAL|FLOAT|NUM|DEC|CURRENCY|BYTE|LONG") Then
                 If TypeOf v Is Boolean Then Return If(v, -1, 0)
+                ' Jet keeps a SINGLE column as a Single: its number is the Single's own (6.61), not
+                ' the Double the Single widens to (6.6100001335144).
+                If type = "SINGLE" Then Return Double.Parse(CSng(v).ToString(Globalization.CultureInfo.InvariantCulture), Globalization.CultureInfo.InvariantCulture)
                 Return CDbl(v)
             End If
             If type.Contains("TEXT") OrElse type.Contains("CHAR") OrElse type.Contains("MEMO") Then Return CStr(v)
