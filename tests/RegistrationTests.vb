@@ -142,4 +142,14 @@ Public Class RegistrationTests
         Assert.Equal(rendinumero(testi(totale + 2)), righe.Sum(), 2)
         Assert.Equal(finestra.retr_lorda.Text, testi(totale + 2))
     End Sub
+
+    <Fact>
+    Public Sub TheSamePayslipFileCanBeWrittenAgainAtOnce()
+        Nuovo("Testa")
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "cedolino_" & Guid.NewGuid().ToString("N") & ".pdf")
+        Dim netto As Double = stampa.stampa_cedolino(file, "FACSIMILE CEDOLINO")
+        Assert.Equal(netto, stampa.stampa_cedolino(file, "FACSIMILE CEDOLINO"))
+        Assert.Equal(netto, NettoStampato(file))
+        IO.File.Delete(file)
+    End Sub
 End Class

@@ -14,11 +14,13 @@ Namespace PDFRPT
         Public Property FontBold As Boolean
         Private documento As Document
         Private scrittore As PdfWriter
+        Private flusso As System.IO.FileStream
 
         ''' <summary>Starts the document FileName on its first page.</summary>
         Public Sub BeginDoc(ByVal FileName As String)
             documento = New Document(PageSize.A4)
-            scrittore = PdfWriter.GetInstance(documento, New System.IO.FileStream(FileName, System.IO.FileMode.Create))
+            flusso = New System.IO.FileStream(FileName, System.IO.FileMode.Create)
+            scrittore = PdfWriter.GetInstance(documento, flusso)
             documento.Open()
         End Sub
 
@@ -37,6 +39,7 @@ Namespace PDFRPT
         ''' <summary>Writes the document out and closes its file.</summary>
         Public Sub EndDoc()
             documento.Close()
+            flusso.Close()
         End Sub
     End Class
 End Namespace
