@@ -185,7 +185,7 @@ salvato:
             On Error GoTo salvatoRTF
             ' The file receives the RTF markup of RichTextBox1, so the fonts applied above are
             ' kept in it.
-            System.IO.File.WriteAllText(nomedoc, obridex.RichTextBox1.Rtf)
+            System.IO.File.WriteAllText(nomedoc, rtf_lettera())
             ExecuteFile(nomedoc)
             Exit Function
 salvatoRTF:

@@ -77,11 +77,51 @@ Partial Module stampa
                     obridex.RichTextBox1.SelectionFont = parte.Item2
                 Next
                 obridex.RichTextBox1.Select(0, 0)
-                System.IO.File.WriteAllText(nomedoc, obridex.RichTextBox1.Rtf)
+                System.IO.File.WriteAllText(nomedoc, rtf_lettera())
                 ExecuteFile(nomedoc)
             End If
         Catch
             MsgBox("NON RIESCO A SALVARE IL DOCUMENTO CREATO!!")
         End Try
+    End Function
+
+    ''' <summary>
+    ''' The RTF of RichTextBox1 as readers take it. Mono's writer gives a character above U+00FF as
+    ''' \' with more hex digits than the two a reader takes, and in a run holding a backslash it
+    ''' doubles the backslashes of the run's first characters, its own \' among them, but not the
+    ''' later ones. Walking the text beside the RTF tells escapes, literal backslashes and control
+    ''' words apart: each character is written again as \'xx, \uN? or \\.
+    ''' </summary>
+    Public Function rtf_lettera() As String
+        Dim rtf As String = obridex.RichTextBox1.Rtf
+        Dim testo As String = obridex.RichTextBox1.Text.Replace(vbCr, "").Replace(vbLf, "")
+        Dim i As Integer = rtf.IndexOf("\pard"), j As Integer = 0
+        Dim uscita As New System.Text.StringBuilder(rtf.Substring(0, i))
+        Do While i < rtf.Length
+            Dim c As Char = If(j < testo.Length, testo(j), ChrW(0))
+            Dim escape As String = "\'" & Hex(AscW(c))
+            Dim segue = Function(s As String) String.CompareOrdinal(rtf, i, s, 0, s.Length) = 0
+            Dim uguali As Integer = Math.Min(3, testo.Length - j - 1)
+            If AscW(c) > 127 AndAlso (segue(escape) Or segue("\" & escape)) Then
+                i += If(segue(escape), 0, 1) + escape.Length
+                uscita.Append(If(AscW(c) > 255, "\u" & AscW(c) & "?", escape))
+                j += 1
+            ElseIf c = "\" AndAlso (segue("\\") Or String.CompareOrdinal(rtf, i + 1, testo, j + 1, uguali) = 0) Then
+                i += If(segue("\\"), 2, 1)
+                uscita.Append("\\")
+                j += 1
+            ElseIf rtf(i) = "\" Then
+                ' A control word with its number and the space that ends it, or a control symbol.
+                Dim parola = System.Text.RegularExpressions.Regex.Match(rtf.Substring(i), "^\\([a-z]+-?[0-9]* ?|'[0-9A-Fa-f]{2}|[\s\S]?)")
+                uscita.Append(parola.Value)
+                If parola.Length = 2 AndAlso parola.Value(1) = c Then j += 1
+                i += parola.Length
+            Else
+                If rtf(i) = c Then j += 1
+                uscita.Append(rtf(i))
+                i += 1
+            End If
+        Loop
+        Return uscita.ToString()
     End Function
 End Module

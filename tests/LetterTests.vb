@@ -38,4 +38,20 @@ Public Class LetterTests
         finestra.arbutton_13.PerformClick()
         Assert.Equal(quante + 1, IO.Directory.GetFiles(cartella, "LETTERA*.rtf").Length)
     End Sub
+
+    <Fact>
+    Public Sub TheLettersReadBackWithEuroApostropheDegreeAndBackslash()
+        Dim finestra = MainWindowTests.Seleziona("Bianchi")
+        apri_con_parametri(rsEsegui, "UPDATE Datoredilavoro SET num_civico = ?, num_civico_lettera = ? WHERE dl_id = ?", "12", "B", Val(finestra.TreeView1.SelectedNode.Parent.ToolTipText))
+        MainWindowTests.Seleziona("Bianchi")
+        Dim cartella As String = CartellaLettere(finestra)
+        For Each lettera In {({finestra.arbutton_6, "LETTERA_ASSUNZIONE", "LORDA DI € "}), ({finestra.arbutton_7, "LETTERA_LICENZIAMENTO", "dell’art. 2118"})}
+            IO.File.Delete(cartella & lettera(1) & ".rtf")
+            Rispondi("NO")
+            CType(lettera(0), Button).PerformClick()
+            Dim lettore As New RichTextBox With {.Rtf = IO.File.ReadAllText(cartella & lettera(1) & ".rtf")}
+            Assert.Contains(lettera(2), lettore.Text)
+            Assert.Contains("n°12\B", lettore.Text)
+        Next
+    End Sub
 End Class
