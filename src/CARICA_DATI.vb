@@ -383,7 +383,7 @@ Module CARICA_DATI
         "città_DOMICILIO", "citta_lavoratore_DOMICILIO", "provincia_DOMICILIO", "provincia_lavoratore_DOMICILIO", "CAP_DOMICILIO", "cap_lavoratore_DOMICILIO",
         "num_civico_DOMICILIO", "NUM_CIV_LAVORATORE_DOMICILIO", "num_civico_lettera_DOMICILIO", "NUM_CIV_lettera_LAVORATORE_DOMICILIO", "qualifica", "qualifica",
         "COLF_", "colf_", "COLF_", "!badante", "CALC_RETR_ORA", "CALC_RETR_ORA", "CALC_RETR_ORA", "!CALC_RETR_MESE", "CALC_FERIE_ORA", "CALC_FERIE_ORA", "CALC_FERIE_ORA", "!CALC_FERIE_MESE",
-        "assunto_il", "assuntoil", "licenziato_il", "licenziatoil", "pranzo", "#pranzo", "cena", "#CENA", "alloggio", "#ALLOGGIO",
+        "assunto_il", "assuntoil", "licenziato_il", "licenziatoil", "colazione", "#COLAZIONE", "pranzo", "#pranzo", "cena", "#CENA", "alloggio", "#ALLOGGIO",
         "lun", "#giorno_settimana_1", "mar", "#giorno_settimana_2", "mer", "#giorno_settimana_3", "gio", "#giorno_settimana_4", "ven", "#giorno_settimana_5",
         "sab", "#giorno_settimana_6", "dom", "#giorno_settimana_7", "retribuzione_oraria", "#retribuzione_oraria", "retribuzione_lorda", "#retribuzione_lorda",
         "tfr", "#tfr", "tfr_rivalutazione", "#tfr_rivalutazione", "num_scatti", "#num_scatti", "NON_autorizza_rivaluta_scatti", "NON_autorizza_rivaluta_scatti",

@@ -10,7 +10,7 @@ Partial Public Class Stampa_ld09
         ComboBox7.Text = "NO"
         ComboBox8.Text = "NO"
 
-        ' Any meal or lodging text other than "0", even empty, answers SI to board and lodging.
+        ' A meal or lodging amount other than 0 answers SI to board and lodging.
         If obridex.COLAZIONE.Text <> "0" Or obridex.pranzo.Text <> "0" Or obridex.CENA.Text <> "0" Or obridex.ALLOGGIO.Text <> "0" Then
             ComboBox2.Text = "SI"
         End If

@@ -77,4 +77,21 @@ Public Class StatementTests
         finestra.command5.PerformClick()
         Assert.Contains(RegistrationTests.TestiPdf(Archivio(finestra, "LD09\LD09.pdf")), Function(t) t.Contains("RZZSRA80A41H501Z"))
     End Sub
+
+    <Fact>
+    Public Sub TheLd09FormAnswersBoardAndLodgingFromTheWorkersMeals()
+        Dim finestra = RegistrationTests.Nuovo("Longo")
+        Dim risposte As New List(Of String)
+        For Each pranzo In {0, 2.08}
+            apri_con_parametri(rsEsegui, "UPDATE lavoratore SET pranzo = ? WHERE l_id = ?", pranzo, finestra.TreeView1.SelectedNode.ToolTipText)
+            ricarica_albero_e_seleziona(2, finestra.TreeView1.SelectedNode.ToolTipText)
+            finestra.tabella.SelectedTab = finestra.TabPage5
+            NelDialogo(Sub(modulo)
+                           risposte.Add(CType(modulo, Stampa_ld09).ComboBox2.Text)
+                           modulo.Close()
+                       End Sub)
+            finestra.command5.PerformClick()
+        Next
+        Assert.Equal({"NO", "SI"}, risposte)
+    End Sub
 End Class
