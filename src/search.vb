@@ -18,10 +18,9 @@ Public Class search
             '''''RICERCA SU DATORI DI LAVORO'''''''''''
             For Each RtrNode In obridex.TreeView1.Nodes(0).Nodes()
 
-                ' Employer mode matches any first-level node whose text contains "cognome nome"
-                ' taken from the row. The loop has no exit, so every matching node is expanded and
-                ' the last one found stays selected.
-                If InStr(RtrNode.Text, ListView1.FocusedItem.SubItems(2).Text & " " & ListView1.FocusedItem.SubItems(3).Text) > 0 Then
+                ' Employer mode matches the first-level node whose id (ToolTipText) is the row's
+                ' id, so one employer whose name begins another's is not taken for it.
+                If RtrNode.ToolTipText = ListView1.FocusedItem.SubItems(1).Text Then
                     RtrNode.Expand()
                     i = RtrNode.Index
                     ' The previous selection's highlight is cleared before moving it, so only one

@@ -36,4 +36,23 @@ Public Class SearchTests
         Assert.Equal("Verdi", MainWindowTests.Avvio().cognome_lavoratore.Text)
         finestra.Close()
     End Sub
+
+    <Fact>
+    Public Sub ChoosingAnEmployerSelectsHisNodeWhenAnotherNameBeginsWithHis()
+        Dim finestra = MainWindowTests.Avvio()
+        Dim maria = Aggiungi("Datoredilavoro", "dl_id", "cognome", "Serra", "nome", "Maria")
+        Dim mariangela = Aggiungi("Datoredilavoro", "dl_id", "cognome", "Serra", "nome", "Mariangela")
+        carica_albero_obridex()
+        finestra.Button_SEARCH.PerformClick()
+        Dim ricerca = Global.obridex.My.MyProject.Forms.search
+        ricerca.check_datore.Checked = True
+        ricerca.TextBox1.Text = "Serr"
+        ricerca.Button1.PerformClick()
+        For Each id In {mariangela, maria}
+            ricerca.ListView1.Items.Cast(Of ListViewItem).First(Function(r) r.SubItems(1).Text = CStr(id)).Focused = True
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ricerca.ListView1, {EventArgs.Empty})
+            Assert.Equal(CStr(id), finestra.TreeView1.SelectedNode.ToolTipText)
+        Next
+        ricerca.Close()
+    End Sub
 End Class
