@@ -45,10 +45,11 @@ Public Class download_iperiusremote
     Private Sub Downloader_DownloadFileCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles Downloader.DownloadFileCompleted
 
         ' A download counts as complete once any bytes were reported. With zero bytes the user
-        ' sees the error.
+        ' sees the error and the empty file is removed, so that Help tries the download again.
         If byte_scaricati > 0 Then
             download_complete = True
         Else
+            IO.File.Delete(percorso_locale(System.Windows.Forms.Application.StartupPath & "\supremo.exe"))
             MsgBox("Errore durante il download")
         End If
 

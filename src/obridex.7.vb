@@ -55,6 +55,7 @@ dd_mm_yyyy:
                 reader = New StreamReader(response.GetResponseStream())
                 Dim versione_jet As String
                 versione_jet = reader.ReadToEnd()
+                response.Close()
                 Dim versione_installata As String
 
                 versione_installata = My.Application.Info.Version.ToString
