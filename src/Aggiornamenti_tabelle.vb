@@ -10,7 +10,7 @@ Function AGGIORNA_RIVALUTZIONE_GENNAIO_23()
     AGGIORNA_RIVALUTZIONE_GENNAIO_23 = 0
     Try
 
-        ' If CORREZIONI already exists this ALTER throws and the empty Catch skips the whole
+        ' If CORREZIONI already exists this ALTER throws and the Catch skips the whole
         ' correction. A second run therefore applies nothing, and the revaluation is not added
         ' twice.
         rsEsegui.Open("ALTER TABLE CONFIG_INI ADD COLUMN CORREZIONI TEXT(100)")
@@ -87,6 +87,11 @@ Function AGGIORNA_RIVALUTZIONE_GENNAIO_23()
         TABSET_edit.Close()
 
     Catch ex As Exception
+        If TABSET_edit.State <> ADODB.ObjectStateEnum.adStateClosed Then
+            If TABSET_edit.EditMode <> ADODB.EditModeEnum.adEditNone Then TABSET_edit.CancelUpdate()
+            TABSET_edit.Close()
+        End If
+        If TAB_lavoratore.State <> ADODB.ObjectStateEnum.adStateClosed Then TAB_lavoratore.Close()
     End Try
 
 End Function

@@ -35,6 +35,17 @@ Namespace ADODB
         adParamInput = 1
     End Enum
 
+    Public Enum ObjectStateEnum
+        adStateClosed = 0
+        adStateOpen = 1
+    End Enum
+
+    Public Enum EditModeEnum
+        adEditNone = 0
+        adEditInProgress = 1
+        adEditAdd = 2
+    End Enum
+
     Public Class Connection
         Public ConnectionString As String
         Friend Db As SqliteConnection
@@ -214,6 +225,34 @@ Namespace ADODB
             adding = False
         End Sub
 
+        Public ReadOnly Property State As ObjectStateEnum
+            Get
+                Return If(Columns Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
+            End Get
+        End Property
+
+        Public ReadOnly Property EditMode As EditModeEnum
+            Get
+                CheckOpen()
+                Return If(adding, EditModeEnum.adEditAdd, If(edited.Count > 0, EditModeEnum.adEditInProgress, EditModeEnum.adEditNone))
+            End Get
+        End Property
+
+        ''' <summary>Drops the pending changes of the current row: a new row goes, an edited one is read back as stored.</summary>
+        Public Sub CancelUpdate()
+            CheckOpen()
+            If adding Then
+                rows.RemoveAt(pos)
+                rowids.RemoveAt(pos)
+                adding = False
+            ElseIf edited.Count > 0 Then
+                For t As Integer = 0 To tables.Count - 1
+                    If rowids(pos)(t) IsNot Nothing Then ReadBack(t)
+                Next
+            End If
+            edited.Clear()
+        End Sub
+
         Public ReadOnly Property EOF As Boolean
             Get
                 CheckOpen()
@@ -279,15 +318,20 @@ Namespace ADODB
                     values.Add(rowids(pos)(t))
                     JetSql.Command(db, "UPDATE [" & table & "] SET " & String.Join(", ", names.Select(Function(n) n & " = ?")) & " WHERE rowid = ?", values).ExecuteNonQuery()
                 End If
-                Using r = JetSql.Command(db, "SELECT * FROM [" & table & "] WHERE rowid = ?", New List(Of Object) From {rowids(pos)(t)}).ExecuteReader()
-                    If r.Read() Then
-                        For i As Integer = 0 To Columns.Count - 1
-                            If String.Equals(Columns(i).Table, table, StringComparison.OrdinalIgnoreCase) Then rows(pos)(i) = r(Columns(i).BaseColumn)
-                        Next
-                    End If
-                End Using
+                ReadBack(t)
             Next
             edited.Clear()
+        End Sub
+
+        ''' <summary>Reads the current row's columns of base table t back as stored.</summary>
+        Private Sub ReadBack(ByVal t As Integer)
+            Using r = JetSql.Command(db, "SELECT * FROM [" & tables(t) & "] WHERE rowid = ?", New List(Of Object) From {rowids(pos)(t)}).ExecuteReader()
+                If r.Read() Then
+                    For i As Integer = 0 To Columns.Count - 1
+                        If String.Equals(Columns(i).Table, tables(t), StringComparison.OrdinalIgnoreCase) Then rows(pos)(i) = r(Columns(i).BaseColumn)
+                    Next
+                End If
+            End Using
         End Sub
 
         Public ReadOnly Property Fields As Fields
