@@ -39,8 +39,9 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         If indennita_contratto_colaz > 0 Or indennita_contratto_pranzo > 0 Or indennita_contratto_cena > 0 Or indennita_contratto_allogg > 0 Then
             ' Only values lower than the contract raise the prompt, and higher values pass. For
             ' example, pranzo 5 against a contract value of 7 asks the user.
-            If (pranz < indennita_contratto_pranzo And indennita_contratto_pranzo > 0) Or (cen < indennita_contratto_cena And indennita_contratto_cena > 0) Or (allogg < indennita_contratto_allogg And indennita_contratto_allogg > 0) Then
+            If (colaz < indennita_contratto_colaz And indennita_contratto_colaz > 0) Or (pranz < indennita_contratto_pranzo And indennita_contratto_pranzo > 0) Or (cen < indennita_contratto_cena And indennita_contratto_cena > 0) Or (allogg < indennita_contratto_allogg And indennita_contratto_allogg > 0) Then
                 agg = "I valori impostati per le indennità di vitto e/o alloggio sono differenti (per l'attuale periodo di calcolo) ai valori stabiliti dal contratto collettivo. Sostituire i valori INFERIORI con quelli normativi ? " & vbCr & vbCr
+                agg = agg & "colazione : " & colaz & "   valore corretto : " & indennita_contratto_colaz & vbCr
                 agg = agg & "pranzo : " & pranz & "   valore corretto : " & indennita_contratto_pranzo & vbCr
                 agg = agg & "cena : " & cen & "   valore corretto : " & indennita_contratto_cena & vbCr
                 agg = agg & "alloggio : " & allogg & "   valore corretto : " & indennita_contratto_allogg & vbCr
