@@ -55,8 +55,8 @@ Friend Class ListViewComparer
             If IsNumeric(string_x) And IsNumeric(string_y) Then
                 ' Numbers are tried before dates, and both cells must qualify; otherwise the pair
                 ' compares as text, so "10" and "9" order as 9, 10 only when both parse.
-                Dim x_val As Double = Val(string_x)
-                Dim y_val As Double = Val(string_y)
+                Dim x_val As Double = CDbl(string_x)
+                Dim y_val As Double = CDbl(string_y)
                 Return x_val.CompareTo(y_val)
             ElseIf IsDate(string_x) And IsDate(string_y) Then
                 Dim x_date As Date = Date.Parse(string_x)
@@ -72,8 +72,8 @@ Friend Class ListViewComparer
             ' ordem decrescente
             If IsNumeric(string_x) And IsNumeric(string_y) Then
                 ' Descending order swaps the operands instead of negating the result.
-                Dim x_val As Double = Val(string_y)
-                Dim y_val As Double = Val(string_x)
+                Dim x_val As Double = CDbl(string_y)
+                Dim y_val As Double = CDbl(string_x)
                 Return x_val.CompareTo(y_val)
             ElseIf IsDate(string_x) And IsDate(string_y) Then
                 Dim x_date As Date = Date.Parse(string_y)

@@ -16,6 +16,7 @@ Public Class ListViewComparerTests
         Dim up As New ListViewComparer(1, SortOrder.Ascending), down As New ListViewComparer(1, SortOrder.Descending)
         Assert.Equal({"9", "10", "100"}, Sorted(up, 1, "100", "9", "10"))
         Assert.Equal({"100", "10", "9"}, Sorted(down, 1, "100", "9", "10"))
+        Assert.Equal({"9,5", "12,30", "12,50", "1.250,00"}, Sorted(up, 1, "12,50", "1.250,00", "9,5", "12,30"))
         Assert.Equal({"31/01/2020", "01/02/2020", "15/03/2021"}, Sorted(up, 1, "15/03/2021", "01/02/2020", "31/01/2020"))
         Assert.Equal({"15/03/2021", "01/02/2020", "31/01/2020"}, Sorted(down, 1, "01/02/2020", "31/01/2020", "15/03/2021"))
         Assert.Equal({"bianchi", "Rossi", "verdi"}, Sorted(up, 1, "verdi", "Rossi", "bianchi"))
