@@ -436,7 +436,7 @@ Partial Module MODULO1
         Dim srcname As String
         Dim JRO As Object
         Dim sFile As Object
-        password = ""
+        password = DatabasePassword
 
         ' Created before On Error, so a failure here raises to the caller instead of coming back
         ' as an error number.
@@ -920,14 +920,15 @@ Fileaperto:
                             If tr = 0 Then
                                 i = InputBox("Attenzione: manca l'importo del TFR da rivalutare al : " & vbCrLf & "31 dicembre 2000!" & vbCrLf & vbCrLf & " Inserisci il valore", "", "0")
                                 i = Replace(i, ".", ",")
-                                If i = "" Or i = 0 Then
+                                If i = "" OrElse (IsNumeric(i) AndAlso i = 0) Then
                                     TABSET_edit.Close()
                                     RIVALUTAZIONE = 0
                                     CALCOLA_RIVALUTAZIONE_ISTAT = 1
                                     Exit Function
                                 End If
+                                tr = i
+                                GoTo escitrApazientesefaibang
                             Else
-                                tr = Replace(i, ".", ",")
                                 GoTo escitrApazientesefaibang
                             End If
 SIATRAPAZIENTE:
@@ -957,7 +958,7 @@ escitrApazientesefaibang:
                             Exit Function
                         End If
                         If IsNumeric(risposta) Then
-                            tr = risposta
+                            tr = Replace(risposta, ".", ",")
                             GoTo escitdate
                         End If
 PORCIDDIO:
