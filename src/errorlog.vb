@@ -10,7 +10,7 @@ Public Class errorlog
 
         'Open the file.
         Dim LogFile = System.IO.File.Open(My.Application.Info.DirectoryPath & "\ErrLog.txt", System.IO.FileMode.Create)
-        Dim Info() As [Byte] = New System.Text.UTF8Encoding(True).GetBytes("Errore nella funzione " & ErrFunction)
+        Dim Info() As [Byte] = New System.Text.UTF8Encoding(True).GetBytes("Errore nella funzione " & ErrFunction & vbCrLf & "Numero: " & ErrNumber & vbCrLf & "Descrizione: " & ErrDescription)
         LogFile.Write(Info, 0, Info.Length)
         ' Closed before the modal message box so the log is fully written while the user reads it.
         LogFile.Close()
