@@ -33,7 +33,7 @@ Partial Public Class info
             Exit Sub
         ElseIf tem <> "" Then
             Dim rispos As Object = check_file_aperto(tem)
-            ' OK re-checks the same path; any other answer sets 2, ending the loop.
+            ' OK re-checks the same path; any other answer ends without saving.
             Do While rispos = 1
                 risp = MsgBox(msgtesto, MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "SALVA INFO CONTRIBUTI")
                 If risp = 1 Then
@@ -43,6 +43,8 @@ Partial Public Class info
                     End If
                 Else
                     rispos = 2
+                    obridex.Cursor = Cursors.Default
+                    Exit Sub
                 End If
             Loop
             Call CREA_EXCEL_INFO(tem)
