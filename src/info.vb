@@ -282,9 +282,9 @@ Partial Public Class info
         ' pdf_indennita is this worker's only after this call.
         carica_valori_per_pdf()
 
-        ' Only the exact text "0" takes the zero branch. Any other text goes to the division, so
-        ' tot_ore must be nonzero there.
-        If obridex.tot_ore.Text = "0" Then
+        ' Any text whose numeric value is zero takes the zero branch. Otherwise tot_ore is nonzero
+        ' in the division.
+        If rendinumero(obridex.tot_ore.Text) = 0 Then
             indennita_vitto_alloggio_arrotondata_perfetta_per_reg_indennita_ore = 0
         Else
             ' This spreads 30 times pdf_indennita over a month of 4.333 weeks and then over the
@@ -320,8 +320,12 @@ Partial Public Class info
 
         contribuzione_x_contr_orario = contribuzione_x_contr_orario + calcola_importi.CALCOLA_RITENUTE(retr_ora_ferie, 1, rendinumero(obridex.tot_ore.Text), 0, (totale_importi_vitto_alloggio * rendinumero(obridex.tot_giorni_mese.Text) / 4.333), rendinumero(obridex.tot_ore.Text))
 
-        ' Turns the weekly contribution into a per-hour figure. It assumes tot_ore is nonzero.
-        contribuzione_x_contr_orario = contribuzione_x_contr_orario / rendinumero(obridex.tot_ore.Text)
+        ' Turns the weekly contribution into a per-hour figure, 0 without weekly hours.
+        If rendinumero(obridex.tot_ore.Text) = 0 Then
+            contribuzione_x_contr_orario = 0
+        Else
+            contribuzione_x_contr_orario = contribuzione_x_contr_orario / rendinumero(obridex.tot_ore.Text)
+        End If
         ' The two fund shares are subtracted from a per-hour value, so they must be per-hour
         ' amounts.
         If obridex.cassa_colf.Checked = True Then

@@ -72,6 +72,21 @@ Public Class CalculationTests
         Next
     End Sub
 
+    ''' <summary>Without weekly hours the info window has no per-hour contribution to give: it shows 0, not NaN.</summary>
+    <Fact>
+    Public Sub TheInfoWindowOfAWorkerWithoutWeeklyHoursShowsNoNaN()
+        Dim finestra = MainWindowTests.Avvio()
+        ricarica_albero_e_seleziona(2, MainWindowTests.AggiungiMensile(finestra.TreeView1.Nodes(0).Nodes(0).ToolTipText, "Zeri", 700, 0))
+        finestra.tabella.SelectedTab = finestra.TabPage4
+        Dim contributo As String = ""
+        NelDialogo(Sub(info)
+                       contributo = info.Controls.Find("contr_retr_eff_oraria", True)(0).Text
+                       info.Close()
+                   End Sub)
+        finestra.info_calcoli.PerformClick()
+        Assert.StartsWith("€ 0,00 ", contributo)
+    End Sub
+
     ''' <summary>
     ''' Malattia pays its first three days at half (CAUSALI_ORARIE primi3gg 0,5): a monthly salary
     ''' loses the other half of those hours.
