@@ -215,7 +215,7 @@ Partial Public Class obridex
             CA_I(indice).Visible = False
             CA_IR(indice).Visible = False
             CA_M(indice).Visible = False
-            CA_MR(0).Visible = False
+            CA_MR(indice).Visible = False
             CA_SM(indice).Visible = False
             CA_P(indice).Visible = False
             CA_PR(0).Visible = False
@@ -319,7 +319,7 @@ Partial Public Class obridex
             datab = "c:\gestionecolf\obridex.mdb"
         Else
             FileOpen(file2, appo, OpenMode.Input)
-            If Not EOF(1) Then
+            If Not EOF(file2) Then
                 datab = LineInput(file2)
                 datab = Replace(datab, """", "")
                 If fsoA.FileExists(datab) Then
@@ -328,6 +328,8 @@ Partial Public Class obridex
                     datab = Application.StartupPath + "\obridex.mdb"
                     FileClose(file2)
                 End If
+            Else
+                FileClose(file2)
             End If
         End If
 
