@@ -25,7 +25,7 @@ Partial Module registrazione_cedolini
         Dim l_datainizio As String
         ' The date text is placed between # marks as a query date literal, so its string format
         ' decides which date the query reads.
-        l_datainizio = "#" & che_mese & "#"
+        l_datainizio = "#" & CDate(che_mese).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         'nega la possibilita di scegliere data d'inzio di calcolo
 
         'scelgo data conteggio inizio e fine per ottenere il mese di riferimento
@@ -208,7 +208,7 @@ Partial Module registrazione_cedolini
         TABSET_edit.Close()
 
         Dim l_datainizio As String
-        l_datainizio = "#" & che_mese & "#"
+        l_datainizio = "#" & CDate(che_mese).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#"
         'nega la possibilita di scegliere data d'inzio di calcolo
 
         'scelgo data conteggio inizio e fine per ottenere il mese di riferimento
