@@ -157,22 +157,22 @@ salvato:
             tipo(num_righe, 3) = New Font("Calibri", 12, FontStyle.Bold)
             obridex.RichTextBox1.Text = obridex.RichTextBox1.Text & obridex.RichTextBox2.Text
             ' The letter body gets no span of its own, so it keeps the base font set through entry
-            ' 1.
+            ' 0.
             obridex.RichTextBox1.Text = obridex.RichTextBox1.Text & DOC_OK_rendi_testo_lettera_assunzione
 
 
-            ' Entry 1 is reassigned to span the whole text with the 11 pt regular body font. The
-            ' loop applies entries in index order, so this base font goes on first, and entries 2
-            ' to num_righe then restyle their own spans over it.
-            tipo(1, 1) = 0
-            tipo(1, 2) = obridex.RichTextBox1.TextLength
-            tipo(1, 3) = New Font("Calibri", 11, FontStyle.Regular)
+            ' Entry 0 spans the whole text with the 11 pt regular body font. The loop applies
+            ' entries in index order, so this base font goes on first, and entries 1 to num_righe
+            ' then restyle their own spans over it.
+            tipo(0, 1) = 0
+            tipo(0, 2) = obridex.RichTextBox1.TextLength
+            tipo(0, 3) = New Font("Calibri", 11, FontStyle.Regular)
 
 
             Dim font_da_applicare
             ' Order matters here. Where spans overlap, each later Select/SelectionFont pair
             ' overwrites the font set by earlier ones.
-            For n As Integer = 1 To num_righe
+            For n As Integer = 0 To num_righe
                 font_da_applicare = tipo(n, 3)
                 obridex.RichTextBox1.Select(tipo(n, 1), tipo(n, 2))
                 obridex.RichTextBox1.SelectionFont = font_da_applicare
@@ -393,7 +393,7 @@ uscita:
                     DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari = DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari & "\" & obridex.NUM_CIV_lettera_LAVORATORE_DOMICILIO.Text
                 End If
             End If
-            DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari = DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari & "- codice fiscale :" & UCase(obridex.codfisc_lavoratore.Text) & vbNewLine
+            DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari = DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari & vbNewLine & "- codice fiscale :" & UCase(obridex.codfisc_lavoratore.Text) & vbNewLine
 
             DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari = DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari & "- documento :" & UCase(obridex.tipo_documento_lavoratore.Text)
             DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari = DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari & ", n° " & UCase(obridex.numero_documento_lavoratore.Text)
@@ -418,7 +418,7 @@ uscita:
                     DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari = DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari & "\" & obridex.NUM_CIV_lettera_LAVORATORE_DOMICILIO.Text
                 End If
             End If
-            DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari = DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari & "- codice fiscale :" & UCase(obridex.codfisc_lavoratore.Text) & vbNewLine
+            DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari = DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari & vbNewLine & "- codice fiscale :" & UCase(obridex.codfisc_lavoratore.Text) & vbNewLine
 
             DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari = DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari & "- documento :" & UCase(obridex.tipo_documento_lavoratore.Text)
             DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari = DOC_OK_rendi_testo_inizio_ospitalita_extracomunitari & ", n° " & UCase(obridex.numero_documento_lavoratore.Text)

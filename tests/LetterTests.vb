@@ -54,4 +54,21 @@ Public Class LetterTests
             Assert.Contains("n°12\B", lettore.Text)
         Next
     End Sub
+
+    ''' <summary>The hiring letter opens with the employer in bold 12 pt; the hosting notice gives the tax code a line of its own.</summary>
+    <Fact>
+    Public Sub TheHiringLetterHeadsInBoldAndTheHostingNoticeGoesLineByLine()
+        Dim finestra = MainWindowTests.Seleziona("Bianchi")
+        Dim cartella As String = CartellaLettere(finestra)
+        For Each lettera In {({finestra.arbutton_6, "LETTERA_ASSUNZIONE"}), ({finestra.arbutton_2, "INIZIO_OSPITALITA"})}
+            IO.File.Delete(cartella & lettera(1) & ".rtf")
+            Rispondi("NO")
+            CType(lettera(0), Button).PerformClick()
+        Next
+        Dim assunzione As New RichTextBox With {.Rtf = IO.File.ReadAllText(cartella & "LETTERA_ASSUNZIONE.rtf")}
+        assunzione.Select(0, 1)
+        Assert.True(assunzione.SelectionFont.Bold)
+        Assert.Equal(12, assunzione.SelectionFont.Size)
+        Assert.Contains(vbLf & "- codice fiscale", New RichTextBox With {.Rtf = IO.File.ReadAllText(cartella & "INIZIO_OSPITALITA.rtf")}.Text)
+    End Sub
 End Class
