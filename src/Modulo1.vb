@@ -927,11 +927,11 @@ Fileaperto:
                                     Exit Function
                                 End If
                                 tr = i
-                                GoTo escitrApazientesefaibang
+                                GoTo controlla_tfr_2000
                             Else
-                                GoTo escitrApazientesefaibang
+                                GoTo controlla_tfr_2000
                             End If
-SIATRAPAZIENTE:
+richiedi_tfr_2000:
                             MsgBox("non hai inserito un numero corretto")
                             tr = InputBox("Attenzione: manca l'importo del TFR da rivalutare al : " & vbCrLf & "31 dicembre 2000!" & vbCrLf & vbCrLf & " Inserisci il valore", "", "0")
                             If tr = "" Then 'cliccata annulla
@@ -940,9 +940,9 @@ SIATRAPAZIENTE:
                                 CALCOLA_RIVALUTAZIONE_ISTAT = 1
                                 Exit Function
                             End If
-escitrApazientesefaibang:
+controlla_tfr_2000:
                             If Not IsNumeric(tr) Then
-                                GoTo SIATRAPAZIENTE
+                                GoTo richiedi_tfr_2000
 
                             End If
                         End If
@@ -959,9 +959,9 @@ escitrApazientesefaibang:
                         End If
                         If IsNumeric(risposta) Then
                             tr = Replace(risposta, ".", ",")
-                            GoTo escitdate
+                            GoTo controlla_tfr_anno_precedente
                         End If
-PORCIDDIO:
+richiedi_tfr_anno_precedente:
                         MsgBox("non hai inserito un numero corretto")
                         risposta = InputBox("Attenzione: manca l'importo del TFR da rivalutare al " & vbCrLf & "31 dicembre " & ANNO - 1 & vbCrLf & vbCrLf & " Inserisci il valore", "", "0")
                         If risposta = "" Then
@@ -972,10 +972,10 @@ PORCIDDIO:
                         End If
                         If IsNumeric(risposta) Then
                             tr = Replace(risposta, ".", ",")
-                            GoTo escitdate
+                            GoTo controlla_tfr_anno_precedente
                         End If
-escitdate:
-                        If Not IsNumeric(risposta) Then GoTo PORCIDDIO
+controlla_tfr_anno_precedente:
+                        If Not IsNumeric(risposta) Then GoTo richiedi_tfr_anno_precedente
                         new_rivalutazione = tr * 0.01 * rivalutazione_ISTAT
                     End If
                 End If
