@@ -26,10 +26,6 @@ Partial Public Class EDIT_CREATE_LAVORATORE
         cen = rendinumero(CENA.Text)
         allogg = rendinumero(ALLOGGIO.Text)
 
-        cen = rendinumero(cen)
-        pranz = rendinumero(pranz)
-        colaz = rendinumero(colaz)
-        allogg = rendinumero(allogg)
         indennita_contratto_cena = rendinumero(indennita_contratto_cena)
         indennita_contratto_pranzo = rendinumero(indennita_contratto_pranzo)
         indennita_contratto_colaz = rendinumero(indennita_contratto_colaz)

@@ -42,7 +42,6 @@ Partial Public Class info
                         rispos = check_file_aperto(tem)
                     End If
                 Else
-                    rispos = 2
                     obridex.Cursor = Cursors.Default
                     Exit Sub
                 End If

@@ -197,7 +197,6 @@ salvatoRTF:
 uscita:
         MsgBox("documento già aperto!")
         If Err.Number <> 0 Then
-            Dim errco As Integer = Err.Number
             LogFileErrori.SaveErrorInfo(Err.Number, Err.Description, "stampa.LETTERA ASSUNZIONE")
         End If
     End Function
