@@ -36,7 +36,7 @@ Partial Public Class info
             ' OK re-checks the same path; any other answer ends without saving.
             Do While rispos = 1
                 risp = MsgBox(msgtesto, MsgBoxStyle.OkCancel + MsgBoxStyle.Information, "SALVA INFO CONTRIBUTI")
-                If risp = 1 Then
+                If risp = vbOK Then
                     If tem = "" Then
                     Else
                         rispos = check_file_aperto(tem)

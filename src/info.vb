@@ -78,7 +78,7 @@ Partial Public Class info
         '''''''''''''''''''''ESIGENZE DI STAMPA
 
 
-        If rispondi_a_domanda_se_spalmare_ferie = 6 Then
+        If rispondi_a_domanda_se_spalmare_ferie = vbYes Then
 
             ore_lav_sett_1.Text = ORE_SETTIMANA_per_cassa(1)
             ore_lav_sett_2.Text = ORE_SETTIMANA_per_cassa(2)
@@ -122,7 +122,7 @@ Partial Public Class info
         Dim importo_cassa_ogni_GG_x_1_contr_sett_6 As Object
 
         'decreto ferie x pranzo e cena
-        If rispondi_a_domanda_se_spalmare_ferie = 6 Then
+        If rispondi_a_domanda_se_spalmare_ferie = vbYes Then
 
             ' The fourth argument is 1 for the ferie-and-malattia part and 0 for the plain part.
             ' The last argument takes the week's hours through SETTIMANA(n), not n directly.
