@@ -416,11 +416,6 @@ Partial Public Class obridex
 
 
     ''' <summary>
-    ''' Clicking a visible holiday label hides it, which removes that day's holiday. Then the
-    ''' togli_festivita flag of every day from 1 to Max is rebuilt from label visibility, and the
-    ''' month is recalculated.
-    ''' </summary>
-    ''' <summary>
     ''' Creates one row of the day grid on tab page number pagina: the header cell at index 0, at
     ''' sinistra and as wide as the page leaves, then one cell of width larghezza for each index up
     ''' to ultimo. The cells show a border until the caller removes it.
@@ -438,6 +433,11 @@ Partial Public Class obridex
         Next indice
     End Sub
 
+    ''' <summary>
+    ''' Clicking a visible holiday label hides it, which removes that day's holiday. Then the
+    ''' togli_festivita flag of every day from 1 to Max is rebuilt from label visibility, and the
+    ''' month is recalculated.
+    ''' </summary>
     Private Sub clickSUfestivita_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim index As Integer
         Dim obj As Label
