@@ -927,10 +927,8 @@ Fileaperto:
                                     Exit Function
                                 End If
                                 tr = i
-                                GoTo controlla_tfr_2000
-                            Else
-                                GoTo controlla_tfr_2000
                             End If
+                            GoTo controlla_tfr_2000
 richiedi_tfr_2000:
                             MsgBox("non hai inserito un numero corretto")
                             tr = InputBox("Attenzione: manca l'importo del TFR da rivalutare al : " & vbCrLf & "31 dicembre 2000!" & vbCrLf & vbCrLf & " Inserisci il valore", "", "0")
