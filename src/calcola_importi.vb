@@ -378,7 +378,7 @@ Partial Module calcola_importi
                     rispondi_ad_unica_domanda_per_settiman_maggiore_25_ore = rispondi_ad_unica_domanda_per_settiman_maggiore_25_ore & "secondo i conteggi verranno retribuite " & oreo_totali_lavorate & " ore per una media di " & oreo_totali_lavorate / conta_ore_ferie_residue & " ore a settimana? "
                     rispondi_ad_unica_domanda_per_settiman_maggiore_25_ore = rispondi_ad_unica_domanda_per_settiman_maggiore_25_ore & vbCrLf
                     For iw = 1 To 6
-                        If ore_settimana_precedente_limitate(iw) > 0 Then rispondi_ad_unica_domanda_per_settiman_maggiore_25_ore = rispondi_ad_unica_domanda_per_settiman_maggiore_25_ore & vbCrLf & "ore retribuite settimana" & iw & ": " & ore_settimana_precedente(iw)
+                        If ore_settimana_precedente_limitate(iw) > 0 Then rispondi_ad_unica_domanda_per_settiman_maggiore_25_ore = rispondi_ad_unica_domanda_per_settiman_maggiore_25_ore & vbCrLf & "ore retribuite settimana" & iw & ": " & ore_settimana_precedente_limitate(iw)
                     Next
                     rispondi_ad_unica_domanda_per_settiman_maggiore_25_ore = rispondi_ad_unica_domanda_per_settiman_maggiore_25_ore & vbCrLf
                     rispondi_ad_unica_domanda_per_settiman_maggiore_25_ore = rispondi_ad_unica_domanda_per_settiman_maggiore_25_ore & "vuoi calcolare i contributi 'spalmando' le ore nelle settimane con i contributi > 24 ore? "
@@ -386,7 +386,7 @@ Partial Module calcola_importi
                     rispondi_ad_unica_domanda_per_settiman_maggiore_25_ore = rispondi_ad_unica_domanda_per_settiman_maggiore_25_ore & "vuoi calcolare i contributi 'spalmando' le ore nelle settimane secondo il seguente prospetto ? "
                     rispondi_ad_unica_domanda_per_settiman_maggiore_25_ore = rispondi_ad_unica_domanda_per_settiman_maggiore_25_ore & vbCrLf
                     For iw = 1 To 6
-                        If ore_settimana_precedente_limitate(iw) > 0 Then rispondi_ad_unica_domanda_per_settiman_maggiore_25_ore = rispondi_ad_unica_domanda_per_settiman_maggiore_25_ore & vbCrLf & "ore retribuite settimana" & iw & ": " & ore_settimana_precedente(iw)
+                        If ore_settimana_precedente_limitate(iw) > 0 Then rispondi_ad_unica_domanda_per_settiman_maggiore_25_ore = rispondi_ad_unica_domanda_per_settiman_maggiore_25_ore & vbCrLf & "ore retribuite settimana" & iw & ": " & ore_settimana_precedente_limitate(iw)
                     Next
                 End If
             End If

@@ -88,6 +88,24 @@ Public Class CalculationTests
     End Sub
 
     ''' <summary>
+    ''' Dismissed on 31 May 2023 with 30 hours of leave left: spread over May's weeks of 20 hours, they
+    ''' lift the weeks over 24, and the question (asked after a batch has run) lists them as paid.
+    ''' </summary>
+    <Fact>
+    Public Sub TheLeaveSpreadQuestionListsTheWeeksAsTheyArePaid()
+        Dim finestra = MainWindowTests.Avvio()
+        Rispondi("stampa tutti i CUD", "2023", "Cancel")
+        finestra.ARBUTTON3.PerformClick()
+        Dim l_id = MainWindowTests.AggiungiMensile(finestra.TreeView1.Nodes(0).Nodes(0).ToolTipText, "Sarti", 700, 4)
+        apri_con_parametri(rsEsegui, "UPDATE lavoratore SET licenziato_il = ?, CALC_FERIE_ORA = ?, ferie_residue_anno_precedente = ? WHERE l_id = ?", New Date(2023, 5, 31), True, 30, l_id)
+        Rispondi("SI")
+        ricarica_albero_e_seleziona(2, l_id)
+        Dim domanda As String = Messaggi.Single(Function(m) m.Contains("spalmando"))
+        Assert.Contains("settimana1: 25" & vbCrLf, domanda)
+        Assert.DoesNotContain("19,33", domanda)
+    End Sub
+
+    ''' <summary>
     ''' Malattia pays its first three days at half (CAUSALI_ORARIE primi3gg 0,5): a monthly salary
     ''' loses the other half of those hours.
     ''' </summary>
