@@ -302,12 +302,14 @@ Partial Public Class EDIT_CREATE_LAVORATORE
     ''' <summary>
     ''' Converts the holiday balances between days and hours using the factor tot_ore / 6. Checked
     ''' means days become hours, and unchecked means hours become days. Example: with tot_ore 40 the
-    ''' factor is 6.6667, so 10 days becomes 66.6667 hours and converts back to 10.
+    ''' factor is 6.6667, so 10 days becomes 66.6667 hours and converts back to 10. Without weekly
+    ''' hours there is no factor, and the balances are left as they are.
     ''' </summary>
     Private Sub CALC_FERIE_ORA_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CALC_FERIE_ORA.CheckedChanged
         If controlla_importi_orari = 0 Then
             Exit Sub
         End If
+        If rendinumero(tot_ore.Text) = 0 Then Exit Sub
         If CALC_FERIE_ORA.Checked = False Then
 
 

@@ -68,4 +68,22 @@ Public Class WorkerDialogTests
         Assert.Equal("24", dialogo.tot_ore.Text)
         dialogo.Close()
     End Sub
+
+    ''' <summary>Without weekly hours there is no factor between hours and days: switching the holidays to days keeps the balances.</summary>
+    <Fact>
+    Public Sub HolidaysSwitchedToDaysWithoutWeeklyHoursKeepTheirBalances()
+        Dim finestra = MainWindowTests.Avvio()
+        Dim l_id = MainWindowTests.AggiungiMensile(finestra.TreeView1.Nodes(0).Nodes(0).ToolTipText, "Orsi", 700, 0)
+        apri_con_parametri(rsEsegui, "UPDATE lavoratore SET CALC_FERIE_ORA = ?, ferie_residue_anno_precedente = ? WHERE l_id = ?", True, 10, l_id)
+        ricarica_albero_e_seleziona(2, l_id)
+        Dim saldi As String = Nothing
+        NelDialogo(Sub(dialogo)
+                       Dim lavoratore = CType(dialogo, EDIT_CREATE_LAVORATORE)
+                       lavoratore.CALC_FERIE_MESE.Checked = True
+                       saldi = lavoratore.ferie_residue_anno_prec.Text & " " & lavoratore.ferie_residue.Text
+                       lavoratore.Button2.PerformClick()
+                   End Sub)
+        finestra.modificalavoratore.PerformClick()
+        Assert.Equal("10 10", saldi)
+    End Sub
 End Class
