@@ -3,7 +3,8 @@ Module Aggiornamenti_tabelle
 
 ''' <summary>
 ''' One-off correction of the January 2023 severance revaluation, based on each worker's January
-''' 2022 sheet. Always returns 0, and any error ends it silently.
+''' 2022 sheet. Always returns 0. An error in the loop ends it, and is shown and saved in
+''' ErrLog.txt.
 ''' </summary>
 Function AGGIORNA_RIVALUTZIONE_GENNAIO_23()
     Dim i As Integer = 0
@@ -88,6 +89,7 @@ Function AGGIORNA_RIVALUTZIONE_GENNAIO_23()
 
     Catch ex As Exception
         If TABSET_edit.State <> ADODB.ObjectStateEnum.adStateClosed Then
+            LogFileErrori.SaveErrorInfo(Err.Number, Err.Description, "Aggiornamenti_tabelle.AGGIORNA_RIVALUTZIONE_GENNAIO_23")
             If TABSET_edit.EditMode <> ADODB.EditModeEnum.adEditNone Then TABSET_edit.CancelUpdate()
             TABSET_edit.Close()
         End If

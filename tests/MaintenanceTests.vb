@@ -8,10 +8,16 @@ Public Class MaintenanceTests
 
     <Fact>
     Public Sub OpeningATemplateDatabaseUpgradesItOnceKeepingItsRows()
+        MainWindowTests.Avvio()
         Dim percorso = NuovoDatabase()
         Aggiungi("Datoredilavoro", "", "cognome", "Rossi")
+        ' Sheets left without their worker: the January 2023 correction stops at them, and says so.
+        Aggiungi("fogli_presenza", "", "l_id", 999, "mese", New Date(2022, 1, 1), "TFR", 100, "TFR_RIVALUTAZIONE", 150)
+        Aggiungi("fogli_presenza", "", "l_id", 999, "mese", New Date(2023, 1, 1))
         Dim livelli As Integer = RegistrationTests.Leggi("SELECT COUNT(*) FROM cod_livelli")
+        Rispondi()
         apridb(percorso)
+        Assert.Contains(Messaggi, Function(m) m.Contains("AGGIORNA_RIVALUTZIONE_GENNAIO_23"))
         connetti(percorso)
         Assert.Equal(9.974576, RegistrationTests.Leggi("SELECT rivalutazione_ISTAT FROM tabella_rivalutazioni_istat WHERE anno_rivalutazione = 2022 AND mese_rivalutazione = 12"))
         Assert.Equal(2, CInt(RegistrationTests.Leggi("SELECT COUNT(*) FROM cod_livelli WHERE cod_contratto = '6'")))
